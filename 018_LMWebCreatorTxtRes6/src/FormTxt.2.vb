@@ -1,0 +1,4 @@
+Partial Public Class FormTxt
+    Inherits System.Windows.Forms.Form
+
+End Class

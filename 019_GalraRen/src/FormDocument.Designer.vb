@@ -1,0 +1,66 @@
+Partial Public Class FormDocument
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents C1CommandLink4 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdUndo As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink26 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdCut As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink29 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdCopy As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink30 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdPaste As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink31 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdDelete As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink32 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdSelectAll As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink33 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdLink As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink35 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1MnuView As C1.Win.C1Command.C1CommandMenu
+    Friend WithEvents C1CommandLink6 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdIE As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink36 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdNetscape6 As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink37 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdNetscape4 As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink38 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdOutline As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink39 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdShowGrid As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink40 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdActivateGrid As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink41 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdRefresh As C1.Win.C1Command.C1Command
+    Friend WithEvents C1MnuInsert As C1.Win.C1Command.C1CommandMenu
+    Friend WithEvents C1CommandLink8 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdButton As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink42 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdImage As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink43 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdText As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink44 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdAnim As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink45 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdSound As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink46 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdFlash As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink47 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdCounter As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink48 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdForm As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink49 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdFormField As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink50 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdPassword As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink51 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdEstat As C1.Win.C1Command.C1Command
+    Friend WithEvents C1MnuFormat As C1.Win.C1Command.C1CommandMenu
+    Friend WithEvents C1CommandLink10 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdToFront As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink52 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1CmdToBack As C1.Win.C1Command.C1Command
+    Friend WithEvents C1CommandLink53 As C1.Win.C1Command.C1CommandLink
+    Friend WithEvents C1SubAlign As C1.Win.C1Command.C1CommandMenu
+    Friend WithEvents C1CommandLink54 As C1.Win.C1Command.C1CommandLink
+
+End Class
