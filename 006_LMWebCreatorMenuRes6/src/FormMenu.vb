@@ -27,8 +27,8 @@ Partial Public Class FormMenu
 	''' <summary>
 	''' This is created with no kernel; its m_kernel is only set in the constructor.
 	''' </summary>
-	Private OpenFile As New ClassOpenFile
-	Private KernelUtil As New Util
+	Private OpenFile As New MellaRex.ClassOpenFile
+	Private KernelUtil As New MellaRex.Util
 
 	Public m_kernel As LMHypKernelWrp6.CLMKernel
     Public m_menu As LMHypMenuWRP6.CLMMenu

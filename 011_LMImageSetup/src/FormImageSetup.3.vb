@@ -473,16 +473,11 @@ Partial Public Class FormImageSetup
     End Sub
 
     Private Sub currentPaintPan_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles currentPaintPan.Paint
-        Dim hdc As IntPtr
         Dim rec As System.Drawing.Rectangle
 
         If imgInfo Is Nothing Then Exit Sub
 
-        ' The device context must be released before DrawRectangle, since the Graphics cannot be
-        ' used while its HDC is held.
-        hdc = e.Graphics.GetHdc
-        bmp(currentPage).Draw(hdc, 0, 0)
-        e.Graphics.ReleaseHdc(hdc)
+        bmp(currentPage).Draw(e.Graphics, 0, 0)
 
         'Draw crop frame
         rec = New System.Drawing.Rectangle

@@ -1,18 +1,9 @@
 Public Class RectElastique
-    Private Const PS_SOLID As Integer = 0
-    Private Const NULL_BRUSH As Integer = 5
-    Private Const R2_XORPEN As Integer = 7
     Private m_x1 As Integer
     Private m_y1 As Integer
     Private m_x2 As Integer
     Private m_y2 As Integer
     Private m_pan As System.Windows.Forms.Panel
-    Private Declare Function SetROP2 Lib "gdi32" (ByVal hdc As IntPtr, ByVal nDrawMode As Integer) As Integer
-    Private Declare Function SelectObject Lib "gdi32" (ByVal hdc As IntPtr, ByVal hObject As Integer) As Integer
-    Private Declare Function GetStockObject Lib "gdi32" (ByVal nIndex As Integer) As Integer
-    Private Declare Function CreatePen Lib "gdi32" (ByVal nPenStyle As Integer, ByVal nWidth As Integer, ByVal crColor As Integer) As Integer
-    Private Declare Function Rectangle Lib "gdi32" (ByVal hdc As IntPtr, ByVal X1 As Integer, ByVal Y1 As Integer, ByVal X2 As Integer, ByVal Y2 As Integer) As Integer
-    Private Declare Function DeleteObject Lib "gdi32" (ByVal hObject As Integer) As Integer
 
     Public Sub New(ByVal panDraw As System.Windows.Forms.Panel, ByVal X As Integer, ByVal Y As Integer)
         m_x1 = X
@@ -47,27 +38,10 @@ Public Class RectElastique
     End Sub
 
     Public Sub Draw()
-        Dim g As System.Drawing.Graphics = m_pan.CreateGraphics()
-        Dim hBrush As Long
-        Dim hdc As IntPtr = g.GetHdc
-        Dim lBrushOld As Long
-        Dim hPenOld As Long
-        Dim hPen As Long
-        ' XOR with a white pen inverts each pixel it touches, so one call both shows and erases
+        ' A reversible frame inverts each pixel it touches, so one call both shows and erases
         ' the outline.
-        Dim lOld As Long = SetROP2(hdc, R2_XORPEN)
-        hPen = CreatePen(PS_SOLID, 1, RGB(255, 255, 255))
-        hPenOld = SelectObject(hdc, CInt(hPen))
-        ' The null brush leaves the interior unpainted, so only the border is inverted.
-        hBrush = GetStockObject(NULL_BRUSH)
-        lBrushOld = SelectObject(hdc, CInt(hBrush))
-        Rectangle(hdc, m_x1, m_y1, m_x2, m_y2)
-        SelectObject(hdc, CInt(hPenOld))
-        SelectObject(hdc, CInt(lBrushOld))
-        DeleteObject(CInt(hPen))
-        DeleteObject(CInt(hBrush))
-        SetROP2(hdc, CInt(lOld))
-        g.ReleaseHdc(hdc)
+        Dim rc As New System.Drawing.Rectangle(Math.Min(m_x1, m_x2), Math.Min(m_y1, m_y2), Math.Abs(m_x2 - m_x1), Math.Abs(m_y2 - m_y1))
+        System.Windows.Forms.ControlPaint.DrawReversibleFrame(m_pan.RectangleToScreen(rc), System.Drawing.Color.Black, System.Windows.Forms.FrameStyle.Dashed)
     End Sub
 
     Public Sub GetX1Y1X2Y2(ByRef x1 As Integer, ByRef y1 As Integer, ByRef x2 As Integer, ByRef y2 As Integer)

@@ -151,4 +151,113 @@ Partial Public Class FormLibButton
         hlpevent.Handled = True
     End Sub
 #End Region
+
+#Region "Building the library button"
+    Public Sub SetKernel(ByVal kernel As LMHypKernelWrp6.CLMKernel)
+        m_kernel = kernel
+    End Sub
+
+    ''' <summary>The library button made with OK; Nothing after Cancel.</summary>
+    Public ReadOnly Property Bouton() As LibButton
+        Get
+            Return m_button
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Fills the icon lists from Lib\Materials\Buttons\Icons\*.bmp, selects the first item of each combo, shows the
+    ''' panel of the checked kind, and lets the previews run.
+    ''' </summary>
+    Private Sub FormLibButton_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim icons() As String = {}
+        Try
+            icons = System.IO.Directory.GetFiles(m_apppath & "Lib\Materials\Buttons\Icons\", "*.bmp")
+            Array.Sort(icons)
+        Catch
+        End Try
+        For Each uc As UCButLibPicto In New UCButLibPicto() {UcButLibPictoRaised, UcButLibPictoPressed, UcButLibPictoRollOver}
+            For Each f As String In icons
+                uc.cboIcon.Items.Add(System.IO.Path.GetFileNameWithoutExtension(f))
+            Next
+            If uc.cboIcon.Items.Count > 0 Then uc.cboIcon.SelectedIndex = 0
+        Next
+        UcButLibPictoRaised.chkUseRaised.Visible = False
+        For Each cbo As ComboBox In New ComboBox() {cboStdShape, cboStdSize, cboStdHeight, cboStdTexture, cboPictoShape, cboPictoHeight, cboPictoTexture}
+            If cbo.SelectedIndex < 0 AndAlso cbo.Items.Count > 0 Then cbo.SelectedIndex = 0
+        Next
+        radStandard_CheckedChanged(Nothing, Nothing)
+        m_blnInitDone = True
+        UpdateStdPreview()
+        UpdatePictPreview()
+    End Sub
+
+    Private Sub radStandard_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radStandard.CheckedChanged, radPicto.CheckedChanged
+        panStandard.Visible = radStandard.Checked
+        panPictogram.Visible = radPicto.Checked
+    End Sub
+
+    Private Sub UpdatePictPreview()
+        If Not m_blnInitDone Then Exit Sub
+        Dim bout As LibButton = New LibButton
+        FillBouton(bout)
+        UcButLibPictoRaised.SetPreviewData(bout.Raise)
+        UcButLibPictoPressed.SetPreviewData(bout.Press)
+        UcButLibPictoRollOver.SetPreviewData(bout.Over)
+        If TabPictControl.SelectedTab Is TabPictRaise Then UcButLibPictoRaised.pbPreview.Invalidate()
+        If TabPictControl.SelectedTab Is TabPictPress Then UcButLibPictoPressed.pbPreview.Invalidate()
+        If TabPictControl.SelectedTab Is TabPictOver Then UcButLibPictoRollOver.pbPreview.Invalidate()
+    End Sub
+
+    ''' <summary>
+    ''' Each state is a SrcMask: the texture (Lib\Materials\Buttons\Textures\T&lt;n&gt;.bmp, or the flat grey "Value:128"
+    ''' for the first texture) with the shape's mask in the state's primary colour (Standard\S&lt;shape&gt;_&lt;size&gt;_&lt;height&gt;.bmp
+    ''' or Pictogram\P&lt;shape&gt;_&lt;height&gt;.bmp, numbered from 1) and, for a pictogram, the state's icon in white.
+    ''' </summary>
+    Public Sub FillBouton(ByVal bout As LibButton)
+        Dim mat As String = m_apppath & "Lib\Materials\Buttons\"
+        Dim tex As ComboBox, shape As String, ucs() As UCButLibStandard
+        If radStandard.Checked Then
+            tex = cboStdTexture
+            shape = mat & "Standard\S" & (cboStdShape.SelectedIndex + 1) & "_" & (cboStdSize.SelectedIndex + 1) & "_" & (cboStdHeight.SelectedIndex + 1) & ".bmp"
+            ucs = New UCButLibStandard() {UcButLibStdRaised, UcButLibStdPressed, UcButLibStdRollOver}
+        Else
+            tex = cboPictoTexture
+            shape = mat & "Pictogram\P" & (cboPictoShape.SelectedIndex + 1) & "_" & (cboPictoHeight.SelectedIndex + 1) & ".bmp"
+            ucs = New UCButLibStandard() {UcButLibPictoRaised, UcButLibPictoPressed, UcButLibPictoRollOver}
+        End If
+        Dim states(2) As SrcMask
+        For i As Integer = 0 To 2
+            states(i) = New SrcMask
+            states(i).Filename = If(tex.SelectedIndex <= 0, "Value:128", mat & "Textures\T" & tex.SelectedIndex & ".bmp")
+            Dim m As New Mask
+            m.Filename = shape
+            m.Color = "ARGB:FF" & ucs(i).PrimaryColor
+            states(i).Masks.Add(m)
+            If TypeOf ucs(i) Is UCButLibPicto AndAlso CType(ucs(i), UCButLibPicto).cboIcon.SelectedIndex >= 0 Then
+                m = New Mask
+                m.Filename = mat & "Icons\" & CType(ucs(i), UCButLibPicto).cboIcon.Text & ".bmp"
+                m.Color = "ARGB:FFFFFFFF"
+                states(i).Masks.Add(m)
+            End If
+        Next
+        bout.Description = m_description
+        bout.Thumbnail = m_thumbnail
+        bout.Raise = states(0)
+        bout.Press = states(1)
+        bout.Over = states(2)
+    End Sub
+
+    Private Sub butOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butOK.Click
+        m_button = New LibButton
+        FillBouton(m_button)
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Sub butCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCancel.Click
+        m_button = Nothing
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+#End Region
 End Class

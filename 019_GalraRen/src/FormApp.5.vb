@@ -6,11 +6,11 @@ Imports System.Xml.Xsl
 Imports LMWebCreatorProjectRes6
 
 Imports MellaRex
-Imports Interop.LMHypKernelWrp6
-Imports Interop.LMHypGrpWRP6
-Imports Interop.LMHypPageWRP6
-Imports Interop.LMHypAppWRP6
-Imports Interop.LMUtilCOM6
+Imports LMHypKernelWrp6
+Imports LMHypGrpWRP6
+Imports LMHypPageWRP6
+Imports LMHypAppWRP6
+Imports LMUtilCOM6
 
 Imports C1.Win.C1Command
 #End Region

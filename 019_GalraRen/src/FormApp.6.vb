@@ -307,7 +307,7 @@ Partial Public Class FormApp
         End If
         C1CmdSelectAll.Enabled = flagproject
         Dim clipboardinfo As Object
-        clipboardinfo = LMWebCreatorProjectRes6.VBHelpers.GetClipboardPasteInfo
+        clipboardinfo = VBHelpers.GetClipboardPasteInfo
         C1CmdPaste.Enabled = CType((clipboardinfo And flagproject), Boolean)
         C1CmdLink.Enabled = CType((flagEstat And flagproject), Boolean) 
 

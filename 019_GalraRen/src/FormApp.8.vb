@@ -358,32 +358,36 @@ Partial Public Class FormApp
     Private Sub C1SubAddGroup_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1SubAddGroup.Click
         ' Opens the submenu's popup by clicking near its right edge, 7 pixels inside the caller
         ' link's bounds, at the current mouse height. The cursor is hidden during the jump, then
-        ' its position and previous cursor handle are restored, so the user does not see it move.
+        ' shown again at its old position, so the user does not see it move.
         Dim screenX As Integer
         Dim screenY As Integer
         Dim X As Integer
-        Dim Ret As Integer
 
         screenX = Control.MousePosition.X
         screenY = Control.MousePosition.Y
 
         X = e.CallerLink.Bounds.X + e.CallerLink.Bounds.Width - 7
-        Ret = SetCursor(0)
-        SetCursorPos(X, screenY)
+        System.Windows.Forms.Cursor.Hide()
+        System.Windows.Forms.Cursor.Position = New Point(X, screenY)
         SimulateClick()
-        SetCursorPos(screenX, screenY)
-        SetCursor(Ret)
+        System.Windows.Forms.Cursor.Position = New Point(screenX, screenY)
+        System.Windows.Forms.Cursor.Show()
     End Sub
 
     ''' <summary>
-    ''' SendInput rejects the call when the size argument differs from the structure size it
-    ''' expects, so 28 must match the marshalled size of usSendInputInfo_MouseEvent.
+    ''' A left-button press at the cursor: the toolbar item under it opens its drop-down.
     ''' </summary>
     Sub SimulateClick()
-        Dim im As New usMouseInput(0, 2)
-        Dim imArray As usSendInputInfo_MouseEvent() = _
-            {New usSendInputInfo_MouseEvent(im)}
-        SendInput(1, imArray(0), 28)
+        Dim c As Control = Me
+        Dim child As Control = c.GetChildAtPoint(c.PointToClient(System.Windows.Forms.Cursor.Position))
+        While child IsNot Nothing
+            c = child
+            child = c.GetChildAtPoint(c.PointToClient(System.Windows.Forms.Cursor.Position))
+        End While
+        If TypeOf c Is ToolStrip Then
+            Dim item As ToolStripDropDownItem = TryCast(CType(c, ToolStrip).GetItemAt(c.PointToClient(System.Windows.Forms.Cursor.Position)), ToolStripDropDownItem)
+            If item IsNot Nothing Then item.ShowDropDown()
+        End If
     End Sub
     ' if low application performances (memory ?)
     Sub CleanupDiffusion()

@@ -43,7 +43,7 @@ Partial Public Class FormApp
 #Region "m_bidonkernel: Used for library managment, preferences setting"
 #End Region
 #Region "SplitButtonClick"
-    Private Sub C1CmdViewRegen_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs)
+    Private Sub C1CmdViewRegen_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdViewRegen.Click
         Dim FormDoc As FormDocument = ActiveMdiChild
         If FormDoc Is Nothing Then Exit Sub
         Dim kernel As CLMKernel = FormDoc.m_kernel
@@ -51,7 +51,7 @@ Partial Public Class FormApp
         kernel.RegenerateObjects()
         m_FormToolbarElements.RefreshList()
     End Sub
-    Private Sub C1CmdHolder_LayoutLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub C1CmdHolder_LayoutLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles C1CmdHolder.LayoutLoad
         LocalizeApp()
     End Sub
 
@@ -66,15 +66,13 @@ Partial Public Class FormApp
                 ' Only this lParam value samples the pixel; the next value only swaps the cursor,
                 ' and every other value falls back to default handling.
                 If WmSetCursor_code = 33685502 Then
-                    ' This code was directly translated from MSDN sample, see
-                    '"How to Get Pixel Color Under Cursor.vb" http://support.microsoft.com/kb/318520/en-us?fr=1
-
                     Dim currentPosition As Drawing.Point = System.Windows.Forms.Cursor.Position
-                    Dim hdc As Integer = GalraRen.FormApp.GetDC(0)
-                    Dim pixelColor As Integer = GalraRen.FormApp.GetPixel(hdc, currentPosition.X, currentPosition.Y)
-                    ' The screen DC is released right after the single read so no DC is held
-                    ' between messages.
-                    GalraRen.FormApp.ReleaseDC(0, hdc)
+                    Dim screenPixel As New Bitmap(1, 1)
+                    Using g As Graphics = Graphics.FromImage(screenPixel)
+                        g.CopyFromScreen(currentPosition, Point.Empty, New Size(1, 1))
+                    End Using
+                    Dim pixelColor As Integer = ColorTranslator.ToWin32(screenPixel.GetPixel(0, 0))
+                    screenPixel.Dispose()
                     ' GetPixel returns red in the low byte, then green, then blue. Example:
                     ' &H336699 gives R=&H99, G=&H66, B=&H33. Masked values are exact multiples of
                     ' 256, so the divisions give whole numbers.
@@ -101,23 +99,23 @@ Partial Public Class FormApp
         cea.Cancel = True
     End Sub
 
-    Private Sub C1CmdFireFox_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs)
+    Private Sub C1CmdFireFox_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdFireFox.Click
         If Me.ActiveMdiChild Is Nothing Then Exit Sub
         Dim formdoc As FormDocument = Me.ActiveMdiChild
         ' No browser preview when IsSave() returns 0.
         If formdoc.m_kernel.IsSave() = 0 Then Exit Sub
         m_apputil.ViewInBrowser(formdoc.m_kernel, m_preference.FireFox)
     End Sub
-    Private Sub C1CmdLibManager_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs)
+    Private Sub C1CmdLibManager_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdLibManager.Click
         Dim libManager As New FormLibManager(m_bidonkernel)
         libManager.ShowDialog()
     End Sub
-    Private Sub C1CmdRefreshObjects_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs)
+    Private Sub C1CmdRefreshObjects_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdRefreshObjects.Click
         If Me.ActiveMdiChild Is Nothing Then Exit Sub
         Dim formdoc As FormDocument = Me.ActiveMdiChild
         formdoc.C1CmdRefreshObjects_Click(Nothing, Nothing)
     End Sub
-    Private Sub C1CmdFollowLink_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs)
+    Private Sub C1CmdFollowLink_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdFollowLink.Click
         If Me.ActiveMdiChild Is Nothing Then Exit Sub
         Dim formdoc As FormDocument = Me.ActiveMdiChild
         formdoc.C1CmdFollowLink_Click(Nothing, Nothing)
@@ -242,7 +240,7 @@ Partial Public Class FormApp
         End Sub
     End Class
 
-    Private Sub MainWinSC_CallBackProc(ByRef m As System.Windows.Forms.Message)
+    Private Sub MainWinSC_CallBackProc(ByRef m As System.Windows.Forms.Message) Handles MainWinSC.CallBackProc
 
         Dim AppUtil As New CLMAppUtil
         If m.Msg = WM_COPYDATA Then 'grabs copy data sent by other app and brings it in this app 
@@ -252,8 +250,8 @@ Partial Public Class FormApp
 
             ' The window is shown before it is made foreground, so the document opened from the
             ' other instance comes to the front.
-            ShowWindow(Handle.ToInt32, ShowWindowConstants.SW_SHOW)
-            SetForegroundWindow(Handle.ToInt32)
+            Show()
+            Activate()
         End If
         ' Runs for every message, WM_COPYDATA included, so default processing always follows.
         MainWinSC.CallDefWndProc(m)
@@ -318,7 +316,7 @@ Partial Public Class FormApp
 #End Region
 
 
-    Private Sub C1CmdUpgrade_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs)
+    Private Sub C1CmdUpgrade_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdUpgrade.Click
 
         Dim webpage As Object = m_ResMan.GetString("RES_URLUPGRADE")
         Dim URLExec As New System.Diagnostics.Process

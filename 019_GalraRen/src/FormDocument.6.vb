@@ -6,15 +6,6 @@ Imports LMHypPageWRP6
 Partial Public Class FormDocument
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' These are the Windows arrow-key codes; they are also used as direction codes for AlignClick
-    ''' and EnlargeClick.
-    ''' </summary>
-    Private Const VK_LEFT As Integer = &H25
-    Private Const VK_UP As Integer = &H26
-    Private Const VK_RIGHT As Integer = &H27
-    Private Const VK_DOWN As Integer = &H28
-
     Private Sub tabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabControl1.SelectedIndexChanged
         ' Tab changes before Load has run are forced back to the edit tab, because m_formapp and
         ' the kernel wiring are not ready yet.
@@ -122,7 +113,46 @@ Partial Public Class FormDocument
     End Sub
 
 
-    Private Sub FormDocument_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ' One open project: its own document, kernel and project of the engine, whose callbacks come back here.
+    Public Sub New(ByVal formapp As FormApp)
+        MyBase.New()
+        m_formapp = formapp
+        m_ResMan = New System.Resources.ResourceManager("GalraRen.strings", Me.GetType().Assembly)
+        m_ResMan2 = formapp.m_ResMan2
+        InitializeComponent()
+
+        m_document = New CLMDocument
+        m_document.Initialise(panelPlay.Handle, m_ResMan2.GetString("RES_APPREGBASEKEY"), m_ResMan.GetString("RES_ENVIRONMENT"), m_ResMan.GetString("RES_CDROM"), System.Windows.Forms.Application.ExecutablePath, m_ResMan2.GetString("RES_APPNAME"), m_ResMan2.GetString("RES_COMNAME"), m_ResMan2.GetString("RES_WRPNAME"), m_ResMan.GetString("RES_HELPFILE"), 0)
+        m_document.GetKernel(m_kernel)
+        m_document.GetProject(m_project)
+
+        AddHandler m_kernel.OnElementSelectionChange, AddressOf OnElementSelectionChange
+        AddHandler m_kernel.OnPageChange, AddressOf OnPageChange
+        AddHandler m_kernel.OnPageSave, AddressOf OnPageSave
+        AddHandler m_kernel.OnElementModified, AddressOf OnElementModified
+        AddHandler m_kernel.OnElementMoved, AddressOf OnElementMoved
+        AddHandler m_kernel.OnKernelMouseMoved, AddressOf OnKernelMouseMoved
+        AddHandler m_kernel.OnPaletteChanged, AddressOf OnPaletteChanged
+        AddHandler m_kernel.KernelDoubleClick, AddressOf KernelDoubleClick
+
+        ' The window opens on the edit tab; Timer1 clears the status bar's coordinates once the mouse leaves the page.
+        m_lastTab = tabEdit
+        Timer1.Start()
+    End Sub
+
+    ' New > Project: a project chosen in the library is saved under the name the user gives, and this document
+    ' holds it. Returns 1 when the new project file exists, 0 when cancelled.
+    Public Function CreateNewProject() As Integer
+        Dim template As String
+        Dim util As New MellaRex.Util
+        If Not util.GetNewProjectFromLibrairie(m_kernel, template, Mid(m_formapp.m_lang, 1, 2), Mid(m_formapp.m_lang, 4, 2)) Then Return 0
+        Dim newproject As String
+        If m_formapp.m_apputil.SaveProjectAs(m_kernel, template, newproject, m_ResMan.GetString("RES_LOGNAME")) = 0 Then Return 0
+        m_project.LoadFile(newproject)
+        Return 1
+    End Function
+
+    Private Sub FormDocument_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Load work runs only once; m_initialise also unlocks tab switching.
         If m_initialise Then
             Exit Sub
@@ -263,7 +293,7 @@ Partial Public Class FormDocument
     ''' Ctrl and mouse position are always passed as zero. Handled stops the key from also reaching
     ''' the focused control.
     ''' </summary>
-    Private Sub FormDocument_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub FormDocument_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         'Gestion des evenements KEY
         Dim Ctrl As Long
         Dim MouseX As Long
@@ -313,6 +343,20 @@ Partial Public Class FormDocument
         m_formapp.m_FormToolbarElements.RefreshSelectionOld()
         m_formapp.m_FormToolbarElements.RefreshSelectionNew()
     End Sub
+    Public Sub MenuItemAddButton_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdButton.Click
+        m_kernel.AddObject("LMBUT")
+        m_formapp.m_FormToolbarElements.LoadPagesList()
+        m_formapp.m_FormToolbarElements.RefreshList()
+        m_formapp.m_FormToolbarElements.RefreshSelectionOld()
+        m_formapp.m_FormToolbarElements.RefreshSelectionNew()
+    End Sub
+    Public Sub MenuItemAddImage_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdImage.Click
+        m_kernel.AddObject("LMIMG")
+        m_formapp.m_FormToolbarElements.LoadPagesList()
+        m_formapp.m_FormToolbarElements.RefreshList()
+        m_formapp.m_FormToolbarElements.RefreshSelectionOld()
+        m_formapp.m_FormToolbarElements.RefreshSelectionNew()
+    End Sub
     Public Sub MenuItemAddText_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdText.Click
         m_kernel.AddObject("LMTXT")
         m_formapp.m_FormToolbarElements.LoadPagesList()
@@ -355,7 +399,7 @@ Partial Public Class FormDocument
         m_formapp.m_FormToolbarElements.RefreshSelectionOld()
         m_formapp.m_FormToolbarElements.RefreshSelectionNew()
     End Sub
-    Public Sub MenuItemAddMessage_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdCounter.Click
+    Public Sub MenuItemAddMessage_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdMessage.Click
         m_kernel.AddObject("LMMSG")
         m_formapp.m_FormToolbarElements.LoadPagesList()
         m_formapp.m_FormToolbarElements.RefreshList()
@@ -531,6 +575,21 @@ Partial Public Class FormDocument
         End If
     End Sub
 
+    ' Properties: the project's dialog when the project is selected in the tool window, else the engine opens the
+    ' dialog of the selected object.
+    Public Sub MenuItemProperties_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdProperties.Click
+        If m_formapp.IsProjectSelect() Then
+            ShowProjectProps()
+            Exit Sub
+        End If
+        m_kernel.ElementsModifyClick()
+        m_formapp.m_FormToolbarElements.LoadPagesList()
+        m_formapp.m_FormToolbarElements.RefreshList()
+        m_formapp.m_FormToolbarElements.RefreshSelectionOld()
+        m_formapp.m_FormToolbarElements.RefreshSelectionNew()
+        Me.UpdateCaptionTitle()
+    End Sub
+
     Public Sub MenuItemLink_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdLink.Click
         m_kernel.LinkClick()
         m_formapp.m_FormToolbarElements.LoadPagesList()
@@ -538,7 +597,7 @@ Partial Public Class FormDocument
     End Sub
 #End Region
 
-    Private Sub FormDocument_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub FormDocument_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragOver
         FDragOver(e)
 
     End Sub
@@ -550,7 +609,7 @@ Partial Public Class FormDocument
     Private Sub panelPlay_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles panelPlay.DragDrop
         FDrop(CType(e.Data.GetData(DataFormats.FileDrop), String()))
     End Sub
-    Private Sub FormDocument_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub FormDocument_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles MyBase.DragDrop
         FDrop(CType(e.Data.GetData(DataFormats.FileDrop), String()))
 
     End Sub
@@ -603,7 +662,7 @@ Partial Public Class FormDocument
     End Sub
 
 
-    Private Sub FormDocument_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormDocument_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' The parent form is read again on each activation, and the toolbar state of the current
         ' tab is reapplied as on a tab change.
         m_formapp = CType(Me.ParentForm, FormApp)

@@ -90,7 +90,7 @@ Partial Public Class FormDocument
         Me.tabEdit.AutoScrollPosition = New Point(0, 0)
     End Sub
 
-    Private Sub FormDocument_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormDocument_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.LocationChanged
         ' Location events may fire before m_kernel is assigned.
         If Me.m_kernel Is Nothing Then Exit Sub
         Me.m_kernel.LocationChange()
@@ -424,7 +424,7 @@ Partial Public Class FormDocument
         End If
     End Sub
 
-    Private Sub FormDocument_Closed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FormDocument_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         Me.Timer1.Stop()
     End Sub
 

@@ -32,10 +32,10 @@ Public Class FormRegLogin
         ''scorre sul webResp finche vuoto o timeout
 
         Me.Cursor = Cursors.WaitCursor
-        tickCount = GetTickCount()
+        tickCount = Environment.TickCount
         While (webResp = "")
             System.Windows.Forms.Application.DoEvents()
-            If ((GetTickCount() - tickCount) > 15000) Then
+            If ((Environment.TickCount - tickCount) > 15000) Then
                 Exit While
             End If
         End While

@@ -11,8 +11,6 @@ Partial Public Class FormRegister
 	
 	' Enregistrement par http
 	
-	Private Declare Function GetTickCount Lib "Kernel32" () As Integer
-	
 
     Private Sub ButOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButOK.Click
         Dim activationkey As String
@@ -108,10 +106,10 @@ Partial Public Class FormRegister
 
             Me.Cursor = Cursors.WaitCursor
 
-            t = GetTickCount()
+            t = Environment.TickCount
             Do While webResp = ""
                 System.Windows.Forms.Application.DoEvents()
-                If (GetTickCount() - t) > 30000 Then
+                If (Environment.TickCount - t) > 30000 Then
                     Exit Do
                 End If
             Loop
