@@ -265,6 +265,7 @@ Partial Public Class FormField
     ''' </summary>
     Private Sub ButAddItemListbox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButAddItemListbox.Click
         Dim NewItem As New FormItem
+        NewItem.m_kernel = m_kernel
 
         NewItem.ShowDialog()
         If (NewItem.DialogResult = DialogResult.OK) And (NewItem.TextValue.Text <> "") Then
@@ -281,6 +282,7 @@ Partial Public Class FormField
     ''' </summary>
     Private Sub ButAddItemCombo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButAddItemCombobox.Click
         Dim NewItem As New FormItem
+        NewItem.m_kernel = m_kernel
 
         NewItem.ShowDialog()
         If (NewItem.DialogResult = DialogResult.OK) And (NewItem.TextValue.Text <> "") Then
@@ -347,6 +349,7 @@ Partial Public Class FormField
         GetValueAndAssValueFormString(CStr(MyObject), MyLabelItem, MyValueItem)
 
         Dim NewItem As New FormItem
+        NewItem.m_kernel = m_kernel
         NewItem.TextValue.Text = MyLabelItem
         NewItem.TextAssValue.Text = MyValueItem
 
@@ -378,6 +381,7 @@ Partial Public Class FormField
         GetValueAndAssValueFormString(CStr(MyObject), MyLabelItem, MyValueItem)
 
         Dim NewItem As New FormItem
+        NewItem.m_kernel = m_kernel
         NewItem.TextValue.Text = MyLabelItem
         NewItem.TextAssValue.Text = MyValueItem
 

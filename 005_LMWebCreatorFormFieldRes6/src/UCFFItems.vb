@@ -11,6 +11,7 @@ Public Class UCFFItems
     ''' </summary>
     Public m_service As System.Windows.Forms.Design.IWindowsFormsEditorService
     Public m_allowmultiselect As Boolean = False
+    Public m_kernel As CLMKernel
 
     Public Sub New()
         MyBase.New()
@@ -58,6 +59,7 @@ Public Class UCFFItems
 
         With Me
             Me.m_service = service
+            Me.m_kernel = kernel
             For i = 0 To ListValue.Length - 1
 
                 ExpressionStr = ListValue(i)
@@ -84,6 +86,7 @@ Public Class UCFFItems
         Dim Label1 As String
 
         Dim p1 As New FormItem
+        p1.m_kernel = m_kernel
 
         p1.ShowDialog()
 
@@ -131,6 +134,7 @@ Public Class UCFFItems
         GetValueAndAssValueFormString(CStr(Index2), ctrl, assctrl)
 
         With New FormItem
+            .m_kernel = m_kernel
             .TextValue.Text = ctrl
             .TextAssValue.Text = assctrl
             .ShowDialog()

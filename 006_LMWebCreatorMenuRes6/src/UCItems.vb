@@ -147,7 +147,7 @@ Public Class UCItems
         Store(l, first)
     End Sub
 
-    Private Sub Move(ByVal delta As Integer)
+    Private Sub MoveItem(ByVal delta As Integer)
         Dim l As List(Of CLMMenuItem) = Items()
         Dim i As Integer = lstItems.SelectedIndex
         If i < 0 OrElse i + delta < 0 OrElse i + delta >= l.Count Then Exit Sub
@@ -158,10 +158,10 @@ Public Class UCItems
     End Sub
 
     Private Sub butUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butUp.Click
-        Move(-1)
+        MoveItem(-1)
     End Sub
 
     Private Sub butDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butDown.Click
-        Move(1)
+        MoveItem(1)
     End Sub
 End Class

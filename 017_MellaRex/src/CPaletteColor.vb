@@ -8,7 +8,7 @@ Imports LMHypKernelWrp6
 
 <TypeConverter(GetType(ExpandableObjectConverter)), Editor(GetType(PaletteColorEditor), GetType(UITypeEditor))> _
 Public Class CPaletteColor
-    Inherits LMUtilRes6.GlobalizedObject
+    Inherits GlobalizedObject
 #Region "Declarations obsoletes"
     Private m_ResMan As New ResourceManager(GetType(CPaletteColor))
     Private m_skipWarn As Boolean = False
@@ -186,7 +186,7 @@ Public Class CPaletteColor
             Dim mtransp As Integer
             Dim G, R As Integer
             m_kernel.GetMaskColorAt(m_colorIndex, R, G, B, mtransp, sn)
-            Return ConvertColorName(sn)
+            Return VBHelpers.ConvertColorName(sn)
         End Get
         Set(ByVal Value As String)
             ' Any exception in the rename is caught here and not reported to the grid.
@@ -328,7 +328,7 @@ Public Class CPaletteColorEditor
             B = CInt(astr(2))
         End If
 
-        Dim myutil As New LMUtilRes6.Util
+        Dim myutil As New Util
         Dim temp As Color
         If Not myutil.ChooseColor(GetKernel(objet), GetFormOwner(objet), Color.FromArgb(R, G, B), temp) Then
             ' Cancelling returns the value untouched.

@@ -477,10 +477,10 @@ Public Class ClassBasePropertiesObject
         Get
             ' Only the first link is edited here. The full collection is reached through Links,
             ' which is hidden from the grid.
-            Return m_Links.Item(0)
+            Return m_Links.Items(0)
         End Get
         Set(ByVal Value As CLink)
-            m_Links.Item(0) = Value
+            m_Links.Items(0) = Value
         End Set
     End Property
 

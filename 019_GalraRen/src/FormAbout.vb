@@ -22,9 +22,9 @@ Public Class FormAbout
             m_ResMan2 = New System.Resources.ResourceManager("GalraRen.webcreator", MyBase.GetType().Assembly)
         End If
 
-        ' Keeps everything up to and including the last backslash, which is the executable's
+        ' Keeps everything up to and including the last path separator, which is the executable's
         ' folder. If the bitmap is missing, Image.FromFile throws and construction fails.
-        Dim posleft As Integer = InStrRev(Application.ExecutablePath, "\")
+        Dim posleft As Integer = InStrRev(Application.ExecutablePath, IO.Path.DirectorySeparatorChar)
         PictureBox1.Image = Image.FromFile(Mid(Application.ExecutablePath, 1, posleft) & "SmallScreen.bmp")
         Label1.Text = m_ResMan2.GetString("RES_APPNAME")
 

@@ -111,10 +111,10 @@ Partial Public Class FormToolObjects
         If (MDI_Child.m_project.filename = "") Then Exit Sub
 
         Dim pos As Integer
-        ' InStrRev gives the 1-based position of the last backslash, and Mid keeps the text before
-        ' it. For example, "C:\Site\a.lmp" gives 8 and then "C:\Site". A name with no backslash
+        ' InStrRev gives the 1-based position of the last path separator, and Mid keeps the text before
+        ' it. For example, "C:\Site\a.lmp" gives 8 and then "C:\Site". A name with no separator
         ' gives 0, and Mid with length -1 throws.
-        pos = InStrRev(MDI_Child.m_project.filename, "\", , 0)
+        pos = InStrRev(MDI_Child.m_project.filename, IO.Path.DirectorySeparatorChar, , 0)
         Dim directory As String
         directory = Mid(MDI_Child.m_project.filename, 1, pos - 1)
 

@@ -301,9 +301,9 @@ Partial Public Class FormToolObjects
             str = ""
 
             ' Strips the project folder from the page path. Example: project "C:\Site\a.prj" has
-            ' its last "\" at 8, so page "C:\Site\p1" shows as "...p1". With no "\" in the project
+            ' its last "\" at 8, so page "C:\Site\p1" shows as "...p1". With no separator in the project
             ' path, no path text is drawn.
-            pagaFilen = InStrRev(form.m_project.filename, "\", , CompareMethod.Binary)
+            pagaFilen = InStrRev(form.m_project.filename, IO.Path.DirectorySeparatorChar, , CompareMethod.Binary)
             If pagaFilen > 0 Then
                 If selected Then
                     str = "[ ..." & Mid(CStr(ListBoxPages.Items.Item(e.Index)), pagaFilen + 1, Len(ListBoxPages.Items.Item(e.Index)) - pagaFilen) & " ]"
@@ -424,11 +424,11 @@ Partial Public Class FormToolObjects
         End If
     End Sub
 
-    Private Sub ListBoxObjects_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ListBoxObjects_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseUp
         TimerClickDown.Enabled = False
     End Sub
 
-    Private Sub ListBoxObjects_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ListBoxObjects_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDown
         TimerClickDown.Enabled = True
     End Sub
 

@@ -7,28 +7,37 @@ Partial Public Class FormToolObjects
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Attaches to an existing window handle and raises CallBackProc for every message. A handler
-    ''' must call CallDefWndProc, or the message gets no default processing.
+    ''' Sees every message queued for one window before the window gets it (a message filter, as under
+    ''' Mono a NativeWindow on a control's handle only gets a message after the control) and raises
+    ''' CallBackProc. The window gets the message only when a handler calls CallDefWndProc.
     ''' </summary>
     Public Class SubClass
         Inherits Windows.Forms.NativeWindow
-        ' Handle Windows messages.
-        Protected Overrides Sub WndProc(ByRef m As Message)
-            ' Nothing reaches MyBase.WndProc from here; default handling happens only through
-            ' CallDefWndProc.
+        Implements IMessageFilter
+        Private m_hwnd As IntPtr
+        Private m_pass As Boolean
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            If m.HWnd <> m_hwnd Then Return False
+            m_pass = False
             RaiseEvent CallBackProc(m)
-        End Sub
+            Return Not m_pass
+        End Function
 
         ' make this method available to the parent form
         Public Sub CallDefWndProc(ByRef m As Message)
-            ' handle the message
-            MyBase.WndProc(m)
+            ' the window handles the message
+            m_pass = True
         End Sub
 
 
         Public Sub New(ByVal handle As IntPtr)
-            ' Assign the handle to this NativeWindow object.
-            AssignHandle(handle)
+            m_hwnd = handle
+            Application.AddMessageFilter(Me)
+        End Sub
+
+        Public Overrides Sub ReleaseHandle()
+            Application.RemoveMessageFilter(Me)
         End Sub
         Public Delegate Sub CallBackProcEventHandler(ByRef m As Message)
         Public Event CallBackProc As CallBackProcEventHandler
@@ -38,14 +47,14 @@ Partial Public Class FormToolObjects
         Dim defaultBehavior As Boolean = True
         Select Case m.Msg
             Case 15 'WM_PAINT
-                ' ValidateRect with a null rectangle marks ListBoxPages' whole client area valid,
-                ' so Windows stops reposting WM_PAINT after the skipped paint.
+                ' The default processing of WM_PAINT marks ListBoxPages' whole client area valid
+                ' without drawing, so no WM_PAINT is reposted after the skipped paint.
                 If skipPaint Then
                     skipPaint = False
                     defaultBehavior = False
                     m.Result = New System.IntPtr(0)
                     ' pour agir sur l'affichage du listbox
-                    ValidateRect(ListBoxPages.Handle, 0)
+                    SC_ListBox2.DefWndProc(m)
                 End If
         End Select
         ' Every message not swallowed above gets normal window processing.

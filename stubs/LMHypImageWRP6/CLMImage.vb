@@ -139,11 +139,10 @@ Public Class CLMImage
     ' The global compression: the program's preference handed to the kernel, else 75.
     Public Sub GetGlobalCompression(ByRef pc As Integer)
         pc = 75
-        Try
-            Dim k As Object = Kern(Me)
-            If k IsNot Nothing Then pc = CInt(k.GetApplicationData("Compression"))
-        Catch
-        End Try
+        Dim k As Object = Kern(Me)
+        If k Is Nothing OrElse k.GetType().GetMethod("GetApplicationData") Is Nothing Then Return
+        Dim v As Object = k.GetApplicationData("Compression")
+        If v IsNot Nothing AndAlso IsNumeric(v) AndAlso CInt(v) > 0 Then pc = CInt(v)
     End Sub
 
     ' size: the file's bytes; compressed: the picture at w x h as JPEG at the object's (else the global) compression

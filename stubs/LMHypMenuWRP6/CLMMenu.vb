@@ -368,7 +368,7 @@ Public Class CLMMenuItem
     ' The item's link, joined to the menu's kernel (through the menu's GetBranch, which joins the branch it holds).
     Public Sub GetBranch(ByRef branch As CLMBranch)
         branch = TryCast(P("Branch"), CLMBranch)
-        If branch Is Nothing Then branch = New CLMBranch() : branch.SetProp("BranchName", If(LogicalName, "Link")) : Props("Branch") = branch
+        If branch Is Nothing Then branch = New CLMBranch() : branch.SetProp("BranchName", If(LogicalName <> "", LogicalName, "Link")) : Props("Branch") = branch
         If m_menu IsNot Nothing Then
             m_menu.SetProp("Branch-1", branch)
             m_menu.GetBranch(-1, branch)

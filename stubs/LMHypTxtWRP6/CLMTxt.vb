@@ -4,6 +4,7 @@
 ' not draw into the window handle, it does nothing.
 Public Class CLMTxt
     Inherits CLMObject
+    Private m_thumb As Integer
 
     Public Sub New()
         Kind = "LMTXT"
@@ -120,6 +121,13 @@ Public Class CLMTxt
     Public Overrides Sub GetDefaultWH(ByRef w As Integer, ByRef h As Integer)
         w = 200 : h = 100
     End Sub
+
+    ' A number naming the thumbnail Bitmap in the AppDomain ("LMTHUMB:<n>"): the background with the object's name.
+    Public Overrides Function GetThumnail(ByVal w As Integer, ByVal h As Integer) As Integer
+        Dim r, g, b As Integer
+        GetCol("BgColorStr", Color.White, r, g, b)
+        Return Thumb(m_thumb, Nothing, If(BgColorInvisible, Color.White, Color.FromArgb(r, g, b)), ObjectName, w, h)
+    End Function
 End Class
 
 ' The styles of a text link (active and visited: used, colour, strike, underline, background colour, transparent
