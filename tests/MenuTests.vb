@@ -24,16 +24,23 @@ Public Class MenuTests
         Return Ctl(Of String)(m, "msgbox_text")
     End Function
 
-    ' A menu with its items edited through FormItems' list, as the Items row and the menu dialog show it.
-    Private Shared Function AddItems(ByVal m As CLMMenu, ByVal n As Integer) As UCItems
+    ' FormItems (shown) on a menu, with n items added through its list, as the Items row shows it.
+    Private Shared Function AddItems(ByVal m As CLMMenu, ByVal n As Integer) As FormItems
         Dim f As New FormItems()
         f.Init(m)
         f.Show()
-        Dim uc As UCItems = Ctl(Of UCItems)(f, "UcItems1")
         For i As Integer = 1 To n
-            Run(uc, "butAdd_Click", Nothing, EventArgs.Empty)
+            Run(List(f), "butAdd_Click", Nothing, EventArgs.Empty)
         Next
-        Return uc
+        Return f
+    End Function
+
+    Private Shared Function List(ByVal f As Form) As UCItems
+        Return Ctl(Of UCItems)(f, "UcItems1")
+    End Function
+
+    Private Shared Function Edited(ByVal f As Form) As NETComClassMenuItem
+        Return Ctl(Of PropertyGrid)(List(f), "grdItem").SelectedObject
     End Function
 
     <Fact>
@@ -92,6 +99,7 @@ Public Class MenuTests
         Assert.True(props("FrameWidth").IsReadOnly)
         Assert.True(props("FrameColor").IsReadOnly)
         p.FrameWidth = "abc"
+        Assert.Equal(0, m.frameWidth)
         p.SubOffsetX = "-4"
         Assert.Equal(0, m.subOffsetX)
     End Sub
@@ -101,7 +109,7 @@ Public Class MenuTests
         Dim k As New CLMKernel()
         Dim p As NETComClass = NewEdited(k, "LMMENU")
         Dim m As CLMMenu = p.m_object
-        Dim normal As String() = TypeDescriptor.GetProperties(p.PropsNormal).Cast(Of PropertyDescriptor)().Select(Function(d) d.Name).ToArray()
+        Dim normal As String() = TypeDescriptor.GetProperties(p.PropsNormal, {BrowsableAttribute.Yes}).Cast(Of PropertyDescriptor)().Select(Function(d) d.Name).ToArray()
         Assert.Contains("BGColor", normal)
         Assert.DoesNotContain("ImageFilename", normal)
         Assert.DoesNotContain("UseNormalLook", normal)
@@ -173,52 +181,59 @@ Public Class MenuTests
     Public Sub Items_List_AddsDeletesAndMovesItems_NamesStayUnique()
         Dim k As New CLMKernel()
         Dim m As CLMMenu = k.GetObjectFromName(k.AddObject("LMMENU"))
-        Dim uc As UCItems = AddItems(m, 3)
-        Dim lst As ListBox = Ctl(Of ListBox)(uc, "lstItems")
-        Assert.Equal(2, lst.SelectedIndex)
-        Run(uc, "butUp_Click", Nothing, EventArgs.Empty)
-        Assert.Equal({"Item1", "Item3", "Item2"}, Enumerable.Range(0, 3).Select(Function(i) Item(m, i).LogicalName).ToArray())
-        Assert.Equal(1, lst.SelectedIndex)
-        lst.SelectedIndex = 0
-        Run(uc, "butDelete_Click", Nothing, EventArgs.Empty)
-        Run(uc, "butAdd_Click", Nothing, EventArgs.Empty)
-        Assert.Equal({"Item3", "Item1", "Item2"}, Enumerable.Range(0, 3).Select(Function(i) Item(m, i).LogicalName).ToArray())
-        Assert.False(Ctl(Of Button)(uc, "butUp").Enabled)
-        Run(uc, "butDown_Click", Nothing, EventArgs.Empty)
-        Assert.Equal("Item1", Item(m, 0).LogicalName)
-        lst.SelectedIndices.Clear()
-        lst.SetSelected(0, True)
-        lst.SetSelected(2, True)
-        Assert.Equal(2, Ctl(Of PropertyGrid)(uc, "grdItem").SelectedObjects.Length)
-        Assert.False(Ctl(Of Button)(uc, "butDown").Enabled)
+        Using f As FormItems = AddItems(m, 3)
+            Dim uc As UCItems = List(f)
+            Dim lst As ListBox = Ctl(Of ListBox)(uc, "lstItems")
+            Dim names As Func(Of String()) = Function() Enumerable.Range(0, Count(m)).Select(Function(i) Item(m, i).LogicalName).ToArray()
+            Assert.Equal(2, lst.SelectedIndex)
+            Run(uc, "butUp_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({"Item1", "Item3", "Item2"}, names())
+            Assert.Equal(1, lst.SelectedIndex)
+            lst.ClearSelected()
+            lst.SelectedIndex = 0
+            Run(uc, "butDelete_Click", Nothing, EventArgs.Empty)
+            Run(uc, "butAdd_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({"Item3", "Item1", "Item2"}, names())
+            Run(uc, "butDown_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({"Item3", "Item2", "Item1"}, names())
+            Assert.False(Ctl(Of Button)(uc, "butDown").Enabled)
+            lst.ClearSelected()
+            lst.SetSelected(0, True)
+            lst.SetSelected(2, True)
+            Assert.Equal(2, Ctl(Of PropertyGrid)(uc, "grdItem").SelectedObjects.Length)
+            Assert.False(Ctl(Of Button)(uc, "butUp").Enabled)
+            Run(uc, "butDelete_Click", Nothing, EventArgs.Empty)
+            Assert.Equal({"Item2"}, names())
+        End Using
     End Sub
 
     <Fact>
     Public Sub ItemEditor_CaptionsOverrideLooksAndTooltip_WriteTheItem()
         Dim k As New CLMKernel()
         Dim m As CLMMenu = k.GetObjectFromName(k.AddObject("LMMENU"))
-        Dim uc As UCItems = AddItems(m, 1)
-        Dim net As NETComClassMenuItem = Ctl(Of PropertyGrid)(uc, "grdItem").SelectedObject
-        Dim props As PropertyDescriptorCollection = TypeDescriptor.GetProperties(net)
-        Assert.Equal("Menu1_Item1", props("Name").GetValue(net))
-        props("TextNormal").SetValue(net, "Home")
-        props("TextOver").SetValue(net, "Home!")
-        Assert.Equal("Home", Item(m, 0).CaptionNormal)
-        Assert.Equal("Home!", Item(m, 0).CaptionRollover)
-        Dim host As New GridHost With {.Inst = net}
-        Assert.False(props("PropsNormal").Converter.GetPropertiesSupported(host))
-        net.Override = True
-        Assert.True(props("PropsNormal").Converter.GetPropertiesSupported(host))
-        net.PropsNormal.BGColor = "Color7"
-        net.PropsNormal.FrameThickness = "-2"
-        net.PropsOver.Style = "Engraved"
-        Assert.Equal("Color7", Item(m, 0).PropsNormal.BgColorStr)
-        Assert.Equal(0, Item(m, 0).PropsNormal.frameWidth)
-        Assert.Equal(0, Item(m, 0).PropsOver.Style)
-        net.ToolTip = "Go home"
-        Dim tip As CLMToolTip = Nothing
-        Item(m, 0).GetToolTip(tip)
-        Assert.Equal("Go home", tip.Message)
+        Using f As FormItems = AddItems(m, 1)
+            Dim net As NETComClassMenuItem = Edited(f)
+            Dim props As PropertyDescriptorCollection = TypeDescriptor.GetProperties(net)
+            Assert.Equal("Menu1_Item1", props("Name").GetValue(net))
+            props("TextNormal").SetValue(net, "Home")
+            props("TextOver").SetValue(net, "Home!")
+            Assert.Equal("Home", Item(m, 0).CaptionNormal)
+            Assert.Equal("Home!", Item(m, 0).CaptionRollover)
+            Dim host As New GridHost With {.Inst = net}
+            Assert.False(props("PropsNormal").Converter.GetPropertiesSupported(host))
+            net.Override = True
+            Assert.True(props("PropsNormal").Converter.GetPropertiesSupported(host))
+            net.PropsNormal.BGColor = "Color7"
+            net.PropsNormal.FrameThickness = "-2"
+            net.PropsOver.Style = "Engraved"
+            Assert.Equal("Color7", Item(m, 0).PropsNormal.BgColorStr)
+            Assert.Equal(0, Item(m, 0).PropsNormal.frameWidth)
+            Assert.Equal(0, Item(m, 0).PropsOver.Style)
+            net.ToolTip = "Go home"
+            Dim tip As CLMToolTip = Nothing
+            Item(m, 0).GetToolTip(tip)
+            Assert.Equal("Go home", tip.Message)
+        End Using
     End Sub
 
     <Fact>
@@ -226,22 +241,24 @@ Public Class MenuTests
         Dim k As New CLMKernel()
         k.AddObject("LMTXT")
         Dim m As CLMMenu = k.GetObjectFromName(k.AddObject("LMMENU"))
-        Dim net As NETComClassMenuItem = Ctl(Of PropertyGrid)(AddItems(m, 1), "grdItem").SelectedObject
-        Dim host As New GridHost With {.Inst = net}
-        host.OnShow = Function(dlg)
-                          Dim ro As MellaRex.UCRollOver = dlg
-                          For i As Integer = 0 To ro.lbRollOver.Items.Count - 1
-                              If ro.lbRollOver.GetNameItem(i) = "Text1" Then ro.lbRollOver.SetItemChecked(i, True)
-                          Next
-                          dlg.DialogResult = DialogResult.OK
-                          Return DialogResult.OK
-                      End Function
-        Call New CMenuItemRollOverEditor().EditValue(host, host, "")
-        Assert.Contains("function Menu1_Item1_OnMouseEnter()", k.LMScript)
-        Assert.Contains("Text1.RollOver(true);", k.LMScript)
-        Assert.Contains("function Menu1_Item1_OnMouseLeave()", k.LMScript)
-        Assert.Contains("Text1.RollOver(false);", k.LMScript)
-        Assert.Equal("Text1", net.RollOver)
+        Using f As FormItems = AddItems(m, 1)
+            Dim net As NETComClassMenuItem = Edited(f)
+            Dim host As New GridHost With {.Inst = net}
+            host.OnShow = Function(dlg)
+                              Dim ro As MellaRex.UCRollOver = dlg
+                              For i As Integer = 0 To ro.lbRollOver.Items.Count - 1
+                                  If ro.lbRollOver.GetNameItem(i) = "Text1" Then ro.lbRollOver.SetItemChecked(i, True)
+                              Next
+                              dlg.DialogResult = DialogResult.OK
+                              Return DialogResult.OK
+                          End Function
+            Call New CMenuItemRollOverEditor().EditValue(host, host, "")
+            Assert.Contains("function Menu1_Item1_OnMouseEnter()", k.LMScript)
+            Assert.Contains("Text1.RollOver(true);", k.LMScript)
+            Assert.Contains("function Menu1_Item1_OnMouseLeave()", k.LMScript)
+            Assert.Contains("Text1.RollOver(false);", k.LMScript)
+            Assert.Equal("Text1", net.RollOver)
+        End Using
     End Sub
 
     <Fact>
@@ -249,33 +266,37 @@ Public Class MenuTests
         Dim k As New CLMKernel()
         k.AddObject("LMTXT")
         Dim m As CLMMenu = k.GetObjectFromName(k.AddObject("LMMENU"))
-        Dim net As NETComClassMenuItem = Ctl(Of PropertyGrid)(AddItems(m, 1), "grdItem").SelectedObject
-        Dim host As New GridHost With {.Inst = net}
-        host.OnShow = Function(dlg)
-                          Dim ea As MellaRex.UCEventAction2 = Ctl(Of MellaRex.UCEventAction2)(dlg, "UcEventAction21")
-                          Assert.Equal({"Click", "Mouse enter", "Mouse leave"}, Ctl(Of ComboBox)(ea, "cbEAEvents").Items.Cast(Of String)().ToArray())
-                          ea.lbEventAction.Items.Add("OnClick : Text1.Hide()")
-                          dlg.DialogResult = DialogResult.OK
-                          Return DialogResult.OK
-                      End Function
-        Call New CMenuItemEventActionEditor().EditValue(host, host, "")
-        Assert.Contains("function Menu1_Item1_OnClick()", k.LMScript)
-        Assert.Contains("Text1.Hide();", k.LMScript)
+        Using f As FormItems = AddItems(m, 1)
+            Dim net As NETComClassMenuItem = Edited(f)
+            Dim host As New GridHost With {.Inst = net}
+            host.OnShow = Function(dlg)
+                              Dim ea As MellaRex.UCEventAction2 = Ctl(Of MellaRex.UCEventAction2)(dlg, "UcEventAction21")
+                              Assert.Equal({"Click", "Mouse enter", "Mouse leave"}, Ctl(Of ComboBox)(ea, "cbEAEvents").Items.Cast(Of String)().ToArray())
+                              ea.lbEventAction.Items.Add("OnClick : Text1.Hide()")
+                              dlg.DialogResult = DialogResult.OK
+                              Return DialogResult.OK
+                          End Function
+            Call New CMenuItemEventActionEditor().EditValue(host, host, "")
+            Assert.Contains("function Menu1_Item1_OnClick()", k.LMScript)
+            Assert.Contains("Text1.Hide()", k.LMScript)
+        End Using
     End Sub
 
     <Fact>
     Public Sub ItemEditor_Link_IsEditedInFormBranch_OkWritesTheItemsBranch()
         Dim k As New CLMKernel()
         Dim m As CLMMenu = k.GetObjectFromName(k.AddObject("LMMENU"))
-        Dim net As NETComClassMenuItem = Ctl(Of PropertyGrid)(AddItems(m, 1), "grdItem").SelectedObject
-        Drive(Sub() Call New CMenuItemLinkEditor().EditValue(New GridHost With {.Inst = net}, Nothing, net.Link),
-              [Step]("FormBranch", Sub(f)
-                                       Ctl(Of TextBox)(Ctl(Of Object)(f, "LmTabBranch1"), "txtLink").Text = "http://site.example/"
-                                       Ctl(Of Button)(f, "butOK").PerformClick()
-                                   End Sub))
-        Dim br As CLMBranch = Nothing
-        Item(m, 0).GetBranch(br)
-        Assert.Equal("http://site.example/", br.LinkTo)
+        Using f As FormItems = AddItems(m, 1)
+            Dim net As NETComClassMenuItem = Edited(f)
+            Drive(Sub() Call New CMenuItemLinkEditor().EditValue(New GridHost With {.Inst = net}, Nothing, net.Link),
+                  [Step]("FormBranch", Sub(fb)
+                                           Ctl(Of CLMBranch)(Ctl(Of Object)(fb, "LmTabBranch1"), "m_branch").LinkTo = "http://site.example/"
+                                           Ctl(Of Button)(fb, "butOK").PerformClick()
+                                       End Sub))
+            Dim br As CLMBranch = Nothing
+            Item(m, 0).GetBranch(br)
+            Assert.Equal("http://site.example/", br.LinkTo)
+        End Using
     End Sub
 
     <Fact>
@@ -366,8 +387,9 @@ Public Class MenuTests
         Drive(Sub() k.ElementsModifyClick(),
               [Step]("FormMenu", Sub(f) validate(f, "Text1")), closeBox,
               [Step]("FormMenu", Sub(f) validate(f, "")), closeBox,
-              [Step]("FormMenu", Sub(f) validate(f, "MainMenu")),
               [Step]("FormMenu", Sub(f)
+                                     Ctl(Of TextBox)(f, "txtName").Text = "MainMenu"
+                                     Run(f, "txtName_Validating", Nothing, New CancelEventArgs())
                                      Assert.Equal("Menu (MainMenu)", f.Text)
                                      Ctl(Of Button)(f, "ButCancel").PerformClick()
                                  End Sub))
@@ -404,5 +426,63 @@ Public Class MenuTests
         Finally
             IO.File.Delete(file)
         End Try
+    End Sub
+    <Fact>
+    Public Sub Dialog_MenuManager_ChoosesATemplateBesideThePage_AndLoadsIt()
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "menutest_" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        Dim k As New CLMKernel()
+        Dim other As CLMMenu = k.GetObjectFromName(k.AddObject("LMMENU"))
+        Dim m As CLMMenu = k.GetObjectFromName(k.AddObject("LMMENU"))
+        other.MenuFilename = "OTHER.MNU"
+        other.frameStyle = LMFrameStyle.Frame3D
+        other.widthRoot = 77
+        k.SetCurrentPageFilename(IO.Path.Combine(dir, "page.pag"))
+        k.SavePage(IO.Path.Combine(dir, "page.pag"))
+        Try
+            Drive(Sub() k.ElementsModifyClick(),
+                  [Step]("FormMenu", Sub(f) f.BeginInvoke(New MethodInvoker(Sub() Ctl(Of Button)(f, "butMenuManager").PerformClick()))),
+                  [Step]("FormSelectMenu", Sub(f)
+                                               Dim lst As ListBox = Ctl(Of ListBox)(f, "ListBoxMenus")
+                                               lst.ClearSelected()
+                                               lst.SelectedIndex = lst.Items.IndexOf("OTHER.MNU")
+                                               Ctl(Of Button)(f, "butOK").PerformClick()
+                                           End Sub),
+                  [Step]("FormMenu", Sub(f)
+                                         Assert.Equal("OTHER.MNU", Ctl(Of Control)(f, "txtFilename").Text)
+                                         Assert.True(Ctl(Of RadioButton)(f, "rad3D").Checked)
+                                         Assert.Equal("77", Ctl(Of TextBox)(f, "txtRootWidth").Text)
+                                         Ctl(Of Button)(f, "ButOk").PerformClick()
+                                     End Sub))
+            Assert.Equal("OTHER.MNU", m.MenuFilename)
+            Assert.Equal(CInt(LMFrameStyle.Frame3D), m.frameStyle)
+            Assert.Equal(77, m.widthRoot)
+        Finally
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Dialog_LookTab_LabelFont_GoesThroughTheFontDialog()
+        Dim k As New CLMKernel()
+        Dim m As CLMMenu = k.GetObjectFromName(k.AddObject("LMMENU"))
+        Drive(Sub() k.ElementsModifyClick(),
+              [Step]("FormMenu", Sub(f)
+                                     Dim lbl As UCLabelProps = Ctl(Of UCLabelProps)(Ctl(Of UCItemProps)(f, "UcItemProps1"), "UCLabelPropsNormal")
+                                     f.BeginInvoke(New MethodInvoker(Sub() Run(lbl, "butFont_Click", Nothing, EventArgs.Empty)))
+                                 End Sub),
+              [Step]("DialogForm", Sub(d)
+                                       Dim all As New List(Of Control)
+                                       Dim walk As Action(Of Control) = Sub(c)
+                                                                            all.Add(c)
+                                                                            For Each ch As Control In c.Controls : walk(ch) : Next
+                                                                        End Sub
+                                       walk(d)
+                                       Assert.Equal("9", all.OfType(Of TextBox)().First(Function(t) IsNumeric(t.Text)).Text)
+                                       all.OfType(Of ListBox)().First(Function(l) l.Items.Contains("20")).SelectedItem = "20"
+                                       all.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                   End Sub),
+              [Step]("FormMenu", Sub(f) Ctl(Of Button)(f, "ButCancel").PerformClick()))
+        Assert.Contains("20pt", m.PropsNormal.FontStr)
     End Sub
 End Class

@@ -50,7 +50,8 @@ Public Class FormGetSerialNumber
         ProgressBar1.Visible = True
         Timer1.Enabled = True
 
-        Dim reqUrl As String = "http://www.estat.com/cgi-bin/create?estat_login=" + System.Uri.EscapeDataString(TextLogin.Text) + "&estat_passwd=" + System.Uri.EscapeDataString(TextPassword.Text) + "&estat_url=" + System.Uri.EscapeDataString(TextWebSite.Text) + "&estat_email=" + System.Uri.EscapeDataString(TextEmail.Text) + "&estat_phost=YOUR_PARTNER_HOST&estat_pkey=YOUR_PARTNER_KEY"
+        ' ESTAT_HOST points the request at another server (e.g. the replacement in stubs/EStatServer)
+        Dim reqUrl As String = "http://" + If(Environment.GetEnvironmentVariable("ESTAT_HOST"), "www.estat.com") + "/cgi-bin/create?estat_login=" + System.Uri.EscapeDataString(TextLogin.Text) + "&estat_passwd=" + System.Uri.EscapeDataString(TextPassword.Text) + "&estat_url=" + System.Uri.EscapeDataString(TextWebSite.Text) + "&estat_email=" + System.Uri.EscapeDataString(TextEmail.Text) + "&estat_phost=YOUR_PARTNER_HOST&estat_pkey=YOUR_PARTNER_KEY"
 
         If Not myRequest Is Nothing Then
             myRequest.Abort()
@@ -62,6 +63,14 @@ Public Class FormGetSerialNumber
 
     Private Sub CallBack(ByVal ar As IAsyncResult)
         If Not ar.IsCompleted Then Exit Sub
+        ' The reply comes on a pool thread: the form's controls are handled on the form's own thread.
+        If Me.InvokeRequired Then
+            Try
+                Me.BeginInvoke(New AsyncCallback(AddressOf CallBack), ar)
+            Catch
+            End Try
+            Exit Sub
+        End If
 
         ButOk.Enabled = True
         ButGet.Enabled = True
@@ -75,12 +84,16 @@ Public Class FormGetSerialNumber
         Dim myHttpWebResponse As System.Net.HttpWebResponse
 
         myHttpWebRequest = ar.AsyncState
-        myHttpWebResponse = myHttpWebRequest.EndGetResponse(ar)
-
         countbuffer = 0
         ReDim charBuffer(512)
-        myStreamReader = New System.IO.StreamReader(myHttpWebResponse.GetResponseStream, System.Text.Encoding.UTF8)
-        countbuffer = myStreamReader.Read(charBuffer, 0, 512)
+        Try
+            myHttpWebResponse = myHttpWebRequest.EndGetResponse(ar)
+            myStreamReader = New System.IO.StreamReader(myHttpWebResponse.GetResponseStream, System.Text.Encoding.UTF8)
+            countbuffer = myStreamReader.Read(charBuffer, 0, 512)
+        Catch
+            ' no answer, or the request was cancelled
+            Exit Sub
+        End Try
         If Not myRequest Is Nothing Then
             myRequest.Abort()
         End If

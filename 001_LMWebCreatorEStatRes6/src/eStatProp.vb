@@ -80,13 +80,13 @@ Public Class NETComClass
     End Sub
 
     ''' <summary>
-    ''' Picks the first profile whose serial equals the element's serial. If none matches,
-    ''' m_EstatNode keeps its earlier value and is not reset to Nothing.
+    ''' Picks the first profile whose serial equals the element's serial; Nothing if none matches.
     ''' </summary>
     Public Sub FindEstatNode()
         Dim estatItem As Estat
         Dim e As CLMEStat
 
+        m_EstatNode = Nothing
         For i As Integer = 1 To m_EStatList.Count
             estatItem = m_EStatList.Item(i)
             e = m_object

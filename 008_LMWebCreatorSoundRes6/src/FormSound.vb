@@ -199,6 +199,30 @@ ByeBye:
     Private Sub SetTitle()
         Me.Text = m_title & " (" & m_sound.ObjectName & ")"
     End Sub
+
+    Protected Overrides Sub OnActivated(ByVal e As System.EventArgs)
+        MyBase.OnActivated(e)
+        If m_blnInitDone Then Exit Sub
+
+        m_title = Me.Text
+        SetTitle()
+
+        m_sound.GetKernel(m_kernel)
+        OpenFile.m_kernel = m_kernel
+        AddHandler m_sound.SoundTerminate, AddressOf OnSoundTerminate
+
+        FillGeneralTab()
+        FillActionTab()
+        FillBranchTab()
+        FillSoundTab()
+
+        m_blnInitDone = True
+    End Sub
+
+    Private Sub FormSound_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        RemoveHandler LmTabGeneral1.ObjectNameChanged, AddressOf SetTitle
+        RemoveHandler m_sound.SoundTerminate, AddressOf OnSoundTerminate
+    End Sub
     Private Sub HelpDlg()
         Dim key As TabPage = Me.TabControl1.TabPages(Me.TabControl1.SelectedIndex)
 

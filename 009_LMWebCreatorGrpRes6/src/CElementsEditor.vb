@@ -38,9 +38,10 @@ Public Class CElementsEditor
         editorService.ShowDialog(ucgrp)
 
         If ucgrp.DialogResult = DialogResult.OK Then
+            value = ucgrp.Elements
         End If
 
-        Return "banane"
+        Return value
     End Function 'EditValue
 
 End Class

@@ -678,7 +678,7 @@ Partial Class FormProject
         Me.tpProjectPosition.ImeMode = CType(resources.GetObject("tpProjectPosition.ImeMode"), System.Windows.Forms.ImeMode)
         Me.tpProjectPosition.Location = CType(resources.GetObject("tpProjectPosition.Location"), System.Drawing.Point)
         Me.tpProjectPosition.Name = "tpProjectPosition"
-        Me.tpProjectPosition.Position = LMUtilRes6.LMTextPos.position.TopLeft
+        Me.tpProjectPosition.Position = LMUtilRes6.LMTextPos.Positions.TopLeft
         Me.tpProjectPosition.RightToLeft = CType(resources.GetObject("tpProjectPosition.RightToLeft"), System.Windows.Forms.RightToLeft)
         Me.tpProjectPosition.Size = CType(resources.GetObject("tpProjectPosition.Size"), System.Drawing.Size)
         Me.tpProjectPosition.TabIndex = CType(resources.GetObject("tpProjectPosition.TabIndex"), Integer)

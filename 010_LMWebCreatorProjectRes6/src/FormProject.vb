@@ -7,7 +7,7 @@ Imports MellaRex
 ''' be set before the form loads, because Load reads project.filename.
 ''' </summary>
 Public Class FormProject
-    Private OpenFile As New ClassOpenFile
+    Private OpenFile As New MellaRex.ClassOpenFile
     Private KernelUtil As New MellaRex.Util
     Private m_blnInitDone As Boolean = False
     Public lang As String
@@ -19,7 +19,7 @@ Public Class FormProject
     ''' <summary>
     ''' One preview instance per form, so Stop acts on the sound that Play started.
     ''' </summary>
-    Private m_sound As LMHypKernelWrp6.CLMPreviewSound = New LMHypKernelWrp6.CLMPreviewSound
+    Private WithEvents m_sound As LMHypKernelWrp6.CLMPreviewSound = New LMHypKernelWrp6.CLMPreviewSound
     Public m_ResMan As System.Resources.ResourceManager = New System.Resources.ResourceManager("GalraRen.strings", Me.GetType().Assembly)
 
     Public Sub New()
@@ -297,6 +297,33 @@ OuiteString:
         cboStartPage.Items.Add(Mid(fInf.Name, 1, Len(fInf.Name) - Len(fInf.Extension)) & ".html")
     End Sub
 
+    Protected Overrides Sub OnActivated(ByVal e As System.EventArgs)
+        MyBase.OnActivated(e)
+        If m_blnInitDone Then
+            Exit Sub
+        End If
+        OpenFile.m_kernel = m_kernel
+        TextFirstPage.Text = project.FirstPageFilename
+        TextSoundName.Text = project.SoundFilename
+        chkLoop.Checked = (project.LoopSound <> 0)
+        butPlay.Enabled = (TextSoundName.Text <> "")
+        butStop.Enabled = False
+        cboStartPage.Text = project.startPage
+        tpProjectPosition.Position = project.projectAlignment
+        If project.fillPct = 0 Then
+            radNone.Checked = True
+        Else
+            radFill.Checked = True
+            txtFill.Text = CStr(project.fillPct)
+        End If
+        txtMetaTags.Text = project.MetaTags
+        m_blnInitDone = True
+    End Sub
+
+    Private Sub FormProject_Closed(ByVal sender As Object, ByVal e As System.EventArgs)
+        m_sound.StopSound()
+    End Sub
+
     '****************************************************************
     '*Description :check box for no fill
     '*Update : 12/10/1999
@@ -369,7 +396,7 @@ OuiteString:
     '*Update : none
     '*Returns : none
     '*****************************************************************
-    Private Sub OnSoundTerminate()
+    Private Sub OnSoundTerminate() Handles m_sound.OnSoundTerminate
         m_sound.StopSound()
         butPlay.Enabled = True
         butStop.Enabled = False

@@ -49,8 +49,8 @@ Public Class ClassOpenFile
     End Function
 
     ''' <summary>
-    ''' Single-file form. It returns the chosen path, or the unchanged Filename when the drive check
-    ''' rejects the choice, so the caller can assign the result directly.
+    ''' Single-file form. It returns the chosen path, or the unchanged Filename when the dialog is cancelled or
+    ''' the drive check rejects the choice, so the caller can assign the result directly.
     ''' </summary>
     Public Function GetImageFile(ByVal parent As System.Windows.Forms.IWin32Window, ByRef Filename As String, ByVal SameScnDrive As Boolean) As String
         Dim sDir As String
@@ -70,7 +70,7 @@ Public Class ClassOpenFile
         ' The single path goes into a one-element array because the drive check takes an array.
         ReDim files(0)
         files(0) = OpenFile.GetImageFile(parent, "", sDir)
-        If files Is Nothing Then Return Filename
+        If files(0) Is Nothing Then Return Filename
         m_kernel.SetOpenFileInitialDirectory("Path_Images", files(0))
 
         If SameScnDrive Then
@@ -132,7 +132,7 @@ Public Class ClassOpenFile
 
         ReDim files(0)
         files(0) = OpenFile.GetSoundFile(parent, "", sDir)
-        If files Is Nothing Then Return Filename
+        If files(0) Is Nothing Then Return Filename
         m_kernel.SetOpenFileInitialDirectory("Path_Sounds", files(0))
 
         If SameScnDrive Then
@@ -194,7 +194,7 @@ Public Class ClassOpenFile
 
         ReDim files(0)
         files(0) = OpenFile.GetAnimFile(parent, "", sDir)
-        If files Is Nothing Then Return Filename
+        If files(0) Is Nothing Then Return Filename
         m_kernel.SetOpenFileInitialDirectory("Path_Animations", files(0))
 
         If SameScnDrive Then
@@ -256,7 +256,7 @@ Public Class ClassOpenFile
 
         ReDim files(0)
         files(0) = OpenFile.GetFlashFile(parent, "", sDir)
-        If files Is Nothing Then Return Filename
+        If files(0) Is Nothing Then Return Filename
         m_kernel.SetOpenFileInitialDirectory("Path_Flash", files(0))
 
         If SameScnDrive Then
@@ -289,7 +289,7 @@ Public Class ClassOpenFile
 
         ReDim files(0)
         files(0) = OpenFile.GetLinkFile(parent, "", sDir)
-        If files Is Nothing Then Return Filename
+        If files(0) Is Nothing Then Return Filename
 
         If SameScnDrive Then
             If m_kernel.ValidateOFNScnDrive(files, 0) = 0 Then
@@ -320,7 +320,7 @@ Public Class ClassOpenFile
 
         ReDim files(0)
         files(0) = OpenFile.GetProjectFile(parent, "", sDir)
-        If files Is Nothing Then Return Filename
+        If files(0) Is Nothing Then Return Filename
         m_kernel.SetOpenFileInitialDirectory("Path_Projects", files(0))
 
         Return files(0)
@@ -376,7 +376,7 @@ Public Class ClassOpenFile
 
         ReDim files(0)
         files(0) = OpenFile.GetPageFile(parent, "", sDir)
-        If files Is Nothing Then Return Filename
+        If files(0) Is Nothing Then Return Filename
 
         If SameScnDrive Then
             If m_kernel.ValidateOFNScnDrive(files, 0) = 0 Then
@@ -407,7 +407,7 @@ Public Class ClassOpenFile
 
         ReDim files(0)
         files(0) = OpenFile.GetExeFile(parent, "", sDir)
-        If files Is Nothing Then Return Filename
+        If files(0) Is Nothing Then Return Filename
         m_kernel.SetOpenFileInitialDirectory("Path_Exe", files(0))
 
         If SameScnDrive Then

@@ -116,9 +116,10 @@ Public Class ComDelta
         Dim CurrentPath As String
         Dim DeltaPath As String
         Dim BackupPath As String
-        CurrentPath = ScnPath + m_ResMan.GetString("DIFFUSION_PATH_FULL")
-        BackupPath = ScnPath + m_ResMan.GetString("DIFFUSION_PATH_BACKUP")
-        DeltaPath = ScnPath + m_ResMan.GetString("DIFFUSION_PATH_DELTA")
+        ' Full paths, written the way FileInfo.FullName writes them, so that Replace below finds them.
+        CurrentPath = IO.Path.GetFullPath(ScnPath + m_ResMan.GetString("DIFFUSION_PATH_FULL"))
+        BackupPath = IO.Path.GetFullPath(ScnPath + m_ResMan.GetString("DIFFUSION_PATH_BACKUP"))
+        DeltaPath = IO.Path.GetFullPath(ScnPath + m_ResMan.GetString("DIFFUSION_PATH_DELTA"))
 
         Dim col As Collection
 

@@ -99,13 +99,13 @@ Public Class FormLibManager
 
             ' Get image
             If cat.Thumbnail = "NULL" Then
-                img = System.Drawing.Image.FromFile(apppath + "Lib\Materials\Images\notfound.bmp")
+                img = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(apppath + "Lib\Materials\Images\notfound.bmp")))
             Else
                 Try
                     img = System.Drawing.Image.FromFile(cat.Thumbnail)
                 Catch ex As Exception
                     ' Si fichier non trouve, mettre image notfound.bmp
-                    img = System.Drawing.Image.FromFile(apppath + "Lib\Materials\Images\notfound.bmp")
+                    img = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(apppath + "Lib\Materials\Images\notfound.bmp")))
                 End Try
             End If
 

@@ -116,12 +116,12 @@ Public Class FormSelectProject
             If (ObjLib.Thumbnail = "") Then
                 ' An empty or unreadable thumbnail falls back to notfound.bmp. If that file itself
                 ' is missing, the exception is not caught.
-                bmpThumb = Image.FromFile(apppath + "Lib\Materials\Projects\notfound.bmp")
+                bmpThumb = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(apppath + "Lib\Materials\Projects\notfound.bmp")))
             Else
                 Try
                     bmpThumb = Image.FromFile(ObjLib.Thumbnail)
                 Catch ex As Exception
-                    bmpThumb = Image.FromFile(apppath + "Lib\Materials\Projects\notfound.bmp")
+                    bmpThumb = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(apppath + "Lib\Materials\Projects\notfound.bmp")))
                 End Try
             End If
 

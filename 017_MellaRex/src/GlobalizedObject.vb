@@ -2,7 +2,7 @@ Imports System.ComponentModel
 
 ''' <summary>
 ''' Base of the property-grid classes: the grid reads the properties through DerivedClassGetProperties,
-''' which a derived class overrides to wrap each descriptor (localized names and categories).
+''' which a derived class may override to wrap each descriptor its own way.
 ''' </summary>
 Public Class GlobalizedObject
     Implements ICustomTypeDescriptor
@@ -12,12 +12,26 @@ Public Class GlobalizedObject
     Public Sub New()
     End Sub
 
+    ''' <summary>
+    ''' Built once and cached in globalizedProps: each property wrapped in a GlobalizedPropertyDescriptor,
+    ''' which reads its display name from the class's table (Namespace.ClassName, key = property name).
+    ''' </summary>
     Public Overridable Function DerivedClassGetProperties() As PropertyDescriptorCollection
-        Return TypeDescriptor.GetProperties(Me, True)
+        Return Globalize(TypeDescriptor.GetProperties(Me, True))
     End Function
 
     Public Overridable Function DerivedClassGetPropertiesParam(ByVal attributes() As Attribute) As PropertyDescriptorCollection
-        Return TypeDescriptor.GetProperties(Me, attributes, True)
+        Return Globalize(TypeDescriptor.GetProperties(Me, attributes, True))
+    End Function
+
+    Private Function Globalize(ByVal baseProps As PropertyDescriptorCollection) As PropertyDescriptorCollection
+        If globalizedProps Is Nothing Then
+            globalizedProps = New PropertyDescriptorCollection(Nothing)
+            For Each p As PropertyDescriptor In baseProps
+                globalizedProps.Add(New GlobalizedPropertyDescriptor(p))
+            Next
+        End If
+        Return globalizedProps
     End Function
 
     Public Function GetAttributes() As AttributeCollection Implements ICustomTypeDescriptor.GetAttributes

@@ -118,12 +118,10 @@ Public Class LM2CheckedListBox
             If lbitmap = 0 Then
                 m_images.Add(Nothing)
             Else
-                ' The handle arrives as a 32-bit integer. This control never deletes it, so the
-                ' caller keeps that duty.
-                Dim phdc As New System.IntPtr(lbitmap)
+                ' The number names the engine's thumbnail Bitmap in the AppDomain ("LMTHUMB:<n>").
                 Dim display_bitmap As System.Drawing.Bitmap
 
-                display_bitmap = System.Drawing.Bitmap.FromHbitmap(phdc)
+                display_bitmap = CType(AppDomain.CurrentDomain.GetData("LMTHUMB:" & lbitmap), Bitmap)
                 display_bitmap = CType(display_bitmap.Clone(), Bitmap)
                 ' Magenta pixels become transparent in the stored copy.
                 display_bitmap.MakeTransparent(System.Drawing.Color.Magenta)
@@ -173,10 +171,9 @@ Public Class LM2CheckedListBox
             If lbitmap = 0 Then
                 m_images.Add(Nothing)
             Else
-                Dim phdc As New System.IntPtr(lbitmap)
                 Dim display_bitmap As System.Drawing.Bitmap
 
-                display_bitmap = System.Drawing.Bitmap.FromHbitmap(phdc)
+                display_bitmap = CType(AppDomain.CurrentDomain.GetData("LMTHUMB:" & lbitmap), Bitmap)
                 display_bitmap = CType(display_bitmap.Clone(), Bitmap)
                 display_bitmap.MakeTransparent(System.Drawing.Color.Magenta)
 

@@ -60,12 +60,12 @@ Public Class LMCheckedListBox
     End Sub
 
     ''' <summary>
-    ''' A zero lbitmap means no icon. Nothing is still added so all four stores keep the same slot
+    ''' A zero lbitmap means no icon; otherwise it names the engine's thumbnail Bitmap in the
+    ''' AppDomain ("LMTHUMB:<n>"). Nothing is still added so all four stores keep the same slot
     ''' numbers.
     ''' </summary>
     Public Sub Add(ByVal name As String, ByVal info As String, ByVal check As Integer, ByVal lbitmap As Integer)
         Dim index As Integer
-        Dim hb As New IntPtr(lbitmap)
         Dim bm As Bitmap
 
         m_names.Add(name)
@@ -74,7 +74,7 @@ Public Class LMCheckedListBox
         If lbitmap = 0 Then
             m_images.Add(Nothing)
         Else
-            bm = Bitmap.FromHbitmap(hb)
+            bm = CType(AppDomain.CurrentDomain.GetData("LMTHUMB:" & lbitmap), Bitmap)
             bm = bm.Clone
             ' Magenta pixels become transparent, so the icon's background shows through.
             bm.MakeTransparent(System.Drawing.Color.Magenta)
@@ -101,7 +101,6 @@ Public Class LMCheckedListBox
     ''' </summary>
     Public Sub Insert(ByVal Index As Integer, ByVal name As String, ByVal info As String, ByVal check As Integer, ByVal lbitmap As Integer)
         Dim index2 As Integer
-        Dim hb As New IntPtr(lbitmap)
         Dim bm As Bitmap
 
         m_names.Add(name)
@@ -109,7 +108,7 @@ Public Class LMCheckedListBox
         If lbitmap = 0 Then
             m_images.Add(Nothing)
         Else
-            bm = Bitmap.FromHbitmap(hb)
+            bm = CType(AppDomain.CurrentDomain.GetData("LMTHUMB:" & lbitmap), Bitmap)
             bm = bm.Clone
             bm.MakeTransparent(System.Drawing.Color.Magenta)
             m_images.Add(bm)

@@ -28,30 +28,20 @@ Public Class LMColorPicker
 
     Public Sub SetColor(ByVal col As Color)
 
-        ' m_hwnd is set only once the dialog has initialised, so values are written only while the
-        ' dialog is open.
         If m_kernel Is Nothing Then Exit Sub
 
         'Set current color
-        SetDlgItemText(m_hwnd, ID_RED, CStr(col.R))
-        SetDlgItemText(m_hwnd, ID_GREEN, CStr(col.G))
-        SetDlgItemText(m_hwnd, ID_BLUE, CStr(col.B))
+        Me.Color = col
     End Sub
 
     Protected Overrides Function HookProc(ByVal hWnd As System.IntPtr, ByVal msg As Integer, ByVal wparam As System.IntPtr, ByVal lparam As System.IntPtr) As System.IntPtr
-        Dim style As Integer
-
         Select Case msg
             Case WM_INITDIALOG
-                ' The handle is kept for SetColor. Clearing WS_EX_CONTEXTHELP removes the help
-                ' button from the title bar.
+                ' The handle is kept. Hiding the help button removes it from the title bar.
                 m_hwnd = hWnd
 
-                style = GetWindowLong(m_hwnd, GWL_EXSTYLE)
-
-                style = style And Not WS_EX_CONTEXTHELP
-
-                SetWindowLong(m_hwnd, GWL_EXSTYLE, style)
+                Dim dlg As Form = TryCast(Control.FromHandle(m_hwnd), Form)
+                If dlg IsNot Nothing Then dlg.HelpButton = False
         End Select
 
         ' Every message still goes to the base hook, so default dialog handling is kept.

@@ -325,13 +325,12 @@ Public Class LMTabAction
             m_tooltip.GetBackgroundColor(r, g, b, selected)
             txtToolTip.BackColor = System.Drawing.Color.FromArgb(r, g, b)
 
+            ' The font handle names the tooltip in the AppDomain ("LMFONT:<n>"), whose FontDesc
+            ' describes the font. If it cannot become a Font, the designer font is kept.
             Dim hfont As Int64
-            m_tooltip.GetHFont(hfont)
-            Dim hf As New IntPtr(hfont)
-            Dim myHandle As IntPtr = hf
-            ' If the handle cannot become a Font, the designer font is kept.
+            m_tooltip.GetFont(hfont)
             Try
-                txtToolTip.Font = System.Drawing.Font.FromHfont(myHandle)
+                txtToolTip.Font = New FontConverter().ConvertFromInvariantString(AppDomain.CurrentDomain.GetData("LMFONT:" & hfont).FontDesc)
             Catch
             End Try
 
@@ -368,15 +367,8 @@ Public Class LMTabAction
             m_kernel.SetCustomColors(colllist)
             m_tooltip.SetTextColor(CByte(r), CByte(g), CByte(b), selected)
         End If
-        Dim hfont64 As Int64
-        Dim ptr As IntPtr
-        Dim hf As IntPtr
-
-        m_tooltip.GetHFont(hfont64)
-        ptr = New IntPtr(hfont64)
-        hf = ptr
         Try
-            txtToolTip.Font = System.Drawing.Font.FromHfont(hf)
+            txtToolTip.Font = New FontConverter().ConvertFromInvariantString(AppDomain.CurrentDomain.GetData("LMFONT:" & hfont).FontDesc)
         Catch
         End Try
     End Sub

@@ -124,12 +124,12 @@ Public Class UCPageSelection
             Dim imagePath As String = fic.DirectoryName + "\" + "~tn_" + rawfilename + ".gif"
             Dim bmp As System.Drawing.Bitmap
             Try
-                bmp = System.Drawing.Bitmap.FromFile(imagePath)
+                bmp = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(imagePath)))
             Catch ex As Exception
                 ' utilise le fichier not found
                 Dim F As New System.IO.FileInfo(System.Windows.Forms.Application.ExecutablePath)
                 Dim strpath As String = F.Directory.FullName + "\"
-                bmp = System.Drawing.Bitmap.FromFile(strpath + "Lib\Materials\Pages\notfound.bmp")
+                bmp = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(strpath + "Lib\Materials\Pages\notfound.bmp")))
             End Try
 
             Me.ImageList.Images.Add(bmp)

@@ -52,7 +52,7 @@ Partial Public Class FormApp
         ' Reads the stored bounds into the locals. Move and SizeChanged store bounds only in the
         ' Normal state, so the stored left and top are the last restored position, even when the
         ' window is now maximized.
-        m_preference.GetApplicationBound(lleft, lTop, lRight, lBottom, lState, dBottom)
+        m_preference.GetApplicationBound(lState, lleft, lTop, lRight, lBottom, dBottom)
 
         ' When the elements toolbar form is visible, every docked content is shown before the
         ' layout is written to the file.
@@ -75,7 +75,7 @@ Partial Public Class FormApp
         If WindowState = FormWindowState.Maximized Then lBidon = CLng(1)
 
 
-        m_preference.SetApplicationBound(lBidon, lTop, lleft, Width, Height, m_FormToolbarElements.m_percentelems)
+        m_preference.SetApplicationBound(lBidon, lleft, lTop, Width, Height, m_FormToolbarElements.m_percentelems)
         m_preference.Save()
 
         ' Each object is disposed and cleared after the preference Save above. Move and

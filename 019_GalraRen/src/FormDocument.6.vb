@@ -140,14 +140,12 @@ Partial Public Class FormDocument
         Timer1.Start()
     End Sub
 
-    ' New > Project: a project chosen in the library is saved under the name the user gives, and this document
-    ' holds it. Returns 1 when the new project file exists, 0 when cancelled.
+    ' New > Project: the library's project chooser copies the chosen project under the name the user gives, and this
+    ' document holds the new project. Returns 1 when the new project file exists, 0 when cancelled.
     Public Function CreateNewProject() As Integer
-        Dim template As String
-        Dim util As New MellaRex.Util
-        If Not util.GetNewProjectFromLibrairie(m_kernel, template, Mid(m_formapp.m_lang, 1, 2), Mid(m_formapp.m_lang, 4, 2)) Then Return 0
         Dim newproject As String
-        If m_formapp.m_apputil.SaveProjectAs(m_kernel, template, newproject, m_ResMan.GetString("RES_LOGNAME")) = 0 Then Return 0
+        Dim util As New MellaRex.Util
+        If Not util.GetNewProjectFromLibrairie(m_kernel, newproject, Mid(m_formapp.m_lang, 1, 2), Mid(m_formapp.m_lang, 4, 2)) Then Return 0
         m_project.LoadFile(newproject)
         Return 1
     End Function

@@ -184,6 +184,8 @@ Partial Public Class FormToolObjects
 
         Dim MDI_Child As FormDocument
         MDI_Child = m_app.ActiveMdiChild
+        ' A document shown before its project is loaded has nothing to list yet.
+        If MDI_Child.m_project.filename = "" Then Exit Sub
 
         'get list of objects name
         Dim listsize() As Integer

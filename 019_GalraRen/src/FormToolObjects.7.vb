@@ -328,7 +328,7 @@ Partial Public Class FormToolObjects
                 If hbitmap = 0 Then
                     Return Nothing
                 End If
-                m_bmpcache = Image.FromHbitmap(New IntPtr(hbitmap))
+                m_bmpcache = New Bitmap(CType(AppDomain.CurrentDomain.GetData("LMTHUMB:" & hbitmap), Image))
                 m_bmpcache.MakeTransparent(Color.Magenta)
                 m_hbitmap = hbitmap
                 Return m_bmpcache

@@ -97,21 +97,36 @@ Public Class CLMToolTip
 End Class
 
 ' Plays a sound file for preview: WAV files through System.Media.SoundPlayer; other formats are not played.
+' OnSoundTerminate is raised on the caller's thread when a preview ends by itself (not after StopSound).
 Public Class CLMPreviewSound
     Private m_player As System.Media.SoundPlayer
+    Private m_play As Integer
+
+    Public Event OnSoundTerminate()
 
     Public Sub PlaySoundA(ByVal filename As String)
         StopSound()
+        Dim n As Integer = m_play
+        Dim ctx As Threading.SynchronizationContext = If(Threading.SynchronizationContext.Current, New Threading.SynchronizationContext())
+        Dim p As System.Media.SoundPlayer = Nothing
         Try
-            If IO.Path.GetExtension(filename).ToLowerInvariant() = ".wav" Then
-                m_player = New System.Media.SoundPlayer(filename)
-                m_player.Play()
-            End If
+            If IO.Path.GetExtension(filename).ToLowerInvariant() = ".wav" Then p = New System.Media.SoundPlayer(filename)
         Catch
         End Try
+        m_player = p
+        Threading.ThreadPool.QueueUserWorkItem(Sub()
+                                                   Try
+                                                       If p IsNot Nothing Then p.PlaySync()
+                                                   Catch
+                                                   End Try
+                                                   ctx.Post(Sub()
+                                                                If n = m_play Then RaiseEvent OnSoundTerminate()
+                                                            End Sub, Nothing)
+                                               End Sub)
     End Sub
 
     Public Sub StopSound()
+        m_play += 1
         Try
             If m_player IsNot Nothing Then m_player.Stop()
         Catch

@@ -1,0 +1,323 @@
+Imports System.Drawing
+Imports System.IO
+Imports System.Linq
+Imports System.Windows.Forms
+Imports C1.Win.C1Command
+Imports LMHypAppWRP6
+Imports LMHypKernelWrp6
+Imports GalraRen
+Imports Xunit
+
+' The document window (FormDocument) of a project opened in the main window; its jobs are reached as the program
+' joins them: the main window's commands, the document's own commands and handlers, the engine stand-in's callbacks.
+Public Class DocumentTests
+    Implements IDisposable
+
+    Private ReadOnly m_scn As String = Path.Combine(Path.GetTempPath(), "docscn" & Guid.NewGuid().ToString("N").Substring(0, 8))
+    Private ReadOnly m_lwc As String = NewSite(m_scn)
+    Private ReadOnly m_index As String = Path.Combine(m_scn, "index.pag")
+    Private ReadOnly m_other As String = Path.Combine(m_scn, "Pages", "Other.pag")
+    Private ReadOnly app As FormApp = NewApp()
+    Private doc As FormDocument
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        app.Dispose()
+        Directory.Delete(m_scn, True)
+    End Sub
+
+    Private Function Open() As CLMKernel
+        app.OpenDocument(m_lwc, False)
+        doc = CType(app.ActiveMdiChild, FormDocument)
+        Return doc.m_kernel
+    End Function
+
+    Private Function Sel(ByVal k As CLMKernel, ByVal ParamArray names As String()) As CLMKernel
+        k.SetListNameSelect(names)
+        Return k
+    End Function
+
+    Private Function Selected(ByVal k As CLMKernel) As String()
+        Dim n As Object = Nothing
+        k.GetListNameSelect(n)
+        Return If(CType(n, String()), New String() {})
+    End Function
+
+    ' Open a project: its first page is loaded, the meta tags get their character set, the title shows the project.
+    <Fact>
+    Public Sub OpenProject_LoadsItsFirstPage()
+        Dim k As CLMKernel = Open()
+        Assert.Equal(m_lwc, doc.m_project.filename)
+        Assert.Equal(m_index, k.GetCurrentPageFilename())
+        Assert.Equal({"Text1"}, Names(k))
+        Assert.Equal("Site.lwc", doc.Text)
+        Assert.StartsWith("<META HTTP-EQUIV=""CONTENT-TYPE""", doc.m_project.MetaTags)
+    End Sub
+
+    ' Open a page: its project is looked for in the folders above it, and the page is loaded in it.
+    <Fact>
+    Public Sub OpenPage_FindsItsProject()
+        app.OpenDocument(m_other, False)
+        doc = CType(app.ActiveMdiChild, FormDocument)
+        Assert.Equal(m_lwc, doc.m_project.filename)
+        Assert.Equal(m_other, doc.m_kernel.GetCurrentPageFilename())
+        Assert.Equal({"Image1"}, Names(doc.m_kernel))
+    End Sub
+
+    ' New > Project: the library's blank project is copied under the name given and opened.
+    <Fact>
+    Public Sub NewProject_FromTheLibraryIsOpened()
+        app.m_bidonkernel.SetOpenFileInitialDirectory("Path_Projects", m_scn)
+        Drive(Sub() Click(app, "C1CmdNewProject"),
+              [Step]("FormSelectProject", Sub(f)
+                                              Ctl(Of TextBox)(f, "TextProjectName").Text = "Shop"
+                                              Dim it As ListViewItem = Ctl(Of ListView)(f, "ListView").Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Blank project")
+                                              it.ListView.FocusedItem = it
+                                              it.Selected = True
+                                              Ctl(Of Button)(f, "butOK").PerformClick()
+                                          End Sub))
+        doc = CType(app.ActiveMdiChild, FormDocument)
+        Assert.Equal(Path.Combine(m_scn, "Shop", "Shop.lwc"), New FileInfo(doc.m_project.filename).FullName)
+        Assert.Equal(Path.Combine(m_scn, "Shop", "index.pag"), doc.m_kernel.GetCurrentPageFilename())
+        Assert.Single(app.MdiChildren)
+    End Sub
+
+    ' New > Page: a page of the library is copied into the project and loaded.
+    <Fact>
+    Public Sub NewPage_FromTheLibraryIsLoaded()
+        Dim libDir As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "Lib")
+        Dim id As String = Path.GetFileName(m_scn)
+        Directory.CreateDirectory(Path.Combine(libDir, id))
+        Using b As New Bitmap(8, 8) : b.Save(Path.Combine(libDir, id, "t.bmp")) : End Using
+        Dim t As New CLMKernel()
+        t.AddObject("LMCOUN")
+        t.SavePage(Path.Combine(libDir, id, "home.pag"))
+        Dim lml As String = Path.Combine(libDir, id & ".lml")
+        File.WriteAllLines(lml, {"Description {", "Test pages", "Pages", "Read_Write Removable", "}", "Pages {", "Home", "Lib\" & id & "\t.bmp", "Lib\" & id & "\home.pag", "}"})
+        Try
+            Dim k As CLMKernel = Open()
+            Drive(Sub() Click(app, "C1CmdNewPage"),
+                  [Step]("FormSelectPage", Sub(f)
+                                               Ctl(Of ListView)(f, "ListView").Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Home").Selected = True
+                                               Ctl(Of Button)(f, "butOK").PerformClick()
+                                           End Sub))
+            Assert.Equal(Path.Combine(m_scn, "Pages", "Page1.pag"), k.GetCurrentPageFilename())
+            Assert.Equal({"Counter1"}, Names(k))
+        Finally
+            File.Delete(lml)
+            Directory.Delete(Path.Combine(libDir, id), True)
+        End Try
+    End Sub
+
+    ' Insert: each kind of object, from the main window's Insert commands, is added to the page and selected.
+    <Fact>
+    Public Sub Insert_AddsEachKind()
+        Dim k As CLMKernel = Open()
+        For Each c As String() In {({"C1CmdButton", "LMBUT"}), ({"C1CmdImage", "LMIMG"}), ({"C1CmdText", "LMTXT"}), ({"C1CmdAnim", "LMFLC"}),
+                                   ({"C1CmdSound", "LMSND"}), ({"C1CmdFlash", "LMFLASH"}), ({"C1CmdCounter", "LMCOUN"}), ({"C1CmdEstat", "LMESTAT"}),
+                                   ({"C1CmdForm", "LMFORM"}), ({"C1CmdFormField", "LMFFIELD"}), ({"C1CmdMenu", "LMMENU"}), ({"C1CmdStatus", "LMMSG"})}
+            Dim before As Integer = Names(k).Length
+            Click(app, c(0))
+            Dim added As String = Names(k).Last()
+            Assert.Equal(c(1), k.FindObject(added).Kind)
+            Assert.Equal(before + 1, Names(k).Length)
+            Assert.Equal({added}, Selected(k))
+        Next
+        Click(doc, "C1CmdMessage")
+        Assert.Equal("LMMSG", k.FindObject(Names(k).Last()).Kind)
+    End Sub
+
+    ' Edit: select all, copy, paste, delete, cut and undo reach the page's objects.
+    <Fact>
+    Public Sub Edit_SelectAllCopyPasteDeleteCutUndo()
+        Dim k As CLMKernel = Open()
+        k.AddObject("LMCOUN")
+        Click(app, "C1CmdSelectAll")
+        Assert.Equal({"Text1", "Counter1"}, Selected(k))
+        Click(app, "C1CmdCopy")
+        Sel(k)
+        Click(app, "C1CmdPaste")
+        Assert.Equal(4, Names(k).Length)
+        Sel(k, "Text1")
+        doc.MenuItemDelete_Click(Nothing, Nothing)
+        Assert.DoesNotContain("Text1", Names(k))
+        Click(app, "C1CmdUndo")
+        Assert.Contains("Text1", Names(k))
+        Sel(k, "Counter1")
+        Click(app, "C1CmdCut")
+        Assert.DoesNotContain("Counter1", Names(k))
+    End Sub
+
+    ' Format: order, align and enlarge act on the selection; the arrow keys move it and the status bar shows where.
+    <Fact>
+    Public Sub Format_OrderAlignEnlargeAndArrowMoves_StatusBar()
+        Dim k As CLMKernel = Open()
+        Dim c As CLMObject = k.FindObject(k.AddObject("LMCOUN"))
+        Dim t As CLMObject = k.FindObject("Text1")
+        t.x = 10 : t.y = 20 : t.w = 100 : c.x = 50 : c.y = 60 : c.w = 30
+        Sel(k, "Counter1")
+        Click(app, "C1CmdToBack")
+        Assert.Equal({"Counter1", "Text1"}, Names(k))
+        Click(app, "C1CmdToFront")
+        Assert.Equal({"Text1", "Counter1"}, Names(k))
+        Sel(k, "Text1", "Counter1")
+        Click(app, "C1CmdAlignLeft")
+        Assert.Equal(t.x, c.x)
+        Click(app, "C1CmdEnlargeRight")
+        Assert.Equal(t.x + t.w, c.x + c.w)
+        Sel(k, "Counter1")
+        Dim x0 As Integer = c.x
+        Run(doc, "OnKeyDown", New KeyEventArgs(Keys.Right))
+        Assert.Equal(x0 + 1, c.x)
+        Assert.Equal("X: 0, Y: 0     (" & c.x & "," & c.y & "," & c.w & "," & c.h & ")", Ctl(Of StatusBar)(app, "StatusBar1").Panels(0).Text)
+    End Sub
+
+    ' Groups: a new group from the Add-to-group menu takes the selection; select all of a group, remove an object from
+    ' its group, remove the group.
+    <Fact>
+    Public Sub Groups_AddSelectAllRemoveFromAndRemove()
+        Dim k As CLMKernel = Open()
+        k.AddObject("LMCOUN")
+        Sel(k, "Text1", "Counter1")
+        app.PopulateGroupMenu()
+        Dim menu As C1CommandMenu = Ctl(Of C1CommandMenu)(app, "C1SubAddGroup")
+        Assert.Equal(app.m_ResMan.GetString("RES_NEWGROUP"), menu.CommandLinks(0).Text)
+        Run(menu.CommandLinks(0).Command, "DoClick", New Object() {Nothing})
+        Dim g As CLMObject = k.FindObject("Group1")
+        Assert.True(g.IsGroup)
+        Assert.Equal("Group1", k.FindObject("Counter1").GroupName)
+        app.PopulateGroupMenu()
+        Assert.Equal("Group1", menu.CommandLinks(1).Command.Text)
+        Sel(k, "Group1")
+        Click(app, "C1CmdGroupSelectAll")
+        Assert.Equal(3, Selected(k).Length)
+        Sel(k, "Text1")
+        Click(app, "C1CmdRemoveFromGroup")
+        Assert.Equal("", k.FindObject("Text1").GroupName)
+        Sel(k, "Group1")
+        Click(app, "C1CmdRemoveGroup")
+        Assert.Null(k.FindObject("Group1"))
+    End Sub
+
+    ' Properties: the selected object's dialog opens through the engine (its personality's ModifyDialog).
+    <Fact>
+    Public Sub Properties_OpenTheSelectedObjectsDialog()
+        Dim k As CLMKernel = Open()
+        Dim c As CLMObject = k.FindObject(k.AddObject("LMCOUN"))
+        Drive(Sub() Click(app, "C1CmdProperties"),
+              [Step]("FormCounter", Sub(f)
+                                        Ctl(Of TextBox)(f, "TextHtmlCode").Text = "<b>1</b>"
+                                        Ctl(Of Button)(f, "ButOk").PerformClick()
+                                    End Sub))
+        Assert.Equal("<b>1</b>", c.HtmlCode)
+    End Sub
+
+    ' The page's properties (the password command) and its meta tags open the page's dialog, on its meta tags tab.
+    <Fact>
+    Public Sub PageProperties_AndMetaTags()
+        Dim k As CLMKernel = Open()
+        Dim pg As LMHypPageWRP6.CLMPage = k.FindObject(CLMKernel.PageName)
+        Drive(Sub() Click(app, "C1CmdPassword"),
+              [Step]("FormPage", Sub(f)
+                                     Ctl(Of TextBox)(f, "TextTitle").Text = "Welcome"
+                                     Ctl(Of Button)(f, "ButOk").PerformClick()
+                                 End Sub))
+        Assert.Equal("Welcome", pg.CaptionTitle)
+        Assert.Equal("Site.lwc (Welcome)", doc.Text)
+        Drive(Sub() Click(app, "C1CmdMetaPage"),
+              [Step]("FormPage", Sub(f)
+                                     Assert.Same(Ctl(Of TabPage)(f, "TabMeta"), Ctl(Of TabControl)(f, "TabControl1").SelectedTab)
+                                     Ctl(Of Button)(f, "ButOk").PerformClick()
+                                 End Sub))
+    End Sub
+
+    ' The project's properties: OK saves the project; Cancel undoes what the dialog changed.
+    <Fact>
+    Public Sub ProjectProperties_OkSavesCancelUndoes()
+        Open()
+        Drive(Sub() Click(app, "C1CmdProjectProp"),
+              [Step]("FormProject", Sub(f)
+                                        Ctl(Of ComboBox)(f, "cboStartPage").Text = "home.html"
+                                        Ctl(Of Button)(f, "ButOk").PerformClick()
+                                    End Sub))
+        Assert.Contains("home.html", File.ReadAllText(m_lwc))
+        Drive(Sub() Click(app, "C1CmdMetaProj"),
+              [Step]("FormProject", Sub(f)
+                                        Assert.Equal(2, Ctl(Of TabControl)(f, "TabControlProject").SelectedIndex)
+                                        doc.m_project.startPage = "changed.html"
+                                        f.DialogResult = DialogResult.Cancel
+                                    End Sub))
+        Assert.Equal("home.html", doc.m_project.startPage)
+    End Sub
+
+    ' Follow link: the selected object's link to another page of the project loads that page.
+    <Fact>
+    Public Sub FollowLink_LoadsTheLinkedPage()
+        Dim k As CLMKernel = Sel(Open(), "Text1")
+        Click(app, "C1CmdFollowLink")
+        Assert.Equal(m_other, k.GetCurrentPageFilename())
+        Assert.Equal({"Image1"}, Names(k))
+    End Sub
+
+    ' The page script tab: the two combos write the event's function skeleton, saved in the page when the tab is left.
+    <Fact>
+    Public Sub PageScript_EventSkeletonIsSavedWhenTheTabIsLeft()
+        Dim k As CLMKernel = Open()
+        Dim tabs As TabControl = Ctl(Of TabControl)(doc, "tabControl1")
+        tabs.SelectedTab = Ctl(Of TabPage)(doc, "TabJavascript")
+        Dim names As ComboBox = Ctl(Of ComboBox)(doc, "ComboName")
+        Assert.Equal({"Text1"}, names.Items.Cast(Of String)().ToArray())
+        names.SelectedIndex = 0
+        Dim events As ComboBox = Ctl(Of ComboBox)(doc, "ComboEvent")
+        events.SelectedItem = "OnClick"
+        Assert.Contains("function Text1_OnClick()" & vbCrLf & "{", Ctl(Of TextBox)(doc, "TextLMDOM").Text)
+        tabs.SelectedTab = Ctl(Of TabPage)(doc, "tabEdit")
+        Assert.Contains("function Text1_OnClick()", k.LMScript)
+    End Sub
+
+    ' The preview tab shows the page's web page; a link to another page in the preview shows that page; leaving the
+    ' tab removes the preview.
+    <Fact>
+    Public Sub Preview_ShowsThePageAndFollowsLinks()
+        Open()
+        Dim tabs As TabControl = Ctl(Of TabControl)(doc, "tabControl1")
+        Dim browser As AxSHDocVw.AxWebBrowser = Ctl(Of AxSHDocVw.AxWebBrowser)(doc, "AxWebBrowser")
+        tabs.SelectedTab = Ctl(Of TabPage)(doc, "tabIE")
+        Dim page As String = browser.LocationURL
+        Assert.Contains("Text1", File.ReadAllText(page))
+        browser.Navigate(page & "?lmpage=" & m_other)
+        Assert.Contains("Image1", File.ReadAllText(browser.LocationURL))
+        tabs.SelectedTab = Ctl(Of TabPage)(doc, "tabEdit")
+        Assert.False(File.Exists(browser.LocationURL))
+    End Sub
+
+    ' Save writes the page; Close asks the engine whether the page may be left (it saves the changes) and closes.
+    <Fact>
+    Public Sub SaveAndClose_WriteThePage()
+        Dim k As CLMKernel = Open()
+        k.AddObject("LMCOUN")
+        Click(app, "C1CmdSave")
+        Assert.Contains("Counter1", File.ReadAllText(m_index))
+        k.AddObject("LMSND")
+        Click(app, "C1CmdClose")
+        Assert.Empty(app.MdiChildren)
+        Assert.Contains("Sound1", File.ReadAllText(m_index))
+    End Sub
+
+    ' Files dropped on the page: a picture becomes an image object; a project file opens that project.
+    <Fact>
+    Public Sub DroppedFiles_PictureBecomesAnImage_ProjectOpens()
+        Dim k As CLMKernel = Open()
+        Dim pic As String = Path.Combine(m_scn, "pic.bmp")
+        Using b As New Bitmap(40, 30) : b.Save(pic) : End Using
+        Dim data As New DataObject(DataFormats.FileDrop, New String() {pic})
+        Dim e As New DragEventArgs(data, 0, 0, 0, DragDropEffects.All, DragDropEffects.None)
+        Run(doc, "OnDragOver", e)
+        Assert.Equal(DragDropEffects.Copy, e.Effect)
+        Run(doc, "OnDragDrop", e)
+        Dim img As CLMObject = k.FindObject("Image1")
+        Assert.Equal({pic, "40", "30"}, {img.Filename, CStr(img.w), CStr(img.h)})
+        Dim other As String = NewSite(Path.Combine(m_scn, "Second"))
+        Run(doc, "OnDragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {other}), 0, 0, 0, DragDropEffects.All, DragDropEffects.None))
+        Assert.Equal(2, app.MdiChildren.Length)
+    End Sub
+End Class
