@@ -364,15 +364,17 @@ Public Class MellaRexTests
         File.WriteAllText(Path.Combine(libDir, id, "a.bmp"), "x")
         File.WriteAllLines(lml, {"Description {", "Wood " & id, "Images", "Read_Write Removable", "}", "Images {", "}"})
         Dim f As New FormLibManager(k)
-        Run(f, "OnActivated", EventArgs.Empty)
-        Dim lv As ListView = Ctl(Of ListView)(f, "ListView")
-        Dim it As ListViewItem = lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Wood " & id)
-        Assert.DoesNotContain("Default library", lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
-        it.Selected = True
-        Click(f, "butRemove")
+        Drive(Sub() f.ShowDialog(), [Step]("FormLibManager", Sub(d)
+                                                                 Dim lv As ListView = Ctl(Of ListView)(d, "ListView")
+                                                                 Dim names As Func(Of String()) = Function() lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+                                                                 Assert.DoesNotContain("Default library", names())
+                                                                 lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Wood " & id).Selected = True
+                                                                 Click(d, "butRemove")
+                                                                 Assert.DoesNotContain("Wood " & id, names())
+                                                                 Click(d, "butOK")
+                                                             End Sub))
         Assert.False(File.Exists(lml))
         Assert.False(Directory.Exists(Path.Combine(libDir, id)))
-        Assert.DoesNotContain("Wood " & id, lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
         f.Dispose()
     End Sub
 
@@ -381,15 +383,19 @@ Public Class MellaRexTests
     <Fact>
     Public Sub NewProject_FromTheBlankTemplate()
         k.SetOpenFileInitialDirectory("Path_Projects", m_scn)
-        Dim filename As String = Nothing
-        Drive(Sub() Assert.True(New Util().GetNewProjectFromLibrairie(k, filename, "en", "US")),
-              [Step]("FormSelectProject", Sub(f)
-                                              Assert.Equal("Project1", Ctl(Of TextBox)(f, "TextProjectName").Text)
-                                              Dim it As ListViewItem = Ctl(Of ListView)(f, "ListView").Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Blank project")
-                                              it.ListView.FocusedItem = it
+        ' opened as Util.GetNewProjectFromLibrairie opens it, once activated (Xvfb has no window manager to do it)
+        Dim f As New FormSelectProject(k, "en", "US")
+        Run(f, "OnActivated", EventArgs.Empty)
+        Drive(Sub() Assert.Equal(DialogResult.OK, f.ShowDialog()),
+              [Step]("FormSelectProject", Sub(d)
+                                              Assert.Equal("Project1", Ctl(Of TextBox)(d, "TextProjectName").Text)
+                                              Dim lv As ListView = Ctl(Of ListView)(d, "ListView")
+                                              Dim it As ListViewItem = lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Blank project")
+                                              lv.FocusedItem = it
                                               it.Selected = True
-                                              Click(f, "butOK")
+                                              Click(d, "butOK")
                                           End Sub))
+        Dim filename As String = f.ProjectSelect.Filename
         Dim lwc As String = Path.Combine(m_scn, "Project1", "Project1.lwc")
         Assert.Equal(lwc, New FileInfo(filename).FullName)
         Dim lines As String() = File.ReadAllLines(lwc)

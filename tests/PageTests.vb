@@ -207,6 +207,7 @@ Public Class PageTests
     End Sub
 
     ' ---- FormPage ----
+
     <Fact>
     Public Sub Dialog_TitleColourPasswordAndOwnMetaTags_OkWritesThePage()
         Dim k As New CLMKernel()

@@ -537,6 +537,10 @@ err_sess:
         hlpevent.Handled = True
 
     End Sub
+    ' Mono validates every box of the form when it closes, Windows only the one being left: do as Windows.
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         ' Escape closes without applying the fields read at OK.
         If keyData = Keys.Escape Then
