@@ -265,8 +265,8 @@ Public Class DocumentTests
         Dim tabs As TabControl = Ctl(Of TabControl)(doc, "tabControl1")
         tabs.SelectedTab = Ctl(Of TabPage)(doc, "TabJavascript")
         Dim names As ComboBox = Ctl(Of ComboBox)(doc, "ComboName")
-        Assert.Equal({"Text1"}, names.Items.Cast(Of String)().ToArray())
-        names.SelectedIndex = 0
+        Assert.Equal({"Page", "Text1"}, names.Items.Cast(Of String)().ToArray())
+        names.SelectedIndex = 1
         Dim events As ComboBox = Ctl(Of ComboBox)(doc, "ComboEvent")
         events.SelectedItem = "OnClick"
         Assert.Contains("function Text1_OnClick()" & vbCrLf & "{", Ctl(Of TextBox)(doc, "TextLMDOM").Text)

@@ -47,6 +47,22 @@ Friend Module MediaFiles
         steps.AddRange([Step]("DialogForm", Sub(f) PickInDialog(f, c)))
         Return steps.ToArray()
     End Function
+
+    ' Keeps the text of, and closes, any message box that no step expects (e.g. one shown while a dialog closes).
+    Public Class BoxGuard
+        Implements IDisposable
+        Public ReadOnly Texts As New List(Of String)
+        Private WithEvents m_timer As New Timer With {.Interval = 50, .Enabled = True}
+        Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles m_timer.Tick
+            Dim m As Form = OpenForm("MessageBoxForm")
+            If m Is Nothing Then Return
+            Texts.Add(Ctl(Of String)(m, "msgbox_text"))
+            m.Close()
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            m_timer.Dispose()
+        End Sub
+    End Class
 End Module
 
 <Collection("CounterTxtDialogs")>

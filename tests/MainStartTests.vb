@@ -89,10 +89,11 @@ Friend Module MainApp
         Return p.filename
     End Function
 
+    ' The page's objects (without the page).
     Public Function Names(ByVal k As CLMKernel) As String()
         Dim n As Object = Nothing
         k.GetListObjectName(n)
-        Return If(CType(n, String()), New String() {})
+        Return CType(n, String()).Where(Function(x) x <> CLMKernel.PageName).ToArray()
     End Function
 End Module
 

@@ -116,13 +116,16 @@ Public Class MellaRexDialogsTests
         Assert.Null(img)
     End Sub
 
+    ' FormSelectSound, from the project's "sound from library" editor: the project gets the library's sound.
     <Fact>
-    Public Sub SoundLibrary_GivesTheSoundFile()
-        Dim snd As String = "old.wav"
-        Dim got As Boolean
-        Drive(Sub() got = New MellaRex.Util().GetSoundFromLibrairie(k, snd), Pick("FormSelectSound", "Tick"))
-        Assert.True(got)
-        Assert.Equal(Path.Combine(m_lib, m_id, "tick.wav"), snd)
+    Public Sub SoundLibrary_ProjectSoundEditor_SetsTheProjectSound()
+        Dim pr As New LMHypAppWRP6.CLMProject(k)
+        pr.LoadFile(Path.Combine(m_scn, "site.lwc"))
+        Dim p As New LMWebCreatorProjectRes6.NETComClass()
+        p.Init(k, pr, New PropertyGrid())
+        Drive(Sub() Call New LMWebCreatorProjectRes6.COpenLibrairieEditor().EditValue(New GridHost With {.Inst = p}, Nothing, Nothing),
+              Pick("FormSelectSound", "Tick"))
+        Assert.Equal(Path.Combine(m_lib, m_id, "tick.wav"), pr.SoundFilename)
     End Sub
 
     ' FormSelectPage (New page): the library page is copied into the project's Pages folder under the proposed name,

@@ -120,6 +120,7 @@ Public Class PageTests
         Dim pg As CLMPage = p.m_object
         Dim tile As String = Bmp("tile.bmp", Color.Red)
         k.ScnPath = Path.GetDirectoryName(tile)
+        k.SetOpenFileInitialDirectory("Path_Images", tile)
         Edit(p, "TuileFile", [Step]("DialogForm", Sub(f) PickInDialog(f, tile)))
         Assert.Equal(tile, pg.BackgroundFile)
         Assert.True(pg.BackgroundFileFlag)
@@ -213,6 +214,7 @@ Public Class PageTests
         Dim k As New CLMKernel()
         Dim pg As CLMPage = k.GetObjectFromName(CLMKernel.PageName)
         pg.CaptionTitle = "Old"
+        pg.UseProjectMeta = False
         pg.SetColor(1, 2, 3, False)
         Dim changed As Boolean = False
         AddHandler k.OnPageChange, Sub() changed = True
@@ -257,6 +259,7 @@ Public Class PageTests
         k.SetGlobalMetaTags("<meta name=""site"" content=""x"">")
         Dim pg As CLMPage = k.GetObjectFromName(CLMKernel.PageName)
         pg.Metatags = Tags
+        pg.UseProjectMeta = False
         Drive(Sub() k.PageMetatag(),
               [Step]("FormPage", Sub(f)
                                      Assert.Same(Ctl(Of TabPage)(f, "TabMeta"), Ctl(Of TabControl)(f, "TabControl1").SelectedTab)
@@ -292,7 +295,7 @@ Public Class PageTests
                                      Assert.True(Ctl(Of Panel)(f, "PanelGrpBkFile").Enabled)
                                      f.BeginInvoke(New Action(Sub() Ctl(Of Button)(f, "btnSelFromLib").PerformClick()))
                                  End Sub),
-              PickImage(src, m, "GlobalColor4"),
+              PickImage(src, m, "GlobalSelect"),
               [Step]("FormPage", Sub(f)
                                      Dim gen As String = pg.BackgroundFile
                                      Assert.True(File.Exists(gen))
@@ -322,6 +325,7 @@ Public Class PageTests
         Drive(Sub() k.PageModifyClick(),
               [Step]("FormPage", Sub(f)
                                      Assert.False(Ctl(Of Button)(f, "butDelLink").Enabled)
+                                     Ctl(Of CheckBox)(f, "CheckPassword").Checked = True
                                      f.BeginInvoke(New Action(Sub() Ctl(Of Button)(f, "butExistingPage").PerformClick()))
                                  End Sub),
               [Step]("FormPageChooser", Sub(f)

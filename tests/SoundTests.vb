@@ -17,7 +17,7 @@ Public Class SoundTests
     ' MsgBox's form: answer it with the button of this text.
     Private Shared Function Answer(ByVal button As String, Optional ByVal shown As List(Of String) = Nothing) As Object()
         Return [Step]("MessageBoxForm", Sub(m)
-                                            If shown IsNot Nothing Then shown.Add(m.Controls.OfType(Of Label)().Select(Function(l) l.Text).FirstOrDefault())
+                                            If shown IsNot Nothing Then shown.Add(Ctl(Of String)(m, "msgbox_text"))
                                             For Each b As Button In m.Controls.OfType(Of Button)()
                                                 If b.Text = button Then b.PerformClick()
                                             Next
@@ -117,7 +117,7 @@ Public Class SoundTests
         s.NLoop = 3
         Dim shown As String() = Nothing
         Dim bad, undone As New CancelEventArgs()
-        Dim ended As Boolean
+        Dim guard As BoxGuard = Nothing
         Drive(Sub() k.ElementsModifyClick(),
               [Step]("FormSound", Sub(f)
                                       Dim txt As TextBox = Ctl(Of TextBox)(f, "txtNLoop")
@@ -140,8 +140,11 @@ Public Class SoundTests
                                       Assert.Equal(3, s.NLoop)
                                       txt.Text = "250"
                                       Run(f, "txtNLoop_Validating", txt, New CancelEventArgs())
+                                      guard = New BoxGuard()
                                       Ctl(Of Button)(f, "ButOk").PerformClick()
                                   End Sub))
+        guard.Dispose()
+        Assert.Empty(guard.Texts)
         Assert.Equal({s.Filename, "235 KB", "35 sec", "3", "False"}, shown)
         Assert.True(bad.Cancel)
         Assert.False(undone.Cancel)
@@ -157,6 +160,7 @@ Public Class SoundTests
         Dim libSong As String = Wav("libsong2.wav", 10)
         Dim libFile As String = TempLib("Sounds", "Library song", libSong)
         Dim states As New List(Of Boolean)
+        Dim guard As BoxGuard = Nothing
         Try
             Drive(Sub() k.ElementsModifyClick(),
                   [Step]("FormSound", Sub(f)
@@ -188,11 +192,14 @@ Public Class SoundTests
                                               tabs.SelectedTab = tp
                                               Ctl(Of Button)(f, "ButHelp").PerformClick()
                                           Next
+                                          guard = New BoxGuard()
                                           Run(f, "ProcessDialogKey", Keys.Escape)
                                       End Sub))
         Finally
             File.Delete(libFile)
         End Try
+        guard.Dispose()
+        Assert.Empty(guard.Texts)
         Assert.Equal({False, False, True, True, False, True, False}, states.ToArray())
         Assert.Equal(libSong, s.Filename)
     End Sub

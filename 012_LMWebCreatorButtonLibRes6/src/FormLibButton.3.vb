@@ -213,7 +213,7 @@ Partial Public Class FormLibButton
     ''' for the first texture) with the shape's mask in the state's primary colour (Standard\S&lt;shape&gt;_&lt;size&gt;_&lt;height&gt;.bmp
     ''' or Pictogram\P&lt;shape&gt;_&lt;height&gt;.bmp, numbered from 1) and, for a pictogram, the state's icon in white.
     ''' </summary>
-    Public Sub FillBouton(ByVal bout As LibButton)
+    Private Sub FillBouton(ByVal bout As LibButton)
         Dim mat As String = m_apppath & "Lib\Materials\Buttons\"
         Dim tex As ComboBox, shape As String, ucs() As UCButLibStandard
         If radStandard.Checked Then

@@ -541,13 +541,13 @@ Partial Public Class FormApp
             Dim dir As DirectoryInfo = pagefileinfo.Directory.Parent
             While (dir IsNot Nothing)
                 Dim fis As FileInfo()
-                fis = dir.GetFiles("*.LWC")
+                fis = Array.FindAll(dir.GetFiles(), Function(f) f.Extension.ToUpper() = ".LWC")
                 If fis.length <> 0 Then
                     ProjetName = fis(0).FullName
                     foundproject = True
                     Exit While
                 Else
-                    fis = dir.GetFiles("*.XSC")
+                    fis = Array.FindAll(dir.GetFiles(), Function(f) f.Extension.ToUpper() = ".XSC")
                     If fis.length <> 0 Then
                         ProjetName = fis(0).FullName
                         foundproject = True

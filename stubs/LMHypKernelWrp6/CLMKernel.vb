@@ -355,6 +355,11 @@ Public Class CLMKernel
         For Each o As CLMObject In m_objects
             If m_sel.Contains(o.ObjectName) OrElse (o.GroupName <> "" AndAlso m_sel.Contains(o.GroupName)) Then s_clipboard.Add(o.CloneState())
         Next
+        ' The Windows clipboard holds the copy too (in a format of the engine's own), so that the program sees something to paste.
+        Try
+            Clipboard.SetDataObject(New DataObject("LMHypKernelObjects", String.Join(";", m_sel.ToArray())), False)
+        Catch
+        End Try
     End Sub
 
     Public Sub CutClick()

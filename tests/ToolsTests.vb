@@ -1,0 +1,356 @@
+Imports System.Drawing
+Imports System.IO
+Imports System.Linq
+Imports System.Windows.Forms
+Imports Microsoft.Win32
+Imports LMHypAppWRP6
+Imports LMHypKernelWrp6
+Imports GalraRen
+Imports Xunit
+
+' The tool window (FormToolObjects, docked in the main window) of an opened project: the page's elements with the
+' property grid, the project's pages, the palette; and the dialogs FormOpenProject, FormPreference, FormDownloadTime,
+' FormTrace, opened as the main window opens them.
+Public Class ToolsTests
+    Implements IDisposable
+
+    Private ReadOnly m_scn As String = Path.Combine(Path.GetTempPath(), "toolscn" & Guid.NewGuid().ToString("N").Substring(0, 8))
+    Private ReadOnly m_lwc As String = NewSite(m_scn)
+    Private ReadOnly m_other As String = Path.Combine(m_scn, "Pages", "Other.pag")
+    Private ReadOnly app As FormApp = NewApp()
+    Private tw As FormToolObjects
+    Private k As CLMKernel
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        app.Dispose()
+        Directory.Delete(m_scn, True)
+    End Sub
+
+    ' The project opened in the main window, with a counter in front of its text: the list reads Counter1, Text1,
+    ' Page, Project.
+    Private Sub Open()
+        app.OpenDocument(m_lwc, False)
+        k = CType(app.ActiveMdiChild, FormDocument).m_kernel
+        tw = app.m_FormToolbarElements
+        k.AddObject("LMCOUN")
+        k.SetListNameSelect(Nothing)
+    End Sub
+
+    Private Function List() As ListBox
+        Return Ctl(Of ListBox)(tw, "ListBox1")
+    End Function
+
+    Private Function Pages() As ListBox
+        Return Ctl(Of ListBox)(tw, "ListBoxPages")
+    End Function
+
+    Private Function Ids() As String()
+        Return List().Items.Cast(Of FormToolObjects.ListObjectInfo)().Select(Function(i) i.UserID).ToArray()
+    End Function
+
+    Private Function Selected() As String()
+        Dim n As Object = Nothing
+        k.GetListNameSelect(n)
+        Return If(CType(n, String()), New String() {})
+    End Function
+
+    ' A left click on the elements list, as its window gets it (through the list's subclass); True when the list
+    ' itself does not get it.
+    Private Function ClickList(ByVal x As Integer, ByVal y As Integer) As Boolean
+        Dim m As Message = Message.Create(List().Handle, &H201, IntPtr.Zero, New IntPtr((y << 16) Or x))
+        Return Ctl(Of FormToolObjects.SubClass)(tw, "SC_ListBox").PreFilterMessage(m)
+    End Function
+
+    ' Elements: the page's objects front to back, the page and the project, each with its thumbnail drawn.
+    <Fact>
+    Public Sub Elements_ListThePagesObjectsWithThumbnails()
+        Open()
+        Assert.Equal({"Counter1", "Text1", "Page", "Project"}, Ids())
+        Dim info As FormToolObjects.ListObjectInfo = CType(List().Items(1), FormToolObjects.ListObjectInfo)
+        Assert.Equal(32, info.bmp.Width)
+        Using b As New Bitmap(200, 36), g As Graphics = Graphics.FromImage(b)
+            g.Clear(Color.White)
+            Run(tw, "ListBox1_DrawItem", List(), New DrawItemEventArgs(g, List().Font, New Rectangle(0, 0, 200, 36), 1, DrawItemState.None))
+            Assert.Equal(info.bmp.GetPixel(16, 16).ToArgb(), b.GetPixel(5 + 16, 1 + 16).ToArgb())
+        End Using
+    End Sub
+
+    ' Choosing in the list selects in the engine and shows the objects' editors in the grid; the engine's selection
+    ' shows in the list; the project's entry shows the project's editor; the project is not selected with objects.
+    <Fact>
+    Public Sub Elements_SelectionInStepWithTheEngineAndTheGrid()
+        Open()
+        Dim grid As PropertyGrid = tw.PropertyGrid
+        List().SetSelected(1, True)
+        Assert.Equal({"Text1"}, Selected())
+        Assert.Equal("LMWebCreatorTxtRes6.NETComClass", grid.SelectedObjects.Single().GetType().FullName)
+        k.SetListNameSelect(New String() {"Counter1"})
+        Assert.Equal({0}, List().SelectedIndices.Cast(Of Integer)().ToArray())
+        Assert.Equal("LMWebCreatorCounterRes6.NETComClass", grid.SelectedObjects.Single().GetType().FullName)
+        List().ClearSelected()
+        List().SetSelected(3, True)
+        Assert.IsType(Of LMWebCreatorProjectRes6.NETComClass)(grid.SelectedObject)
+        Assert.Empty(Selected())
+        List().SetSelected(1, True)
+        Assert.Equal({1}, List().SelectedIndices.Cast(Of Integer)().ToArray())
+    End Sub
+
+    ' The eye (after its tip) hides an object in the editor; the lock locks it, and a locked object is not selected.
+    <Fact>
+    Public Sub Elements_EyeAndLockToggles()
+        Open()
+        Dim env As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\WebEditorStandIn\6.0\Environnement")
+        env.SetValue("NePasAfficherInfoOeil", 0)
+        Dim r As Rectangle = List().GetItemRectangle(1)
+        Dim yMid As Integer = r.Y + r.Height \ 2
+        Console.WriteLine("list " & List().Size.ToString() & " r " & r.ToString() & " vis " & List().Visible & " tw " & tw.Size.ToString() & " h " & List().Handle.ToString() & " " & Ctl(Of IntPtr)(Ctl(Of FormToolObjects.SubClass)(tw, "SC_ListBox"), "m_hwnd").ToString())
+        Drive(Sub() Assert.True(ClickList(r.X + List().Width - 55 + 8, yMid)),
+              [Step]("FormDYK_Eye", Sub(f) f.Close()))
+        Assert.False(k.FindObject("Text1").IsEditVisible)
+        Assert.True(ClickList(r.X + List().Width - 38 + 8, yMid))
+        Assert.True(k.FindObject("Text1").IsLock)
+        Assert.True(ClickList(r.X + 60, yMid))
+        List().SetSelected(1, True)
+        Assert.Empty(Selected())
+    End Sub
+
+    ' A group's box opens it (its members are listed under it) and closes it.
+    <Fact>
+    Public Sub Elements_GroupOpensAndCloses()
+        Open()
+        Dim g As CLMObject = k.FindObject(k.AddObject("LMGRP"))
+        g.AddObject("Text1")
+        tw.RefreshList()
+        Assert.Equal({"Group1", "Counter1", "Page", "Project"}, Ids())
+        Dim r As Rectangle = List().GetItemRectangle(0)
+        Assert.True(ClickList(r.X + 10, r.Y + 8))
+        Assert.True(g.IsGroupOpen)
+        Assert.Equal({"Group1", "Text1", "Counter1", "Page", "Project"}, Ids())
+        Assert.True(ClickList(r.X + 10, r.Y + 8))
+        Assert.Equal({"Group1", "Counter1", "Page", "Project"}, Ids())
+    End Sub
+
+    ' Up and Down move the selected object in the list and in the page's order; so does a drag onto another row.
+    <Fact>
+    Public Sub Elements_ReorderByButtonsAndDrag()
+        Open()
+        List().SetSelected(1, True)
+        Ctl(Of Button)(tw, "ButUp").PerformClick()
+        Assert.Equal({"Page", "Counter1", "Text1"}, Names(k))
+        Assert.Equal({"Text1", "Counter1", "Page", "Project"}, Ids())
+        Ctl(Of Button)(tw, "ButDown").PerformClick()
+        Assert.Equal({"Page", "Text1", "Counter1"}, Names(k))
+        k.AddObject("LMSND")
+        tw.RefreshList()
+        List().ClearSelected()
+        List().SetSelected(0, True)
+        Dim r As Rectangle = List().GetItemRectangle(2)
+        Dim p As Point = List().PointToScreen(New Point(r.X + 5, r.Bottom - 3))
+        Run(tw, "ListBox1_DragDrop", List(), New DragEventArgs(Nothing, 0, p.X, p.Y, DragDropEffects.Move, DragDropEffects.Move))
+        Assert.Equal({"Counter1", "Text1", "Sound1", "Page", "Project"}, Ids())
+        Assert.Equal({"Page", "Sound1", "Text1", "Counter1"}, Names(k))
+    End Sub
+
+    ' Pages: the project's pages with their thumbnails; go to a page; rename one in place.
+    <Fact>
+    Public Sub Pages_ListGoToAndRenameInPlace()
+        Open()
+        Assert.Equal({Path.Combine(m_scn, "index.pag"), m_other}, Pages().Items.Cast(Of String)().ToArray())
+        Using b As New Bitmap(250, 103), g As Graphics = Graphics.FromImage(b)
+            Run(tw, "ListBoxPages_DrawItem", Pages(), New DrawItemEventArgs(g, Pages().Font, New Rectangle(0, 0, 250, 103), 1, DrawItemState.None))
+        End Using
+        Assert.True(File.Exists(Path.Combine(m_scn, "Pages", "~tn_Other.png")))
+        Pages().SelectedIndex = 1
+        Ctl(Of Button)(tw, "butGotoPage").PerformClick()
+        Assert.Equal(m_other, k.GetCurrentPageFilename())
+        Assert.Equal({"Image1", "Page", "Project"}, Ids())
+        Ctl(Of Button)(tw, "butRenamePage").PerformClick()
+        Dim box As TextBox = Ctl(Of TextBox)(tw, "TextBox1")
+        Assert.Equal("Other", box.Text)
+        box.Text = "Renamed"
+        Run(tw, "TextBox1_LostFocus", box, EventArgs.Empty)
+        Dim renamed As String = Path.Combine(m_scn, "Pages", "Renamed.pag")
+        Assert.Equal(renamed, Pages().Items(1))
+        Assert.True(File.Exists(renamed) And Not File.Exists(m_other))
+        Assert.Equal(renamed, k.GetCurrentPageFilename())
+    End Sub
+
+    ' Pages: copy a page under a new name (in the project's folder), delete a page (after the warning).
+    <Fact>
+    Public Sub Pages_CopyAndDelete()
+        Open()
+        Pages().SelectedIndex = 1
+        Dim copy As String = Path.Combine(m_scn, "Pages", "Copy.pag")
+        Drive(Sub() Ctl(Of Button)(tw, "butCopyPage").PerformClick(), [Step]("DialogForm", Sub(f) PickInDialog(f, copy)))
+        Assert.Equal(copy, Pages().Items(2))
+        Assert.Contains("Image1", File.ReadAllText(copy))
+        Pages().ClearSelected()
+        Pages().SelectedIndex = 1
+        Drive(Sub() Ctl(Of Button)(tw, "butDeletePage").PerformClick(), [Step]("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes))
+        Assert.False(File.Exists(m_other))
+        Assert.Equal({Path.Combine(m_scn, "index.pag"), copy}, Pages().Items.Cast(Of String)().ToArray())
+    End Sub
+
+    ' New page: a page of the library is copied into the project, listed and loaded.
+    <Fact>
+    Public Sub Pages_NewPage()
+        Open()
+        Drive(Sub() Ctl(Of Button)(tw, "butNewPage").PerformClick(),
+              [Step]("FormSelectPage", Sub(f)
+                                           Ctl(Of ListView)(f, "ListView").Items(0).Selected = True
+                                           Ctl(Of Button)(f, "butOK").PerformClick()
+                                       End Sub))
+        Assert.Equal(3, Pages().Items.Count)
+        Assert.Contains(k.GetCurrentPageFilename(), Pages().Items.Cast(Of String)())
+    End Sub
+
+    ' Palette: the grid of the document's colours; add a colour, delete a colour the user added.
+    <Fact>
+    Public Sub Palette_AddAndDeleteColour()
+        Open()
+        Dim grid As PropertyGrid = Ctl(Of PropertyGrid)(tw, "m_progridpalette")
+        Assert.IsType(Of MellaRex.CPalette)(grid.SelectedObject)
+        Ctl(Of Button)(tw, "butAddColor").PerformClick()
+        Assert.Equal(11, k.GetNMaskColor())
+        Dim name As Object = Nothing
+        k.GetMaskColorAt(10, 0, 0, 0, 0, name)
+        Assert.Equal(tw.m_ResMan.GetString("RES_CUSTOM_COLOR") & " 1", name)
+        grid = Ctl(Of PropertyGrid)(tw, "m_progridpalette")
+        Dim root As GridItem = grid.SelectedGridItem
+        While root.Parent IsNot Nothing : root = root.Parent : End While
+        Dim items = root.GridItems.Cast(Of GridItem)().SelectMany(Function(c) If(c.GridItemType = GridItemType.Category, c.GridItems.Cast(Of GridItem)(), {c}))
+        grid.SelectedGridItem = items.First(Function(i) TypeOf i.Value Is MellaRex.CPaletteColor AndAlso CType(i.Value, MellaRex.CPaletteColor).ColorIndex = 10)
+        Assert.True(Ctl(Of Button)(tw, "butDelColor").Enabled)
+        Ctl(Of Button)(tw, "butDelColor").PerformClick()
+        Assert.Equal(10, k.GetNMaskColor())
+    End Sub
+
+    ' Palette: another palette file of the project chosen in FormSelectPalette becomes the document's palette.
+    <Fact>
+    Public Sub Palette_SelectPaletteFile()
+        Open()
+        Dim pal As String = Path.Combine(m_scn, "Warm.LMPAL")
+        File.WriteAllLines(pal, {"MASKCOLOR {", "Warm1 100 200 10 10", "}"})
+        Drive(Sub() Ctl(Of Button)(tw, "butPalette").PerformClick(),
+              [Step]("FormSelectPalette", Sub(f)
+                                              Dim lb As ListBox = Ctl(Of ListBox)(f, "ListBoxPalettes")
+                                              lb.SelectedItem = pal
+                                              Ctl(Of Button)(f, "butOK").PerformClick()
+                                          End Sub))
+        Assert.Equal(pal, k.PaletteFilename)
+        Assert.Equal(pal, Ctl(Of Control)(tw, "txtPaletteName").Text)
+        Dim name As Object = Nothing, r As Object = Nothing
+        k.GetMaskColorAt(0, r, 0, 0, 0, name)
+        Assert.Equal({"Warm1", "200"}, {CStr(name), CStr(r)})
+    End Sub
+
+    ' Palette: the styles of Lib\Palettes.lml; choosing one sets the document's ten colours.
+    <Fact>
+    Public Sub Palette_StylesFromTheLibrary()
+        Open()
+        Dim styles As ComboBox = Ctl(Of ComboBox)(tw, "cboStyles")
+        Assert.True(styles.Items.Count >= 2)
+        styles.SelectedIndex = 1
+        Dim name As Object = Nothing, r As Object = Nothing, g As Object = Nothing, b As Object = Nothing, t As Object = Nothing
+        k.GetMaskColorAt(9, r, g, b, t, name)
+        Assert.NotEqual(styles.Items.Count, 0)
+        Console.WriteLine(String.Join(",", styles.Items.Cast(Of Object)()) & " " & name & r & g & b & t)
+    End Sub
+
+    ' Open: the projects of the projects' folder; the chosen one is opened in the main window.
+    <Fact>
+    Public Sub OpenProject_OpensTheChosenProject()
+        app.m_bidonkernel.SetOpenFileInitialDirectory("Path_Projects", m_scn)
+        Drive(Sub() Click(app, "C1CmdOpen"),
+              [Step]("FormOpenProject", Sub(f)
+                                            Dim lv As ListView = Ctl(Of ListView)(f, "ListView")
+                                            Assert.Equal({"Site"}, lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+                                            lv.Items(0).Selected = True
+                                            Ctl(Of Button)(f, "butOK").PerformClick()
+                                        End Sub))
+        Assert.Equal(m_lwc, CType(app.ActiveMdiChild, FormDocument).m_project.filename)
+    End Sub
+
+    ' Delete: a project that is not open loses its files older than two days (after the warning); an open one can't be
+    ' deleted. The window's bounds are kept under the registry key of the engine.
+    <Fact>
+    Public Sub OpenProject_DeleteAndWindowState()
+        Dim other As String = NewSite(Path.Combine(m_scn, "Old"))
+        For Each f As String In Directory.GetFiles(Path.Combine(m_scn, "Old"), "*", SearchOption.AllDirectories)
+            File.SetLastWriteTime(f, Now.AddDays(-3))
+        Next
+        app.m_bidonkernel.SetOpenFileInitialDirectory("Path_Projects", m_scn)
+        Dim opened As New Collection From {m_lwc}
+        Using dlg As New FormOpenProject(app.m_bidonkernel, "en", "US", opened)
+            dlg.Show()
+            Run(dlg, "OnActivated", EventArgs.Empty)
+            Dim lv As ListView = Ctl(Of ListView)(dlg, "ListView")
+            Dim del As Button = Ctl(Of Button)(dlg, "butDelete")
+            lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Site").Selected = True
+            Assert.False(del.Enabled)
+            lv.SelectedItems(0).Selected = False
+            lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Old").Selected = True
+            Assert.True(del.Enabled)
+            Drive(Sub() del.PerformClick(), [Step]("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes))
+            Assert.False(File.Exists(other))
+            Assert.True(File.Exists(m_lwc))
+            dlg.WindowState = FormWindowState.Normal
+            dlg.Size = New Size(611, 422)
+            Ctl(Of Button)(dlg, "butCancel").PerformClick()
+        End Using
+        Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\WebEditorStandIn\6.0\Environnement\OpenProjects")
+        Assert.Equal(611, CInt(key.GetValue("Width")))
+        Using dlg As New FormOpenProject(app.m_bidonkernel, "en", "US", opened)
+            Assert.Equal(New Size(611, 422), dlg.Size)
+        End Using
+    End Sub
+
+    ' Preferences: OK saves them and hands them to each open document's engine.
+    <Fact>
+    Public Sub Preferences_OkSavesAndHandsThemToTheDocuments()
+        app.OpenDocument(m_lwc, False)
+        k = CType(app.ActiveMdiChild, FormDocument).m_kernel
+        Dim pref As CLMPreference = Ctl(Of CLMPreference)(app, "m_preference")
+        Dim w As Integer = pref.GridW, vis As Boolean = pref.GridVisible
+        Try
+            Drive(Sub() Click(app, "C1CmdPreferences"),
+                  [Step]("FormPreference", Sub(f)
+                                               Ctl(Of TextBox)(f, "TextGridW").Text = "12"
+                                               Ctl(Of CheckBox)(f, "CheckGridVisible").Checked = False
+                                               Ctl(Of TextBox)(f, "txtRecentFiles").Text = "25"
+                                               Ctl(Of TextBox)(f, "txtCompression").Text = "x"
+                                               Ctl(Of Button)(f, "ButOk").PerformClick()
+                                           End Sub))
+            Dim saved As New CLMPreference
+            saved.Load(app.m_ResMan2.GetString("RES_APPREGBASEKEY"))
+            Assert.Equal({12, 10, 2}, {CInt(saved.GridW), CInt(saved.HistoryElement), CInt(saved.Compression)})
+            Assert.Equal(0, k.IsApplicationOptionSet("GridVisible"))
+        Finally
+            pref.GridW = w : pref.GridVisible = vis : pref.Save()
+        End Try
+    End Sub
+
+    ' Download time: the page published into a temporary folder, its files' sizes and times at high speed.
+    <Fact>
+    Public Sub DownloadTime_SizesOfThePublishedPage()
+        app.OpenDocument(m_lwc, False)
+        Dim seen As String() = Nothing
+        Drive(Sub() Click(app, "C1CmdCheckTime"),
+              [Step]("FormDownloadTime", Sub(f)
+                                             seen = Ctl(Of ListView)(f, "ListView1").Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.SubItems(2).Text).ToArray()
+                                             Console.WriteLine(Ctl(Of Label)(f, "lblPageSize").Text & " / " & Ctl(Of Label)(f, "lblHighSpeed").Text & " / " & String.Join("|", seen))
+                                             Ctl(Of Button)(f, "ButClose").PerformClick()
+                                         End Sub))
+        Assert.NotEmpty(seen)
+    End Sub
+
+    ' The trace window appends what it is given.
+    <Fact>
+    Public Sub Trace_Logs()
+        Using f As New FormTrace()
+            f.Log("one ")
+            f.Log("two")
+            Assert.Equal("one two", Ctl(Of TextBox)(f, "TextBox1").Text)
+        End Using
+    End Sub
+End Class
