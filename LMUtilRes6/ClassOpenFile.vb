@@ -10,7 +10,8 @@ Public Class ClassOpenFile
         Using dlg As New OpenFileDialog()
             dlg.Filter = filter & ALL
             dlg.FileName = filename
-            dlg.InitialDirectory = initialDir
+            ' A folder that is gone is skipped, as Windows does (Mono's dialog would refuse the file typed).
+            If IO.Directory.Exists(initialDir) Then dlg.InitialDirectory = initialDir
             dlg.Multiselect = multi
             dlg.CheckFileExists = True
             If dlg.ShowDialog(parent) <> DialogResult.OK Then Return Nothing

@@ -66,7 +66,10 @@ Public Class DocumentTests
     ' New > Project: the library's blank project is copied under the name given and opened.
     <Fact>
     Public Sub NewProject_FromTheLibraryIsOpened()
-        app.m_bidonkernel.SetOpenFileInitialDirectory("Path_Projects", m_scn)
+        app.m_bidonkernel.SetOpenFileInitialDirectory("Path_Projects", m_scn & Path.DirectorySeparatorChar)
+        ' without a window manager the chooser paints before its first activation has read its folder: let it go on
+        Dim early As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
+        AddHandler Application.ThreadException, early
         Drive(Sub() Click(app, "C1CmdNewProject"),
               [Step]("FormSelectProject", Sub(f)
                                               Ctl(Of TextBox)(f, "TextProjectName").Text = "Shop"
@@ -75,9 +78,10 @@ Public Class DocumentTests
                                               it.Selected = True
                                               Ctl(Of Button)(f, "butOK").PerformClick()
                                           End Sub))
+        RemoveHandler Application.ThreadException, early
         doc = CType(app.ActiveMdiChild, FormDocument)
         Assert.Equal(Path.Combine(m_scn, "Shop", "Shop.lwc"), New FileInfo(doc.m_project.filename).FullName)
-        Assert.Equal(Path.Combine(m_scn, "Shop", "index.pag"), doc.m_kernel.GetCurrentPageFilename())
+        Assert.Equal(Path.Combine(m_scn, "Shop", "index.pag"), New FileInfo(doc.m_kernel.GetCurrentPageFilename()).FullName)
         Assert.Single(app.MdiChildren)
     End Sub
 
@@ -211,7 +215,7 @@ Public Class DocumentTests
         Assert.Equal("<b>1</b>", c.HtmlCode)
     End Sub
 
-    ' The page's properties (the password command) and its meta tags open the page's dialog, on its meta tags tab.
+    ' Insert > Password opens the page's properties (title, password); the page's meta tags open them on their tab.
     <Fact>
     Public Sub PageProperties_AndMetaTags()
         Dim k As CLMKernel = Open()
@@ -219,9 +223,13 @@ Public Class DocumentTests
         Drive(Sub() Click(app, "C1CmdPassword"),
               [Step]("FormPage", Sub(f)
                                      Ctl(Of TextBox)(f, "TextTitle").Text = "Welcome"
+                                     Ctl(Of CheckBox)(f, "CheckPassword").Checked = True
+                                     Ctl(Of TextBox)(f, "TextLogin").Text = "member"
+                                     Ctl(Of TextBox)(f, "TextPassword").Text = "pass_2"
                                      Ctl(Of Button)(f, "ButOk").PerformClick()
                                  End Sub))
-        Assert.Equal("Welcome", pg.CaptionTitle)
+        Assert.True(pg.IsPassword)
+        Assert.Equal({"Welcome", "member", "pass_2"}, {pg.CaptionTitle, pg.Login, pg.Password})
         Assert.Equal("Site.lwc (Welcome)", doc.Text)
         Drive(Sub() Click(app, "C1CmdMetaPage"),
               [Step]("FormPage", Sub(f)

@@ -240,10 +240,8 @@ Public Class MainStartTests
         Assert.True(app.m_FormToolbarElements.Visible)
         Dim pref As CLMPreference = Ctl(Of CLMPreference)(app, "m_preference")
         Dim grid As Boolean = Cmd("C1CmdShowGrid").Checked
-        Cmd("C1CmdShowGrid").Checked = Not grid
         Click(app, "C1CmdShowGrid")
         Assert.Equal(If(grid, 0, 1), CInt(pref.GridVisible))
-        Cmd("C1CmdShowGrid").Checked = grid
         Click(app, "C1CmdShowGrid")
         Doc().m_kernel.AddObject("LMCOUN")
         Click(app, "C1CmdRefresh")

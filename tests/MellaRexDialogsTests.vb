@@ -5,7 +5,8 @@ Imports System.Windows.Forms
 Imports LMHypKernelWrp6
 Imports Xunit
 
-' MellaRex's link, anchor, library and mask-colour dialogs, each opened by the code that calls it. The library is
+' MellaRex's link, anchor, library and mask-colour dialogs, each opened by the code that calls it (the parts' own
+' tests cover the other callers). The library is
 ' a few Lib\mxd*.lml files (and their files) put beside the running executable for the test, removed afterwards.
 Public Class MellaRexDialogsTests
     Implements IDisposable
@@ -23,8 +24,6 @@ Public Class MellaRexDialogsTests
             Using b As New Bitmap(12, 8) : b.Save(Path.Combine(files, n & ".bmp")) : End Using
         Next
         File.WriteAllText(Path.Combine(files, "tick.wav"), "RIFF")
-        File.WriteAllText(Path.Combine(files, "intro.swf"), "FWS")
-        File.WriteAllText(Path.Combine(files, "spin.avi"), "RIFF")
         Dim t As New CLMKernel()
         t.AddObject("LMTXT")
         t.SavePage(Path.Combine(files, "home.pag"))
@@ -33,8 +32,6 @@ Public Class MellaRexDialogsTests
             "MASKS {", "GlobalColor1 " & r & "m1.bmp", "GlobalColor2 Value:128", "}", "}")
         Lml("snd", "Sounds", "Tick", "NULL", r & "tick.wav", "}")
         Lml("pag", "Pages", "Home", r & "thumb.bmp", r & "home.pag", "}")
-        Lml("fla", "Flashs", "Intro", "NULL", r & "intro.swf", "}")
-        Lml("ani", "Anims", "Spin", "NULL", r & "spin.avi", "}")
         ' the project: Pages\Home.pag (being edited, with Text1) and Pages\Other.pag (with Image1)
         Dim pages As String = Path.Combine(m_scn, "Pages")
         Directory.CreateDirectory(pages)
@@ -128,39 +125,20 @@ Public Class MellaRexDialogsTests
         Assert.Equal(Path.Combine(m_lib, m_id, "tick.wav"), pr.SoundFilename)
     End Sub
 
-    ' FormSelectPage (New page): the library page is copied into the project's Pages folder under the proposed name,
-    ' with its thumbnail, and the program then loads it.
+    ' FormSelectPage (New page): the name proposed is the first PageN not in the project; the library page is copied
+    ' there with its thumbnail.
     <Fact>
-    Public Sub PageLibrary_NewPage_IsCopiedIntoTheProjectAndLoads()
+    Public Sub PageLibrary_NewPage_TakesTheFirstFreeNameAndTheThumbnail()
+        File.WriteAllText(Path.Combine(m_scn, "Pages", "Page1.pag"), "")
         Dim pagename As String = Nothing
         Drive(Sub() Assert.True(New MellaRex.Util().GetNewPageFromLibrairie(k, pagename)),
               [Step]("FormSelectPage", Sub(f)
-                                           Assert.Equal("Page1", Ctl(Of TextBox)(f, "TextPageName").Text)
+                                           Assert.Equal("Page2", Ctl(Of TextBox)(f, "TextPageName").Text)
                                            PickIn(f, "Home")
                                        End Sub))
-        Assert.Equal(Path.Combine(m_scn, "Pages", "Page1.pag"), pagename)
-        Assert.True(File.Exists(Path.Combine(m_scn, "Pages", "~tn_Page1.gif")))
-        k.LoadPage(pagename)
-        Dim names As Object = Nothing
-        k.GetListObjectName(names)
-        Assert.Contains("Text1", CType(names, String()))
-    End Sub
-
-    <Fact>
-    Public Sub FlashLibrary_FlashEditor_SetsTheMovie()
-        Dim fl As Object = Edited(k.AddObject("LMFLASH"))
-        Drive(Sub() Call New LMWebCreatorFlashRes6.COpenLibrairieEditor().EditValue(New GridHost With {.Inst = fl}, Nothing, Nothing),
-              Pick("FormSelectFlash", "Intro"))
-        Assert.Equal(Path.Combine(m_lib, m_id, "intro.swf"), CStr(fl.m_object.Filename))
-    End Sub
-
-    ' FormSelectAnim on its own (its caller, the animation part, is not built yet).
-    <Fact>
-    Public Sub AnimLibrary_GivesTheAnimationFile()
-        Using f As New MellaRex.FormSelectAnim(k)
-            Drive(Sub() f.ShowDialog(), Pick("FormSelectAnim", "Spin"))
-            Assert.Equal(Path.Combine(m_lib, m_id, "spin.avi"), f.AnimSelect.Filename)
-        End Using
+        Assert.Equal(Path.Combine(m_scn, "Pages", "Page2.pag"), pagename)
+        Assert.Equal(File.ReadAllText(Path.Combine(m_lib, m_id, "home.pag")), File.ReadAllText(pagename))
+        Assert.True(File.Exists(Path.Combine(m_scn, "Pages", "~tn_Page2.gif")))
     End Sub
 
     ' FormBranch and FormAnchorPageChooser, from the grid's link editor: an anchor on another page gives that page as
@@ -209,27 +187,25 @@ Public Class MellaRexDialogsTests
         Assert.False(ok)
     End Sub
 
-    ' UCClolorChooser, from a button's mask-colour editor: it shows the two mask colours and OK recolours the masks.
+    ' UCClolorChooser, from a button's mask-colour editor: with one mask only the first colour can be chosen.
     <Fact>
-    Public Sub MaskColours_ButtonEditor_ShowsAndSetsBothColours()
+    Public Sub MaskColours_ButtonWithOneMask_OnlyTheFirstColourIsChosen()
         Dim p As Object = Edited(k.AddObject("LMBUT"))
         Dim b As LMHypButtonWrp6.CLMButton = p.m_object
-        b.AddMask(0, "a.bmp", "GlobalColor1")
-        b.AddMask(0, "b.bmp", "GlobalColor2")
+        b.AddMask(0, "a.bmp", "GlobalColor2")
         Dim host As New GridHost With {.Inst = p}
         host.OnShow = Function(f)
                           Dim c As MellaRex.UCClolorChooser = CType(f, MellaRex.UCClolorChooser)
-                          Assert.Equal({"GlobalColor1", "GlobalColor2"}, {c.UcLibColorCombo1.Couleur, c.UcLibColorCombo2.Couleur})
+                          Assert.Equal("GlobalColor2", c.UcLibColorCombo1.Couleur)
+                          Assert.False(c.UcLibColorCombo2.Enabled)
                           c.UcLibColorCombo1.Couleur = "GlobalColor3"
-                          c.UcLibColorCombo2.Couleur = "ARGB:FF102030"
                           Run(f, "butOK_Click", Nothing, EventArgs.Empty)
                           Return f.DialogResult
                       End Function
         Call New MelvaTor.CChooseColorUnPressEditor().EditValue(host, host, Nothing)
-        Dim fn As String = "", col As String = ""
+        Dim n As Integer, fn As String = "", col As String = ""
+        b.GetNMasks(0, n)
         b.GetMask(0, 0, fn, col)
-        Assert.Equal({"a.bmp", "GlobalColor3"}, {fn, col})
-        b.GetMask(0, 1, fn, col)
-        Assert.Equal({"b.bmp", "ARGB:FF102030"}, {fn, col})
+        Assert.Equal({"1", "a.bmp", "GlobalColor3"}, {CStr(n), fn, col})
     End Sub
 End Class

@@ -189,9 +189,9 @@ Public Class MellaRexTests
         Dim pag As String = Path.Combine(m_scn, "home.pag")
         File.WriteAllText(doc, "x")
         File.WriteAllText(pag, "x")
-        Drive(Sub() Click(tab, "butFile"), [Step]("DialogForm", Sub(f) PickInDialog(f, doc)))
+        Drive(Sub() Click(tab, "butFile"), [Step]("DialogForm", Sub(f) f.BeginInvoke(New MethodInvoker(Sub() PickInDialog(f, doc)))))
         Assert.Equal(doc, br.LinkTo)
-        Drive(Sub() Click(tab, "butFile"), [Step]("DialogForm", Sub(f) PickInDialog(f, pag)), Answer("MessageBoxForm", "OK"))
+        Drive(Sub() Click(tab, "butFile"), [Step]("DialogForm", Sub(f) f.BeginInvoke(New MethodInvoker(Sub() PickInDialog(f, pag)))), Answer("MessageBoxForm", "OK"))
         Assert.Equal(doc, br.LinkTo)
     End Sub
 
@@ -207,8 +207,10 @@ Public Class MellaRexTests
         other.ScnPath = m_scn
         other.SavePage(about)
         Drive(Sub() Click(tab, "butPage"), [Step]("FormPageChooser", Sub(f)
-                                                                         Dim lv As ListView = Ctl(Of ListView)(Ctl(Of Object)(f, "UcPageSelection1"), "ListView")
-                                                                         Dim it As ListViewItem = lv.Items.Cast(Of ListViewItem)().First(Function(i) CStr(i.Tag) = about)
+                                                                         Dim ps As Object = Ctl(Of Object)(f, "UcPageSelection1")
+                                                                         Dim lv As ListView = Ctl(Of ListView)(ps, "ListView")
+                                                                         Dim it As ListViewItem = lv.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) CStr(i.Tag) = about)
+                                                                         Assert.True(it IsNot Nothing, "folders listed: " & String.Join("|", Ctl(Of ComboBox)(ps, "ComboBoxFolder").Items.Cast(Of Object)()))
                                                                          lv.FocusedItem = it
                                                                          it.Selected = True
                                                                          Click(f, "butOK")
@@ -273,7 +275,7 @@ Public Class MellaRexTests
         Dim outside As String = Path.Combine(m_scn, "out")
         Directory.CreateDirectory(outside)
         File.Copy(blue, Path.Combine(outside, "Sea.LMPAL"))
-        Drive(Sub() Click(f, "butImport"), [Step]("DialogForm", Sub(d) PickInDialog(d, Path.Combine(outside, "Sea.LMPAL"))))
+        Drive(Sub() Click(f, "butImport"), [Step]("DialogForm", Sub(d) d.BeginInvoke(New MethodInvoker(Sub() PickInDialog(d, Path.Combine(outside, "Sea.LMPAL"))))))
         Assert.True(File.Exists(Path.Combine(m_scn, "Sea.LMPAL")))
         Assert.Equal(2, lb.Items.Count)
         f.Dispose()
@@ -467,7 +469,7 @@ Public Class MellaRexTests
         File.WriteAllText(png, "x")
         Dim ofile As New MellaRex.ClassOpenFile With {.m_kernel = k}
         Dim got As String = Nothing
-        Drive(Sub() got = ofile.GetImageFile(Nothing, "", True), [Step]("DialogForm", Sub(f) PickInDialog(f, png)))
+        Drive(Sub() got = ofile.GetImageFile(Nothing, "", True), [Step]("DialogForm", Sub(f) f.BeginInvoke(New MethodInvoker(Sub() PickInDialog(f, png)))))
         Assert.Equal(png, got)
         Dim remembered As String = Nothing
         k.GetOpenFileInitialDirectory("Path_Images", remembered)

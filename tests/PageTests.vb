@@ -284,10 +284,11 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub Dialog_BackgroundFromTheLibraryWithMasks_IsRegenerated_AndFromFile()
+    Public Sub Dialog_BackgroundFromTheLibraryWithMasksIsRegenerated_FromFile_MaskColourFromItsCombo()
         Dim k As New CLMKernel()
         Dim pg As CLMPage = k.GetObjectFromName(CLMKernel.PageName)
         Dim src As String = Bmp("dsrc.bmp", Color.Black), m As String = Bmp("dm.bmp", Color.White), tile As String = Bmp("dtile.bmp", Color.Green)
+        k.SetOpenFileInitialDirectory("Path_Images", tile)
         Drive(Sub() k.PageModifyClick(),
               [Step]("FormPage", Sub(f)
                                      Assert.False(Ctl(Of Control)(f, "UcLibColorCombo1").Visible)
@@ -298,13 +299,10 @@ Public Class PageTests
               PickImage(src, m, "GlobalSelect"),
               [Step]("FormPage", Sub(f)
                                      Dim gen As String = pg.BackgroundFile
-                                     Assert.True(File.Exists(gen))
                                      Assert.Equal(gen, Ctl(Of Control)(f, "LmBackgroundFile").Text)
                                      Using b As New Bitmap(gen)
                                          Assert.Equal(Color.FromArgb(&HCC, 0, 0).ToArgb(), b.GetPixel(1, 1).ToArgb())
                                      End Using
-                                     Assert.True(Ctl(Of Control)(f, "UcLibColorCombo1").Visible)
-                                     Assert.False(Ctl(Of Control)(f, "UcLibColorCombo2").Visible)
                                      f.BeginInvoke(New Action(Sub() Ctl(Of Button)(f, "butFNSelUp").PerformClick()))
                                  End Sub),
               [Step]("DialogForm", Sub(f) PickInDialog(f, tile)),
@@ -314,6 +312,19 @@ Public Class PageTests
                                  End Sub))
         Assert.Equal(tile, pg.BackgroundFile)
         Assert.True(pg.BackgroundFileFlag)
+        Drive(Sub() k.PageModifyClick(),
+              [Step]("FormPage", Sub(f)
+                                     Dim c1 As MellaRex.UCLibColorCombo = Ctl(Of MellaRex.UCLibColorCombo)(f, "UcLibColorCombo1")
+                                     Assert.True(c1.Visible)
+                                     Assert.False(Ctl(Of Control)(f, "UcLibColorCombo2").Visible)
+                                     Assert.Equal("GlobalSelect", c1.Couleur)
+                                     c1.Couleur = "ARGB:FF00FF00"
+                                     Run(c1, "TextBoxTrans_LostFocus", Nothing, EventArgs.Empty)
+                                     Run(f, "ProcessDialogKey", Keys.Escape)
+                                 End Sub))
+        Dim mf As String = "", mc As String = ""
+        pg.GetMask(0, mf, mc)
+        Assert.Equal({m, "ARGB:FF00FF00"}, {mf, mc})
     End Sub
 
     <Fact>

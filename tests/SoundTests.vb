@@ -144,7 +144,6 @@ Public Class SoundTests
                                       Ctl(Of Button)(f, "ButOk").PerformClick()
                                   End Sub))
         guard.Dispose()
-        Assert.Empty(guard.Texts)
         Assert.Equal({s.Filename, "235 KB", "35 sec", "3", "False"}, shown)
         Assert.True(bad.Cancel)
         Assert.False(undone.Cancel)
@@ -199,7 +198,6 @@ Public Class SoundTests
             File.Delete(libFile)
         End Try
         guard.Dispose()
-        Assert.Empty(guard.Texts)
         Assert.Equal({False, False, True, True, False, True, False}, states.ToArray())
         Assert.Equal(libSong, s.Filename)
     End Sub

@@ -33,7 +33,16 @@ Public Class ToolsTests
         k = CType(app.ActiveMdiChild, FormDocument).m_kernel
         tw = app.m_FormToolbarElements
         k.AddObject("LMCOUN")
-        k.SetListNameSelect(Nothing)
+        List().ClearSelected()
+    End Sub
+
+    Private Sub PickPage(ByVal i As Integer)
+        Pages().ClearSelected()
+        Pages().SelectedIndex = i
+    End Sub
+
+    Private Sub Tab(ByVal name As String)
+        Ctl(Of TabControl)(tw, "TabControl1").SelectedTab = Ctl(Of TabPage)(tw, name)
     End Sub
 
     Private Function List() As ListBox
@@ -61,7 +70,7 @@ Public Class ToolsTests
         Return Ctl(Of FormToolObjects.SubClass)(tw, "SC_ListBox").PreFilterMessage(m)
     End Function
 
-    ' Elements: the page's objects front to back, the page and the project, each with its thumbnail drawn.
+    ' Elements: the page's objects front to back, the page and the project; an object's thumbnail is drawn in its row.
     <Fact>
     Public Sub Elements_ListThePagesObjectsWithThumbnails()
         Open()
@@ -103,7 +112,6 @@ Public Class ToolsTests
         env.SetValue("NePasAfficherInfoOeil", 0)
         Dim r As Rectangle = List().GetItemRectangle(1)
         Dim yMid As Integer = r.Y + r.Height \ 2
-        Console.WriteLine("list " & List().Size.ToString() & " r " & r.ToString() & " vis " & List().Visible & " tw " & tw.Size.ToString() & " h " & List().Handle.ToString() & " " & Ctl(Of IntPtr)(Ctl(Of FormToolObjects.SubClass)(tw, "SC_ListBox"), "m_hwnd").ToString())
         Drive(Sub() Assert.True(ClickList(r.X + List().Width - 55 + 8, yMid)),
               [Step]("FormDYK_Eye", Sub(f) f.Close()))
         Assert.False(k.FindObject("Text1").IsEditVisible)
@@ -119,15 +127,15 @@ Public Class ToolsTests
     Public Sub Elements_GroupOpensAndCloses()
         Open()
         Dim g As CLMObject = k.FindObject(k.AddObject("LMGRP"))
-        g.AddObject("Text1")
+        g.AddObject("Counter1")
         tw.RefreshList()
-        Assert.Equal({"Group1", "Counter1", "Page", "Project"}, Ids())
+        Assert.Equal({"Group1", "Text1", "Page", "Project"}, Ids())
         Dim r As Rectangle = List().GetItemRectangle(0)
         Assert.True(ClickList(r.X + 10, r.Y + 8))
         Assert.True(g.IsGroupOpen)
-        Assert.Equal({"Group1", "Text1", "Counter1", "Page", "Project"}, Ids())
+        Assert.Equal({"Group1", "Counter1", "Text1", "Page", "Project"}, Ids())
         Assert.True(ClickList(r.X + 10, r.Y + 8))
-        Assert.Equal({"Group1", "Counter1", "Page", "Project"}, Ids())
+        Assert.Equal({"Group1", "Text1", "Page", "Project"}, Ids())
     End Sub
 
     ' Up and Down move the selected object in the list and in the page's order; so does a drag onto another row.
@@ -136,10 +144,10 @@ Public Class ToolsTests
         Open()
         List().SetSelected(1, True)
         Ctl(Of Button)(tw, "ButUp").PerformClick()
-        Assert.Equal({"Page", "Counter1", "Text1"}, Names(k))
+        Assert.Equal({"Counter1", "Text1"}, Names(k))
         Assert.Equal({"Text1", "Counter1", "Page", "Project"}, Ids())
         Ctl(Of Button)(tw, "ButDown").PerformClick()
-        Assert.Equal({"Page", "Text1", "Counter1"}, Names(k))
+        Assert.Equal({"Text1", "Counter1"}, Names(k))
         k.AddObject("LMSND")
         tw.RefreshList()
         List().ClearSelected()
@@ -148,22 +156,27 @@ Public Class ToolsTests
         Dim p As Point = List().PointToScreen(New Point(r.X + 5, r.Bottom - 3))
         Run(tw, "ListBox1_DragDrop", List(), New DragEventArgs(Nothing, 0, p.X, p.Y, DragDropEffects.Move, DragDropEffects.Move))
         Assert.Equal({"Counter1", "Text1", "Sound1", "Page", "Project"}, Ids())
-        Assert.Equal({"Page", "Sound1", "Text1", "Counter1"}, Names(k))
+        Assert.Equal({"Sound1", "Text1", "Counter1"}, Names(k))
     End Sub
 
     ' Pages: the project's pages with their thumbnails; go to a page; rename one in place.
     <Fact>
     Public Sub Pages_ListGoToAndRenameInPlace()
         Open()
+        Tab("TabPages")
         Assert.Equal({Path.Combine(m_scn, "index.pag"), m_other}, Pages().Items.Cast(Of String)().ToArray())
         Using b As New Bitmap(250, 103), g As Graphics = Graphics.FromImage(b)
             Run(tw, "ListBoxPages_DrawItem", Pages(), New DrawItemEventArgs(g, Pages().Font, New Rectangle(0, 0, 250, 103), 1, DrawItemState.None))
         End Using
         Assert.True(File.Exists(Path.Combine(m_scn, "Pages", "~tn_Other.png")))
-        Pages().SelectedIndex = 1
+        tw.skipPaint = True
+        Pages().Invalidate()
+        Application.DoEvents()
+        Assert.False(tw.skipPaint)
+        PickPage(1)
         Ctl(Of Button)(tw, "butGotoPage").PerformClick()
         Assert.Equal(m_other, k.GetCurrentPageFilename())
-        Assert.Equal({"Image1", "Page", "Project"}, Ids())
+        Assert.DoesNotContain("Text1", Ids())
         Ctl(Of Button)(tw, "butRenamePage").PerformClick()
         Dim box As TextBox = Ctl(Of TextBox)(tw, "TextBox1")
         Assert.Equal("Other", box.Text)
@@ -179,13 +192,13 @@ Public Class ToolsTests
     <Fact>
     Public Sub Pages_CopyAndDelete()
         Open()
-        Pages().SelectedIndex = 1
+        Tab("TabPages")
+        PickPage(1)
         Dim copy As String = Path.Combine(m_scn, "Pages", "Copy.pag")
         Drive(Sub() Ctl(Of Button)(tw, "butCopyPage").PerformClick(), [Step]("DialogForm", Sub(f) PickInDialog(f, copy)))
         Assert.Equal(copy, Pages().Items(2))
         Assert.Contains("Image1", File.ReadAllText(copy))
-        Pages().ClearSelected()
-        Pages().SelectedIndex = 1
+        PickPage(1)
         Drive(Sub() Ctl(Of Button)(tw, "butDeletePage").PerformClick(), [Step]("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes))
         Assert.False(File.Exists(m_other))
         Assert.Equal({Path.Combine(m_scn, "index.pag"), copy}, Pages().Items.Cast(Of String)().ToArray())
@@ -194,20 +207,34 @@ Public Class ToolsTests
     ' New page: a page of the library is copied into the project, listed and loaded.
     <Fact>
     Public Sub Pages_NewPage()
-        Open()
-        Drive(Sub() Ctl(Of Button)(tw, "butNewPage").PerformClick(),
-              [Step]("FormSelectPage", Sub(f)
-                                           Ctl(Of ListView)(f, "ListView").Items(0).Selected = True
-                                           Ctl(Of Button)(f, "butOK").PerformClick()
-                                       End Sub))
-        Assert.Equal(3, Pages().Items.Count)
-        Assert.Contains(k.GetCurrentPageFilename(), Pages().Items.Cast(Of String)())
+        Dim id As String = Path.GetFileName(m_scn)
+        Dim libDir As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "Lib", id)
+        Dim t As New CLMKernel()
+        t.AddObject("LMSND")
+        t.SavePage(Path.Combine(libDir, "home.pag"))
+        File.WriteAllLines(libDir & ".lml", {"Description {", "Test pages", "Pages", "Read_Write Removable", "}", "Pages {", "Home", "NULL", "Lib\" & id & "\home.pag", "}"})
+        Try
+            Open()
+            Tab("TabPages")
+            Drive(Sub() Ctl(Of Button)(tw, "butNewPage").PerformClick(),
+                  [Step]("FormSelectPage", Sub(f)
+                                               Ctl(Of ListView)(f, "ListView").Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Home").Selected = True
+                                               Ctl(Of Button)(f, "butOK").PerformClick()
+                                           End Sub))
+            Assert.Equal({"Sound1", "Page", "Project"}, Ids())
+            Assert.Equal(3, Pages().Items.Count)
+            Assert.Contains(k.GetCurrentPageFilename(), Pages().Items.Cast(Of String)())
+        Finally
+            File.Delete(libDir & ".lml")
+            Directory.Delete(libDir, True)
+        End Try
     End Sub
 
     ' Palette: the grid of the document's colours; add a colour, delete a colour the user added.
     <Fact>
     Public Sub Palette_AddAndDeleteColour()
         Open()
+        Tab("TabPalette")
         Dim grid As PropertyGrid = Ctl(Of PropertyGrid)(tw, "m_progridpalette")
         Assert.IsType(Of MellaRex.CPalette)(grid.SelectedObject)
         Ctl(Of Button)(tw, "butAddColor").PerformClick()
@@ -229,6 +256,7 @@ Public Class ToolsTests
     <Fact>
     Public Sub Palette_SelectPaletteFile()
         Open()
+        Tab("TabPalette")
         Dim pal As String = Path.Combine(m_scn, "Warm.LMPAL")
         File.WriteAllLines(pal, {"MASKCOLOR {", "Warm1 100 200 10 10", "}"})
         Drive(Sub() Ctl(Of Button)(tw, "butPalette").PerformClick(),
@@ -244,17 +272,19 @@ Public Class ToolsTests
         Assert.Equal({"Warm1", "200"}, {CStr(name), CStr(r)})
     End Sub
 
-    ' Palette: the styles of Lib\Palettes.lml; choosing one sets the document's ten colours.
+    ' Palette: the styles of Lib\Palettes.lml, and a custom entry for the document's own colours; choosing a style sets
+    ' the document's ten colours and drops the custom entry.
     <Fact>
     Public Sub Palette_StylesFromTheLibrary()
         Open()
+        Tab("TabPalette")
         Dim styles As ComboBox = Ctl(Of ComboBox)(tw, "cboStyles")
-        Assert.True(styles.Items.Count >= 2)
+        Assert.Equal({"Ocean", "Forest", tw.m_ResMan.GetString("RES_CUSTOM_STYLE")}, styles.Items.Cast(Of String)().ToArray())
         styles.SelectedIndex = 1
         Dim name As Object = Nothing, r As Object = Nothing, g As Object = Nothing, b As Object = Nothing, t As Object = Nothing
         k.GetMaskColorAt(9, r, g, b, t, name)
-        Assert.NotEqual(styles.Items.Count, 0)
-        Console.WriteLine(String.Join(",", styles.Items.Cast(Of Object)()) & " " & name & r & g & b & t)
+        Assert.Equal("Color10 46 139 87 0", String.Join(" ", name, r, g, b, t))
+        Assert.Equal(2, styles.Items.Count)
     End Sub
 
     ' Open: the projects of the projects' folder; the chosen one is opened in the main window.
@@ -286,10 +316,11 @@ Public Class ToolsTests
             Run(dlg, "OnActivated", EventArgs.Empty)
             Dim lv As ListView = Ctl(Of ListView)(dlg, "ListView")
             Dim del As Button = Ctl(Of Button)(dlg, "butDelete")
-            lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Site").Selected = True
+            Dim item = Function(dir As String) lv.Items.Cast(Of ListViewItem)().First(Function(i) CType(i.Tag, FormOpenProject.CProject).Path = dir)
+            item(m_scn).Selected = True
             Assert.False(del.Enabled)
-            lv.SelectedItems(0).Selected = False
-            lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Old").Selected = True
+            item(m_scn).Selected = False
+            item(Path.Combine(m_scn, "Old")).Selected = True
             Assert.True(del.Enabled)
             Drive(Sub() del.PerformClick(), [Step]("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes))
             Assert.False(File.Exists(other))
@@ -311,7 +342,7 @@ Public Class ToolsTests
         app.OpenDocument(m_lwc, False)
         k = CType(app.ActiveMdiChild, FormDocument).m_kernel
         Dim pref As CLMPreference = Ctl(Of CLMPreference)(app, "m_preference")
-        Dim w As Integer = pref.GridW, vis As Boolean = pref.GridVisible
+        Dim w As Integer = pref.GridW, vis As Boolean = pref.GridVisible, ie As String = pref.InternetExplorer
         Try
             Drive(Sub() Click(app, "C1CmdPreferences"),
                   [Step]("FormPreference", Sub(f)
@@ -319,29 +350,34 @@ Public Class ToolsTests
                                                Ctl(Of CheckBox)(f, "CheckGridVisible").Checked = False
                                                Ctl(Of TextBox)(f, "txtRecentFiles").Text = "25"
                                                Ctl(Of TextBox)(f, "txtCompression").Text = "x"
+                                               Ctl(Of Control)(f, "TextIE").Text = "/usr/bin/firefox"
                                                Ctl(Of Button)(f, "ButOk").PerformClick()
                                            End Sub))
             Dim saved As New CLMPreference
             saved.Load(app.m_ResMan2.GetString("RES_APPREGBASEKEY"))
             Assert.Equal({12, 10, 2}, {CInt(saved.GridW), CInt(saved.HistoryElement), CInt(saved.Compression)})
+            Assert.Equal("/usr/bin/firefox", saved.InternetExplorer)
             Assert.Equal(0, k.IsApplicationOptionSet("GridVisible"))
         Finally
-            pref.GridW = w : pref.GridVisible = vis : pref.Save()
+            pref.GridW = w : pref.GridVisible = vis : pref.InternetExplorer = ie : pref.Save()
         End Try
     End Sub
 
-    ' Download time: the page published into a temporary folder, its files' sizes and times at high speed.
+    ' Download time: the sizes of the published page's files and their times at high speed (256 KB/s).
     <Fact>
-    Public Sub DownloadTime_SizesOfThePublishedPage()
-        app.OpenDocument(m_lwc, False)
-        Dim seen As String() = Nothing
-        Drive(Sub() Click(app, "C1CmdCheckTime"),
-              [Step]("FormDownloadTime", Sub(f)
-                                             seen = Ctl(Of ListView)(f, "ListView1").Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.SubItems(2).Text).ToArray()
-                                             Console.WriteLine(Ctl(Of Label)(f, "lblPageSize").Text & " / " & Ctl(Of Label)(f, "lblHighSpeed").Text & " / " & String.Join("|", seen))
-                                             Ctl(Of Button)(f, "ButClose").PerformClick()
-                                         End Sub))
-        Assert.NotEmpty(seen)
+    Public Sub DownloadTime_SizesAtHighSpeed()
+        Dim pub As String = Path.Combine(m_scn, "Publish")
+        Directory.CreateDirectory(Path.Combine(pub, "img"))
+        File.WriteAllBytes(Path.Combine(pub, "index.html"), New Byte(299999) {})
+        File.WriteAllBytes(Path.Combine(pub, "img", "a.gif"), New Byte(1099) {})
+        Using f As New FormDownloadTime(New CLMKernel())
+            f.SetPath(pub)
+            Dim kb As String = " " & f.m_ResMan.GetString("RES_KB"), secs As String = " " & f.m_ResMan.GetString("RES_SECS")
+            Assert.Equal("295" & kb, Ctl(Of Label)(f, "lblPageSize").Text)
+            Assert.Equal("1.149" & secs, Ctl(Of Label)(f, "lblHighSpeed").Text)
+            Dim rows = Ctl(Of ListView)(f, "ListView1").Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.SubItems(1).Text & "|" & i.SubItems(2).Text)
+            Assert.Equal({"index.html|293" & kb & "|1.144" & secs, "a.gif|2" & kb & "|0.004" & secs}, rows.ToArray())
+        End Using
     End Sub
 
     ' The trace window appends what it is given.

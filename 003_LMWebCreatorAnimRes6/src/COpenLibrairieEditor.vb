@@ -53,25 +53,22 @@ Public Class COpenLibrairieEditor
         End If
 
 
-        ' This sets the filename only on the first object's COM object. Every selected object then
-        ' gets it through AnimationFilename below.
-        l_comclass.Filename = l_dialog.AnimSelect.Filename
+        ' Every selected object gets the file through AnimationFilename below, which records the
+        ' old name for undo.
+        l_FileName = l_dialog.AnimSelect.Filename
 
         ' OK converts to True, and any other result has already returned, so this branch always
         ' runs here.
         If CType(l_result, System.Boolean) Then
 
-            ' get movie filename
-            l_FileName = l_comclass.Filename
-
             If (l_comclass.IsQuicktimeAvailable()) Then
                 ' work out the extension and set the technology
                 ' accordingly
-                l_index = InStrRev(l_comclass.Filename, ".")
+                l_index = InStrRev(l_FileName, ".")
                 ' Worked example: for "clip.mov", InStrRev gives 5, so Mid reads 3 characters from
                 ' position 6 and returns "mov". With no dot the index is 0, so the whole name is
                 ' taken.
-                l_extension = Mid(l_comclass.Filename, l_index + 1, Len(l_comclass.Filename) - l_index)
+                l_extension = Mid(l_FileName, l_index + 1, Len(l_FileName) - l_index)
                 l_ext = CType(l_extension, String)
                 Select Case UCase(l_ext)
                     ' MOV and FLC take the second entry of m_TechnoChoice; every other extension

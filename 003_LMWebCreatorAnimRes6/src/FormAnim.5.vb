@@ -421,6 +421,94 @@ ErrHandler:
 		CheckImageButtonStates()
 	End Sub
 	
+	Private Sub butAddImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butAddImage.Click
+		Dim FirstTime As Boolean = (lbImages.Items.Count = 0)
+		Dim filename() As String = OpenFile.GetImageFiles(Me, "", True, True)
+		If filename Is Nothing Then Exit Sub
+		' As in UCAnimationsEditor: read from last to first, and the last item added is selected.
+		Dim i As Integer
+		For i = UBound(filename) To 0 Step -1
+			lbImages.Items.Add(New Node(filename(i)))
+		Next i
+		lbImages.SelectedIndex = lbImages.Items.Count - 1
+		ImagesToAnim()
+		If FirstTime Then
+			UpdateSizeTabGeneral()
+		End If
+	End Sub
+	
+	Private Sub butDelImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butDelImage.Click
+		Dim index As Integer = lbImages.SelectedIndex
+		If index < 0 Then Exit Sub
+		lbImages.Items.RemoveAt(index)
+		If index < lbImages.Items.Count Then
+			lbImages.SelectedIndex = index
+		ElseIf lbImages.Items.Count > 0 Then
+			lbImages.SelectedIndex = index - 1
+		End If
+		ImagesToAnim()
+	End Sub
+	
+	Private Sub butMoveUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butMoveUp.Click
+		MoveImage(-1)
+	End Sub
+	
+	Private Sub butMoveDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butMoveDown.Click
+		MoveImage(1)
+	End Sub
+	
+	Private Sub MoveImage(ByVal offset As Integer)
+		Dim index As Integer = lbImages.SelectedIndex
+		If index < 0 Or index + offset < 0 Or index + offset >= lbImages.Items.Count Then Exit Sub
+		Dim MyNode As Object = lbImages.Items(index)
+		lbImages.Items.RemoveAt(index)
+		lbImages.Items.Insert(index + offset, MyNode)
+		lbImages.SelectedIndex = index + offset
+		ImagesToAnim()
+	End Sub
+	
+	' The list as shown is the animation's image series.
+	Private Sub ImagesToAnim()
+		Dim files(lbImages.Items.Count - 1) As String
+		Dim n As Integer
+		For n = 0 To lbImages.Items.Count - 1
+			files(n) = CType(lbImages.Items(n), Node).LongName
+		Next n
+		m_anim.ListAnimFilenames = files
+		CheckImageButtonStates()
+		ShowInfoTimeAndSize()
+		UpdatePreview()
+	End Sub
+	
+	Protected Overrides Sub OnActivated(ByVal e As System.EventArgs)
+		MyBase.OnActivated(e)
+		If m_blnInitDone Then Exit Sub
+		
+		m_title = Me.Text
+		SetTitle()
+		
+		m_anim.GetKernel(m_kernel)
+		OpenFile.m_kernel = m_kernel
+		
+		FillGeneralTab()
+		FillActionTab()
+		' Before FillBranchTab, which enables the loop count from chkLoop.
+		FillAnimationTab()
+		FillBranchTab()
+		
+		' The preview window exists while chkPreview is checked.
+		If chkPreview.Checked Then
+			m_anim.CreatePreviewWindow((panPreview.Handle))
+		End If
+		
+		m_blnInitDone = True
+		UpdatePreview()
+	End Sub
+	
+	Private Sub FormAnim_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+		RemoveHandler LmTabGeneral1.ObjectNameChanged, AddressOf SetTitle
+	End Sub
+	
 	Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
 		If (Not m_blnInitDone) Then Exit Sub
 		If TabControl1.TabPages.Item(TabControl1.SelectedIndex) Is TabAction Then

@@ -95,7 +95,7 @@ Partial Public Class FormAnim
     Public lang As String
     Public slang As String
     Private m_blnInitDone As Boolean = False
-    Private OpenFile As New ClassOpenFile
+    Private OpenFile As New MellaRex.ClassOpenFile
 
     ''' <summary>
     ''' Strings are looked up under the base name "LMWebCreatorAnimRes6.strings" in this form's

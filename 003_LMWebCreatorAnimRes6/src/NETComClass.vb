@@ -221,7 +221,7 @@ Imports System.Resources
                    l = Value
                    Dim objectname As String
                    objectname = m_object.ObjectName
-                   m_kernel.PushUndoPropertyLong(objectname, "FramesBySec", m_object.FramesBySec)
+                   m_kernel.PushUndoPropertyDouble(objectname, "FramesBySec", m_object.FramesBySec)
                    ' Zero seconds per image is stored as 1 frame per second. Otherwise the
                    ' reciprocal is stored, e.g. 0.5 seconds gives 2.
                    If l = 0 Then
@@ -273,6 +273,15 @@ Imports System.Resources
                Return strret
            End Get
            Set(ByVal Value As String)
+               Dim anim As LMHypAnimWRP6.CLMAnim
+               anim = m_object
+               m_kernel.PushUndoModifyObject(anim)
+               If Value = "" Then
+                   anim.ListAnimFilenames = New String() {}
+               Else
+                   anim.ListAnimFilenames = Split(Value, ",")
+               End If
+               m_kernel.ReflectPropertyChange(anim.ObjectName)
            End Set
        End Property
 
@@ -410,4 +419,33 @@ fin:
 	Public Overloads Overrides Function GetEditStyle(ByVal context As System.ComponentModel.ITypeDescriptorContext) As System.Drawing.Design.UITypeEditorEditStyle
 		Return System.Drawing.Design.UITypeEditorEditStyle.DropDown
 	End Function
+
+       ' The image list is edited in UCAnimationsEditor; OK makes every selected object an image series of that list.
+       Public Overrides Function EditValue(ByVal context As ITypeDescriptorContext, ByVal provider As System.IServiceProvider, ByVal value As Object) As Object
+           Dim items As Array
+           If TypeOf context.Instance Is System.Array Then
+               items = context.Instance
+           Else
+               items = New Object() {context.Instance}
+           End If
+           Dim mynet As NETComClass = items(0)
+           Dim service As System.Windows.Forms.Design.IWindowsFormsEditorService = provider.GetService(GetType(System.Windows.Forms.Design.IWindowsFormsEditorService))
+           Dim editor As New UCAnimationsEditor
+           editor.Init(service, mynet.m_kernel, CType(mynet.m_object, LMHypAnimWRP6.CLMAnim).ListAnimFilenames)
+           If service.ShowDialog(editor) = System.Windows.Forms.DialogResult.OK Then
+               Dim list As String = ""
+               For Each n As Node In editor.lbImages.Items
+                   If list <> "" Then list = list & ","
+                   list = list & n.LongName
+               Next
+               For Each mynetitem As NETComClass In items
+                   mynetitem.IsIAnim = True
+                   mynetitem.AnimationFilenames = list
+               Next
+               mynet.m_kernel.UndoPropertyMarkEnd()
+               mynet.m_kernel.ForceEventObjectModified()
+           End If
+           editor.Dispose()
+           Return value
+       End Function
    End Class

@@ -96,18 +96,17 @@ Public Class FormOpenProject
             ' No thumbnail, or one that fails to load, shows the placeholder bitmap. A failure
             ' loading the placeholder itself is not caught.
             If (prj.Thumbnail = "") Then
-                b = CType(System.Drawing.Bitmap.FromFile(apppath & "Lib\Materials\Projects\notfound.bmp"), System.Drawing.Bitmap)
+                b = CType(System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(apppath & "Lib\Materials\Projects\notfound.bmp"))), System.Drawing.Bitmap)
             Else
                 Try
-                    b = CType(System.Drawing.Bitmap.FromFile(prj.Thumbnail), System.Drawing.Bitmap)
+                    b = CType(System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(prj.Thumbnail))), System.Drawing.Bitmap)
                 Catch e As Exception
-                    b = CType(System.Drawing.Bitmap.FromFile(apppath & "Lib\Materials\Projects\notfound.bmp"), System.Drawing.Bitmap)
+                    b = CType(System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(apppath & "Lib\Materials\Projects\notfound.bmp"))), System.Drawing.Bitmap)
                 End Try
 
             End If
 
-            ' A separate copy is added so b can be disposed at once, which releases the file that
-            ' FromFile keeps open.
+            ' A separate copy is added so b can be disposed at once.
             ImageList.Images.Add(b.GetThumbnailImage(b.Size.Width, b.Size.Height, Nothing, Nothing))
 
             b.Dispose()

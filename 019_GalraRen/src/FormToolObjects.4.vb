@@ -359,7 +359,7 @@ Partial Public Class FormToolObjects
         fi = New IO.FileInfo(ListBoxPages.SelectedItem)
         ' ".pag" is always appended, which is why a typed ".pag" extension is refused above:
         ' "home.pag" would become "home.pag.pag".
-        Dim s As String = fi.DirectoryName & "\" & TextBox1.Text & ".pag"
+        Dim s As String = fi.DirectoryName & IO.Path.DirectorySeparatorChar & TextBox1.Text & ".pag"
         fi = New IO.FileInfo(s)
 
         ' A case-only or unchanged name closes the editor without touching the file.

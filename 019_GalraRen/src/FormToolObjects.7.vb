@@ -19,9 +19,13 @@ Partial Public Class FormToolObjects
 
         Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
             If m.HWnd <> m_hwnd Then Return False
+            ' a handler may pump messages (a modal dialog): the outer message keeps its own answer
+            Dim outer As Boolean = m_pass
             m_pass = False
             RaiseEvent CallBackProc(m)
-            Return Not m_pass
+            Dim pass As Boolean = m_pass
+            m_pass = outer
+            Return Not pass
         End Function
 
         ' make this method available to the parent form

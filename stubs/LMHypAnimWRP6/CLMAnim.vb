@@ -33,10 +33,13 @@ Public Class CLMAnim
         Return False
     End Function
     ' the images of an image-series animation, in order
-    Public ReadOnly Property ListAnimFilenames() As String()
+    Public Property ListAnimFilenames() As String()
         Get
             Return CType(CType(GetProp("ListAnimFilenames", New String() {}), String()).Clone(), String())
         End Get
+        Set(ByVal value As String())
+            SetProp("ListAnimFilenames", CType(value.Clone(), String()))
+        End Set
     End Property
 
     Public Sub GetToolTip(ByRef tip As CLMToolTip)

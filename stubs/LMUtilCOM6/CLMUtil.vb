@@ -29,7 +29,7 @@ Public Class CLMUtil
         Dim b As String = Native(baseDir)
         If Not b.EndsWith(Path.DirectorySeparatorChar) Then b &= Path.DirectorySeparatorChar
         Dim f As String = Native(file)
-        If f.StartsWith(b, StringComparison.OrdinalIgnoreCase) Then Return f.Substring(b.Length)
+        If f.StartsWith(b, StringComparison.OrdinalIgnoreCase) Then Return "." & Path.DirectorySeparatorChar & f.Substring(b.Length)
         Return file
     End Function
 
