@@ -45,6 +45,18 @@ Public Class MellaRexTests
                                 End Sub)
     End Function
 
+    ' A file chosen in Mono's open-file dialog, once the dialog has settled (half a second after it shows).
+    Private Shared Function PickFile(ByVal file As String) As Object()
+        Return [Step]("DialogForm", Sub(f)
+                                        Dim t As New Timer With {.Interval = 500}
+                                        AddHandler t.Tick, Sub()
+                                                               t.Dispose()
+                                                               PickInDialog(f, file)
+                                                           End Sub
+                                        t.Start()
+                                    End Sub)
+    End Function
+
     Private Sub SetAndUndo(ByVal row As PropertyDescriptor, ByVal comp As Object, ByVal value As Object, ByVal read As Func(Of Object), ByVal expected As Object)
         Dim before As Object = read()
         row.SetValue(comp, value)
@@ -189,9 +201,9 @@ Public Class MellaRexTests
         Dim pag As String = Path.Combine(m_scn, "home.pag")
         File.WriteAllText(doc, "x")
         File.WriteAllText(pag, "x")
-        Drive(Sub() Click(tab, "butFile"), [Step]("DialogForm", Sub(f) f.BeginInvoke(New MethodInvoker(Sub() PickInDialog(f, doc)))))
+        Drive(Sub() Click(tab, "butFile"), PickFile(doc))
         Assert.Equal(doc, br.LinkTo)
-        Drive(Sub() Click(tab, "butFile"), [Step]("DialogForm", Sub(f) f.BeginInvoke(New MethodInvoker(Sub() PickInDialog(f, pag)))), Answer("MessageBoxForm", "OK"))
+        Drive(Sub() Click(tab, "butFile"), PickFile(pag), Answer("MessageBoxForm", "OK"))
         Assert.Equal(doc, br.LinkTo)
     End Sub
 
@@ -275,7 +287,7 @@ Public Class MellaRexTests
         Dim outside As String = Path.Combine(m_scn, "out")
         Directory.CreateDirectory(outside)
         File.Copy(blue, Path.Combine(outside, "Sea.LMPAL"))
-        Drive(Sub() Click(f, "butImport"), [Step]("DialogForm", Sub(d) d.BeginInvoke(New MethodInvoker(Sub() PickInDialog(d, Path.Combine(outside, "Sea.LMPAL"))))))
+        Drive(Sub() Click(f, "butImport"), PickFile(Path.Combine(outside, "Sea.LMPAL")))
         Assert.True(File.Exists(Path.Combine(m_scn, "Sea.LMPAL")))
         Assert.Equal(2, lb.Items.Count)
         f.Dispose()
@@ -469,7 +481,7 @@ Public Class MellaRexTests
         File.WriteAllText(png, "x")
         Dim ofile As New MellaRex.ClassOpenFile With {.m_kernel = k}
         Dim got As String = Nothing
-        Drive(Sub() got = ofile.GetImageFile(Nothing, "", True), [Step]("DialogForm", Sub(f) f.BeginInvoke(New MethodInvoker(Sub() PickInDialog(f, png)))))
+        Drive(Sub() got = ofile.GetImageFile(Nothing, "", True), PickFile(png))
         Assert.Equal(png, got)
         Dim remembered As String = Nothing
         k.GetOpenFileInitialDirectory("Path_Images", remembered)

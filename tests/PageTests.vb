@@ -40,13 +40,18 @@ Public Class PageTests
         Return f
     End Function
 
-    ' A project folder with a page Pages\Denied.pag, to choose as the error page.
+    ' A project folder with a page Pages\Denied.pag, to choose as the error page in the page chooser.
     Private Shared Function ErrorPage(ByVal k As CLMKernel) As String
         Dim scn As String = Path.Combine(Path.GetTempPath(), "pagetests", "scn" & Guid.NewGuid().ToString("N").Substring(0, 6))
         Directory.CreateDirectory(Path.Combine(scn, "Pages"))
         k.ScnPath = scn
         Dim err As String = Path.Combine(scn, "Pages", "Denied.pag")
         Call New CLMKernel().SavePage(err)
+        ' MellaRex's page chooser keeps its size in the registry and, under Mono, grows it by its font scaling at each
+        ' opening until it can no longer be drawn (see the report): it starts from its designed size here.
+        Dim key As String = ""
+        k.GetRegKeyBase(key)
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(key & "Environnement\PageChooser", False)
         Return err
     End Function
 

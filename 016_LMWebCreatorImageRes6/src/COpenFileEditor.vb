@@ -30,7 +30,7 @@ Public Class COpenFileEditor
     Dim Obj As NETComClass
     Dim I As Object
     Dim FileName As String
-    Dim openf As ClassOpenFile
+    Dim openf As MellaRex.ClassOpenFile
     Dim ArrObj As NETComClass
 
     ' When several objects are selected, the grid passes an array. The first element supplies
@@ -43,7 +43,7 @@ Public Class COpenFileEditor
       Obj = CType(context.Instance, NETComClass)
     End If
 
-    openf = New ClassOpenFile
+    openf = New MellaRex.ClassOpenFile
     openf.m_kernel = Obj.m_kernel
 
     FileName = ""

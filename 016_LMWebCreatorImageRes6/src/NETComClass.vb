@@ -16,10 +16,10 @@ Imports System.Resources
 Imports LMWebCreatorButtonLibRes6
 
 ''' <summary>
-''' COM-visible image personality shown in the property grid. ClassInterfaceType.None means COM
-''' clients use only the interface that ComClass generates from InterfaceId.
+''' COM-visible image personality shown in the property grid. COM clients use the interface that
+''' ComClass generates from InterfaceId.
 ''' </summary>
-<GuidAttribute(NETComClass.ClassId), ComClassAttribute(NETComClass.ClassId, NETComClass.InterfaceId, NETComClass.EventsId), ClassInterfaceAttribute(ClassInterfaceType.None)> Public Class NETComClass
+<ComClassAttribute(NETComClass.ClassId, NETComClass.InterfaceId, NETComClass.EventsId)> Public Class NETComClass
   Inherits ClassBasePropertiesObject
 
 #Region "Com GUID"
