@@ -128,6 +128,9 @@ Public Class DocumentTests
         Next
         Click(doc, "C1CmdMessage")
         Assert.Equal("LMMSG", k.FindObject(Names(k).Last()).Kind)
+        ' a group opens its dialog at once
+        Drive(Sub() Click(app, "C1CmdGroup"), [Step]("FormGroup", Sub(f) Ctl(Of Button)(f, "ButOk").PerformClick()))
+        Assert.True(k.FindObject(Names(k).Last()).IsGroup)
     End Sub
 
     ' Edit: select all, copy, paste, delete, cut and undo reach the page's objects.
@@ -213,6 +216,18 @@ Public Class DocumentTests
                                         Ctl(Of Button)(f, "ButOk").PerformClick()
                                     End Sub))
         Assert.Equal("<b>1</b>", c.HtmlCode)
+    End Sub
+
+    ' Link: the selected object's dialog opens (where its link is edited).
+    <Fact>
+    Public Sub Link_OpensTheSelectedObjectsDialog()
+        Sel(Open(), "Text1")
+        Dim title As String = Nothing
+        Drive(Sub() Click(app, "C1CmdLink"), [Step]("FormTxt", Sub(f)
+                                                                   title = f.Text
+                                                                   Ctl(Of Button)(f, "ButCancel").PerformClick()
+                                                               End Sub))
+        Assert.Contains("Text1", title)
     End Sub
 
     ' Insert > Password opens the page's properties (title, password); the page's meta tags open them on their tab.

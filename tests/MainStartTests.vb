@@ -251,6 +251,12 @@ Public Class MainStartTests
         Assert.Equal("Text1", Names(Doc().m_kernel).Single())
     End Sub
 
+    ' File > Library manager opens the manager of the libraries.
+    <Fact>
+    Public Sub LibraryManager_Opens()
+        Drive(Sub() Click(app, "C1CmdLibManager"), [Step]("FormLibManager", Sub(f) f.Close()))
+    End Sub
+
     ' Exit: each document is saved if asked, the window closes, saving the toolbar layout and the window's bounds.
     <Fact>
     Public Sub Exit_SavesTheDocumentsLayoutAndBounds()

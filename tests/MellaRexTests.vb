@@ -45,7 +45,7 @@ Public Class MellaRexTests
                                 End Sub)
     End Function
 
-    ' A file chosen in Mono's open-file dialog, once the dialog has settled (half a second after it shows).
+    ' A file chosen in Mono's open-file dialog (which must have started in a real folder), once it has settled.
     Private Shared Function PickFile(ByVal file As String) As Object()
         Return [Step]("DialogForm", Sub(f)
                                         Dim t As New Timer With {.Interval = 500}
@@ -197,6 +197,7 @@ Public Class MellaRexTests
     Public Sub LinkTab_File_IsLinked_ButAPageFileIsRefused()
         Dim br As CLMBranch = Nothing
         Dim tab As LMTabBranch = LinkTab(br)
+        Directory.CreateDirectory(Path.Combine(m_scn, "Pages"))
         Dim doc As String = Path.Combine(m_scn, "doc.txt")
         Dim pag As String = Path.Combine(m_scn, "home.pag")
         File.WriteAllText(doc, "x")
@@ -479,6 +480,7 @@ Public Class MellaRexTests
         Directory.CreateDirectory(pics)
         Dim png As String = Path.Combine(pics, "a.png")
         File.WriteAllText(png, "x")
+        k.SetOpenFileInitialDirectory("Path_Images", m_scn)
         Dim ofile As New MellaRex.ClassOpenFile With {.m_kernel = k}
         Dim got As String = Nothing
         Drive(Sub() got = ofile.GetImageFile(Nothing, "", True), PickFile(png))

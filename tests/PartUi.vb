@@ -136,7 +136,7 @@ Friend Module PartUi
     End Function
 
     ' Mono shows a common dialog (OpenFileDialog, ColorDialog) as a form of type "DialogForm": choose the file (a path)
-    ' or the colour in it and press its OK/Open/Save button.
+    ' or the colour in it and press its OK/Open button.
     Public Sub PickInDialog(ByVal f As Form, ByVal choice As Object)
         Dim owner As Object = Ctl(Of Object)(f, "owner")
         If TypeOf owner Is ColorDialog Then
@@ -145,7 +145,7 @@ Friend Module PartUi
             Ctl(Of ComboBox)(owner, "fileNameComboBox").Text = CStr(choice)
         End If
         For Each c As Control In f.Controls
-            If TypeOf c Is Button AndAlso (c.Text = "OK" OrElse c.Text = "Open" OrElse c.Text = "Save") Then CType(c, Button).PerformClick() : Return
+            If TypeOf c Is Button AndAlso (c.Text = "OK" OrElse c.Text = "Open") Then CType(c, Button).PerformClick() : Return
         Next
     End Sub
 End Module

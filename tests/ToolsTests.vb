@@ -195,7 +195,11 @@ Public Class ToolsTests
         Tab("TabPages")
         PickPage(1)
         Dim copy As String = Path.Combine(m_scn, "Pages", "Copy.pag")
-        Drive(Sub() Ctl(Of Button)(tw, "butCopyPage").PerformClick(), [Step]("DialogForm", Sub(f) PickInDialog(f, copy)))
+        Drive(Sub() Ctl(Of Button)(tw, "butCopyPage").PerformClick(),
+              [Step]("DialogForm", Sub(f)
+                                       Ctl(Of ComboBox)(Ctl(Of Object)(f, "owner"), "fileNameComboBox").Text = copy
+                                       f.BeginInvoke(New Action(Sub() f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()))
+                                   End Sub))
         Assert.Equal(copy, Pages().Items(2))
         Assert.Contains("Image1", File.ReadAllText(copy))
         PickPage(1)

@@ -413,6 +413,11 @@ Partial Public Class FormImage
         hlpevent.Handled = True
     End Sub
 
+    ' Mono validates every box of the form when it closes, Windows only the one being left: do as Windows.
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
+
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         ' Escape cancels. Enter anywhere in the dialog commits through ButOk_Click, like the OK
         ' button.
