@@ -176,7 +176,7 @@ Public Class ToolsTests
         PickPage(1)
         Ctl(Of Button)(tw, "butGotoPage").PerformClick()
         Assert.Equal(m_other, k.GetCurrentPageFilename())
-        Assert.DoesNotContain("Text1", Ids())
+        Assert.Equal({"Image1", "Page", "Project"}, Ids())
         Ctl(Of Button)(tw, "butRenamePage").PerformClick()
         Dim box As TextBox = Ctl(Of TextBox)(tw, "TextBox1")
         Assert.Equal("Other", box.Text)
