@@ -57,6 +57,14 @@ Public Class MellaRexTests
                                     End Sub)
     End Function
 
+    ' Each dialog keeps its size in the registry; Mono widens a dialog laid out for another font at each opening, so
+    ' the dialogs shown here start from their designer size.
+    Private Sub FreshWindowState(ByVal dialog As String)
+        Dim key As String = Nothing
+        k.GetRegKeyBase(key)
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(key & "Environnement\" & dialog, False)
+    End Sub
+
     Private Sub SetAndUndo(ByVal row As PropertyDescriptor, ByVal comp As Object, ByVal value As Object, ByVal read As Func(Of Object), ByVal expected As Object)
         Dim before As Object = read()
         row.SetValue(comp, value)
@@ -219,6 +227,7 @@ Public Class MellaRexTests
         Dim other As New CLMKernel()
         other.ScnPath = m_scn
         other.SavePage(about)
+        FreshWindowState("PageChooser")
         Drive(Sub() Click(tab, "butPage"), [Step]("FormPageChooser", Sub(f)
                                                                          Dim ps As Object = Ctl(Of Object)(f, "UcPageSelection1")
                                                                          Dim lv As ListView = Ctl(Of ListView)(ps, "ListView")
@@ -378,6 +387,7 @@ Public Class MellaRexTests
         Directory.CreateDirectory(Path.Combine(libDir, id))
         File.WriteAllText(Path.Combine(libDir, id, "a.bmp"), "x")
         File.WriteAllLines(lml, {"Description {", "Wood " & id, "Images", "Read_Write Removable", "}", "Images {", "}"})
+        FreshWindowState("LibManager")
         Dim f As New FormLibManager(k)
         Drive(Sub() f.ShowDialog(), [Step]("FormLibManager", Sub(d)
                                                                  Dim lv As ListView = Ctl(Of ListView)(d, "ListView")
@@ -399,6 +409,7 @@ Public Class MellaRexTests
     Public Sub NewProject_FromTheBlankTemplate()
         k.SetOpenFileInitialDirectory("Path_Projects", m_scn)
         ' opened as Util.GetNewProjectFromLibrairie opens it, once activated (Xvfb has no window manager to do it)
+        FreshWindowState("LibProject")
         Dim f As New FormSelectProject(k, "en", "US")
         Run(f, "OnActivated", EventArgs.Empty)
         Drive(Sub() Assert.Equal(DialogResult.OK, f.ShowDialog()),

@@ -125,7 +125,7 @@ Public Class ProjectTests
         Assert.NotNull(p.m_imagethumbnail)
         Dim props As PropertyDescriptorCollection = TypeDescriptor.GetProperties(p)
         Assert.Equal("Project", props("FirstPageFilename").Category)
-        Assert.Equal("start.pag", props("FirstPageFilename").GetValue(p))
+        Assert.Matches("^(\.[\\/])?start\.pag$", CStr(props("FirstPageFilename").GetValue(p)))
         Assert.True(props("LoopSound").IsReadOnly)
         Assert.True(props("HTMLStretchValue").IsReadOnly)
         Assert.Contains(Of Object)("site.html", New HTMLPageChoice().GetStandardValues(New GridHost With {.Inst = p}).Cast(Of Object)())

@@ -227,6 +227,9 @@ Partial Public Class FormApp
     Function GetTempHTMLDirectory() As String
         Dim path As String
 
+        path = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "tmpdist") & System.IO.Path.DirectorySeparatorChar
+        If VerifyTempDir(path) Then Return path
+
         path = "c:\temp\tmpdist\"
         If VerifyTempDir(path) Then Return path
 
