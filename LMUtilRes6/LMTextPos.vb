@@ -7,7 +7,7 @@
 Public Class LMTextPos
     Inherits System.Windows.Forms.UserControl
 
-    ''' <summary>The position codes (named LMTextPos.position in the calling code).</summary>
+    ''' <summary>The position codes.</summary>
     Public Enum Positions
         Center = 0
         CenterLeft = 1

@@ -89,6 +89,21 @@ Friend Module MainApp
         Return p.filename
     End Function
 
+    ' A shell script standing in for a program (a browser, the desktop's opener).
+    Public Sub Script(ByVal file As String, ByVal body As String)
+        IO.File.WriteAllText(file, "#!/bin/sh" & vbLf & body & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & file).WaitForExit()
+    End Sub
+
+    ' The text of a file a started program writes (waits up to 5 s for it).
+    Public Function Written(ByVal file As String) As String
+        For i As Integer = 1 To 100
+            If IO.File.Exists(file) AndAlso New FileInfo(file).Length > 0 Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Return IO.File.ReadAllText(file)
+    End Function
+
     ' The page's objects (without the page).
     Public Function Names(ByVal k As CLMKernel) As String()
         Dim n As Object = Nothing
@@ -210,19 +225,14 @@ Public Class MainStartTests
         app.OpenDocument(m_lwc, False)
         Dim seen As String = Path.Combine(m_scn, "seen.txt")
         Dim browser As String = Path.Combine(m_scn, "browser.sh")
-        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "cat ""$1"" > '" & seen & "'" & vbLf)
-        Diagnostics.Process.Start("chmod", "+x " & browser).WaitForExit()
+        Script(browser, "cat ""$1"" > '" & seen & "'")
         Dim pref As CLMPreference = Ctl(Of CLMPreference)(app, "m_preference")
         Dim old As String = pref.InternetExplorer
         pref.InternetExplorer = browser
         Try
             Doc().m_kernel.AddObject("LMCOUN")
             Click(app, "C1CmdIE")
-            For i As Integer = 1 To 100
-                If File.Exists(seen) Then Exit For
-                Threading.Thread.Sleep(50)
-            Next
-            Assert.Contains("Counter1", File.ReadAllText(seen))
+            Assert.Contains("Counter1", Written(seen))
             Assert.Contains("Counter1", File.ReadAllText(Path.Combine(m_scn, "index.pag")))
         Finally
             pref.InternetExplorer = old

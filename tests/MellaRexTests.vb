@@ -45,16 +45,22 @@ Public Class MellaRexTests
                                 End Sub)
     End Function
 
-    ' A file chosen in Mono's open-file dialog (which must have started in a real folder), once it has settled.
-    Private Shared Function PickFile(ByVal file As String) As Object()
+    ' Mono's open-file dialog makes thumbnails of the pictures it lists on a thread of its own: it is answered once that
+    ' is done (half a second after it shows), since closing it before stops the process.
+    Private Shared Function Settled(ByVal act As Action(Of Form)) As Object()
         Return [Step]("DialogForm", Sub(f)
                                         Dim t As New Timer With {.Interval = 500}
                                         AddHandler t.Tick, Sub()
                                                                t.Dispose()
-                                                               PickInDialog(f, file)
+                                                               act(f)
                                                            End Sub
                                         t.Start()
                                     End Sub)
+    End Function
+
+    ' A file chosen in the open-file dialog (which must have started in a real folder).
+    Private Shared Function PickFile(ByVal file As String) As Object()
+        Return Settled(Sub(f) PickInDialog(f, file))
     End Function
 
     ' Each dialog keeps its size in the registry; Mono widens a dialog laid out for another font at each opening, so
@@ -438,9 +444,9 @@ Public Class MellaRexTests
     Public Sub PublishDelta_ChoiceAndChangedFiles()
         Dim d As New ComDelta()
         d.SetScnPath(m_scn)
-        Dim full As String = Path.Combine(m_scn, "Publish", "Full")
+        Dim full As String = Path.Combine(m_scn, "Publish", "Site")
         Dim backup As String = Path.Combine(m_scn, "Publish", "Backup")
-        Dim delta As String = Path.Combine(m_scn, "Publish", "Delta")
+        Dim delta As String = Path.Combine(m_scn, "Publish", "Changes")
         For Each f As String() In {({full, "index.html", "new"}), ({full, "same.html", "x"}), ({full, "img/a.gif", "A"}), ({backup, "index.html", "old"}), ({backup, "same.html", "x"})}
             Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(f(0), f(1))))
             File.WriteAllText(Path.Combine(f(0), f(1)), f(2))
@@ -490,7 +496,7 @@ Public Class MellaRexTests
         Dim pics As String = Path.Combine(m_scn, "pics")
         Directory.CreateDirectory(pics)
         Dim png As String = Path.Combine(pics, "a.png")
-        File.WriteAllText(png, "x")
+        Using b As New Bitmap(4, 4) : b.Save(png, Imaging.ImageFormat.Png) : End Using
         k.SetOpenFileInitialDirectory("Path_Images", m_scn)
         Dim ofile As New MellaRex.ClassOpenFile With {.m_kernel = k}
         Dim got As String = Nothing
@@ -500,10 +506,10 @@ Public Class MellaRexTests
         k.GetOpenFileInitialDirectory("Path_Images", remembered)
         Assert.Equal(pics, remembered)
         Drive(Sub() got = ofile.GetImageFile(Nothing, "", True),
-              [Step]("DialogForm", Sub(f)
-                                       Assert.Equal(pics, Ctl(Of OpenFileDialog)(f, "owner").InitialDirectory)
-                                       f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
-                                   End Sub))
+              Settled(Sub(f)
+                          Assert.Equal(pics, Ctl(Of OpenFileDialog)(f, "owner").InitialDirectory)
+                          f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
+                      End Sub))
         Assert.Equal("", got)
         k.GetOpenFileInitialDirectory("Path_Images", remembered)
         Assert.Equal(pics, remembered)

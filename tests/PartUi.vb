@@ -142,10 +142,17 @@ Friend Module PartUi
         If TypeOf owner Is ColorDialog Then
             CType(owner, ColorDialog).Color = CType(choice, Drawing.Color)
         Else
+            ' Mono's dialog opens in the folder last used (kept per user); when that folder is gone it refuses every file:
+            ' then it is shown the file's own folder
+            Dim dir As String = IO.Path.GetDirectoryName(CStr(choice))
+            Dim view As Object = Ctl(Of Object)(owner, "mwfFileView")
+            If Not IO.Directory.Exists(Ctl(Of String)(view, "currentRealFolder")) AndAlso IO.Directory.Exists(dir) Then
+                view.GetType().GetMethod("ChangeDirectory", New Type() {GetType(Object), GetType(String)}).Invoke(view, New Object() {Nothing, dir})
+            End If
             Ctl(Of ComboBox)(owner, "fileNameComboBox").Text = CStr(choice)
         End If
         For Each c As Control In f.Controls
-            If TypeOf c Is Button AndAlso (c.Text = "OK" OrElse c.Text = "Open") Then CType(c, Button).PerformClick() : Return
+            If TypeOf c Is Button AndAlso (c.Text = "OK" OrElse c.Text = "Open" OrElse c.Text = "Save") Then CType(c, Button).PerformClick() : Return
         Next
     End Sub
 End Module
