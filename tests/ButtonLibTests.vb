@@ -34,7 +34,7 @@ Public Class ButtonLibTests
         Dim nc As MelvaTor.NETComClass = Nothing
         Dim but As CLMButton = P013Ui.NewButton(New CLMKernel, nc)
         P013Ui.WhenShown(act)
-        Call New MelvaTor.COpenLibrairieEditor().EditValue(New P013Context(nc), Nothing, "")
+        Call New MelvaTor.COpenLibrairieEditor().EditValue(New GridHost With {.Inst = nc}, Nothing, "")
         P013Ui.Check()
         Return but
     End Function

@@ -4,38 +4,6 @@ Imports LMHypButtonWrp6
 Imports LMImageSetup
 Imports Xunit
 
-''' <summary>A grid context whose Instance is the edited personality (what the PropertyGrid hands an editor).</summary>
-Friend Class P013Context
-    Implements ITypeDescriptorContext, IServiceProvider
-    Private ReadOnly m_inst As Object, m_service As Object
-    Public Sub New(ByVal inst As Object, Optional ByVal service As Object = Nothing)
-        m_inst = inst : m_service = service
-    End Sub
-    Public ReadOnly Property Instance() As Object Implements ITypeDescriptorContext.Instance
-        Get
-            Return m_inst
-        End Get
-    End Property
-    Public ReadOnly Property Container() As IContainer Implements ITypeDescriptorContext.Container
-        Get
-            Return Nothing
-        End Get
-    End Property
-    Public ReadOnly Property PropertyDescriptor() As PropertyDescriptor Implements ITypeDescriptorContext.PropertyDescriptor
-        Get
-            Return Nothing
-        End Get
-    End Property
-    Public Function OnComponentChanging() As Boolean Implements ITypeDescriptorContext.OnComponentChanging
-        Return True
-    End Function
-    Public Sub OnComponentChanged() Implements ITypeDescriptorContext.OnComponentChanged
-    End Sub
-    Public Function GetService(ByVal t As Type) As Object Implements IServiceProvider.GetService
-        Return m_service
-    End Function
-End Class
-
 ''' <summary>Drives the parts' modal dialogs from a timer, as a user would (no window manager under xvfb).</summary>
 Friend NotInheritable Class P013Ui
     Private Shared m_failure As Exception
@@ -120,7 +88,7 @@ Public Class ImageSetupTests
         but.FilenameBitmapNotPress = P013Ui.TempBmp(40, 20, Color.FromArgb(10, 20, 30))
         If pressed Then but.FilenameBitmapPress = P013Ui.TempBmp(30, 30, Color.White)
         P013Ui.WhenShown(act)
-        Call New MelvaTor.CSettingEditor().EditValue(New P013Context(nc), Nothing, Nothing)
+        Call New MelvaTor.CSettingEditor().EditValue(New GridHost With {.Inst = nc}, Nothing, Nothing)
         P013Ui.Check()
         Return but
     End Function

@@ -3,18 +3,6 @@ Imports LMHypButtonWrp6
 Imports System.Windows.Forms.Design
 Imports Xunit
 
-''' <summary>The property grid's editor service: shows the editor's dialog modally.</summary>
-Friend Class P013EditorService
-    Implements IWindowsFormsEditorService
-    Public Sub CloseDropDown() Implements IWindowsFormsEditorService.CloseDropDown
-    End Sub
-    Public Sub DropDownControl(ByVal c As Control) Implements IWindowsFormsEditorService.DropDownControl
-    End Sub
-    Public Function ShowDialog(ByVal f As Form) As DialogResult Implements IWindowsFormsEditorService.ShowDialog
-        Return f.ShowDialog()
-    End Function
-End Class
-
 <Collection("P013Forms")>
 Public Class MelvaTorTests
     Private m_kernel As New CLMKernel
@@ -104,7 +92,8 @@ Public Class MelvaTorTests
                                                           f.UcLibColorCombo1.Couleur = "ARGB:FF00FF00"
                                                           P013Ui.Ctl(Of Button)(f, "butOK").PerformClick()
                                                       End Sub)
-        Call New MelvaTor.CChooseColorUnPressEditor().EditValue(New P013Context(m_nc, New P013EditorService), New P013Context(m_nc, New P013EditorService), "")
+        Dim host As New GridHost With {.Inst = m_nc, .OnShow = Function(f) f.ShowDialog()}
+        Call New MelvaTor.CChooseColorUnPressEditor().EditValue(host, host, "")
         P013Ui.Check()
         Dim src As String = "", col As String = ""
         m_but.GetMask(0, 0, src, col)
@@ -125,7 +114,7 @@ Public Class MelvaTorTests
                                                      P013Ui.Ctl(Of Button)(f, "butOK").PerformClick()
                                                  End Sub)
         m_kernel.UndoPropertyMarkBegin()
-        Call New MelvaTor.CLinkEditor2State().EditValue(New P013Context(m_nc), Nothing, m_nc.Link2State)
+        Call New MelvaTor.CLinkEditor2State().EditValue(New GridHost With {.Inst = m_nc}, Nothing, m_nc.Link2State)
         P013Ui.Check()
         Assert.Equal(2.5, CDbl(m_nc.Link2State.branch.delay))
         m_kernel.UndoClick()
