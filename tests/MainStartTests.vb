@@ -49,7 +49,7 @@ Friend Module MainApp
         pref.Load(app.m_ResMan2.GetString("RES_APPREGBASEKEY"))
         SetF(app, "m_preference", pref)
         Dim doc As New CLMDocument
-        doc.Initialise(app.Handle, "", "", "", Application.ExecutablePath, "", "", "", "", 0)
+        doc.Initialise(app.Handle, app.m_ResMan2.GetString("RES_APPREGBASEKEY"), "", "", Application.ExecutablePath, "", "", "", "", 0)
         SetF(app, "m_bidondocument", doc)
         doc.GetKernel(app.m_bidonkernel)
         SetF(app, "m_licence", New CLMLicence)

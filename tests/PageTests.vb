@@ -138,7 +138,7 @@ Public Class PageTests
         Assert.Equal("10, 20, 30", Prop(p, "BGColor").GetValue(p))
         k.UndoClick()
         k.UndoClick()
-        Assert.Equal("", pg.BgGColorStr)
+        Assert.Equal("255, 255, 255", pg.BgGColorStr)
     End Sub
 
     <Fact>

@@ -17,6 +17,7 @@ Friend Module PartUi
     ' would grow from run to run: each run starts from none.
     Sub New()
         Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\WebEditorStandIn\6.0\Environnement", False)
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\GalraRen\GalraRen\Environnement", False)
     End Sub
 
     Public Function Ctl(Of T)(ByVal o As Object, ByVal name As String) As T

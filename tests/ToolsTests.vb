@@ -108,7 +108,7 @@ Public Class ToolsTests
     <Fact>
     Public Sub Elements_EyeAndLockToggles()
         Open()
-        Dim env As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\WebEditorStandIn\6.0\Environnement")
+        Dim env As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\GalraRen\GalraRen\Environnement")
         env.SetValue("NePasAfficherInfoOeil", 0)
         Dim r As Rectangle = List().GetItemRectangle(1)
         Dim yMid As Integer = r.Y + r.Height \ 2
@@ -168,7 +168,7 @@ Public Class ToolsTests
         Using b As New Bitmap(250, 103), g As Graphics = Graphics.FromImage(b)
             Run(tw, "ListBoxPages_DrawItem", Pages(), New DrawItemEventArgs(g, Pages().Font, New Rectangle(0, 0, 250, 103), 1, DrawItemState.None))
         End Using
-        Assert.True(File.Exists(Path.Combine(m_scn, "Pages", "~tn_Other.png")))
+        Assert.True(File.Exists(Path.Combine(m_scn, "Pages", "~tn_Other.gif")))
         tw.skipPaint = True
         Pages().Invalidate()
         Application.DoEvents()
@@ -333,7 +333,7 @@ Public Class ToolsTests
             dlg.Size = New Size(611, 422)
             Ctl(Of Button)(dlg, "butCancel").PerformClick()
         End Using
-        Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\WebEditorStandIn\6.0\Environnement\OpenProjects")
+        Dim key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\GalraRen\GalraRen\Environnement\OpenProjects")
         Assert.Equal(611, CInt(key.GetValue("Width")))
         Using dlg As New FormOpenProject(app.m_bidonkernel, "en", "US", opened)
             Assert.Equal(New Size(611, 422), dlg.Size)

@@ -25,7 +25,7 @@ Public Class TxtTests
         k.UndoClick()
         Assert.True(p.m_object.BgColorInvisible)
         k.UndoClick()
-        Assert.Equal("ARGB:FFFFFFFF", p.m_object.BgColorStr)
+        Assert.Equal("255, 255, 255", p.m_object.BgColorStr)
     End Sub
 
     <Fact>

@@ -232,14 +232,14 @@ Public Class CLMAppUtil
         kernel.ForceEventObjectModified()
     End Sub
 
-    ' The page's thumbnail "~tn_<page>.png" beside the page file. inserted is True when it was (re)drawn now, False
+    ' The page's thumbnail "~tn_<page>.gif" beside the page file. inserted is True when it was (re)drawn now, False
     ' when the one on disk is newer than the page. "" when the page file does not exist.
     Public Function GeneratePageThumbnail(ByVal kernel As CLMKernel, ByVal hwnd As Object, ByVal pageFile As String, ByRef inserted As Boolean) As String
         inserted = False
         Dim scn As String = If(kernel Is Nothing, "", kernel.ScnPath)
         Dim page As String = Resolve(If(pageFile, ""), scn)
         If page = "" OrElse Not File.Exists(page) Then Return ""
-        Dim thumb As String = Join(DirOf(page), "~tn_" & Path.GetFileNameWithoutExtension(page) & ".png")
+        Dim thumb As String = Join(DirOf(page), "~tn_" & Path.GetFileNameWithoutExtension(page) & ".gif")
         If File.Exists(thumb) AndAlso File.GetLastWriteTimeUtc(thumb) >= File.GetLastWriteTimeUtc(page) Then Return thumb
         Dim k As CLMKernel = LoadPageKernel(page, scn)
         Dim w, h As Integer
@@ -263,7 +263,7 @@ Public Class CLMAppUtil
                 g.DrawString(o.ObjectName, fnt, Brushes.Black, r.X + 2, r.Y + 2)
             Next
             Using fs As New FileStream(thumb, FileMode.Create) ' a stream, so that Mono's path mapping applies
-                bmp.Save(fs, Imaging.ImageFormat.Png)
+                bmp.Save(fs, Imaging.ImageFormat.Gif)
             End Using
         End Using
         inserted = True

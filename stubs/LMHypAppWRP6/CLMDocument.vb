@@ -16,6 +16,7 @@ Public Class CLMDocument
 
     Public Sub Initialise(ByVal hwnd As Object, ByVal regBaseKey As String, ByVal environment As String, ByVal cdrom As String, ByVal exePath As String, ByVal appName As String, ByVal comName As String, ByVal wrpName As String, ByVal helpFile As String, ByVal flags As Integer)
         m_kernel = New CLMKernel
+        m_kernel.RegKeyBase = regBaseKey
         m_project = New CLMProject(m_kernel)
     End Sub
 
@@ -207,7 +208,8 @@ Public Class CLMProject
     Public Sub Save()
         If m_filename = "" Then Return
         Dim dir As String = AppFiles.DirOf(m_filename)
-        Dim x As New XElement("lwcproject", New XAttribute("version", 1))
+        ' The first page's name, as the program's open box reads it: the line after "GENERAL {".
+        Dim x As New XElement("lwcproject", New XAttribute("version", 1), New XComment(vbLf & "GENERAL {" & vbLf & AppFiles.Relative(FirstPageFilename, dir) & vbLf & "}" & vbLf))
         For i As Integer = 0 To Defaults.GetUpperBound(0)
             Dim v As Object = m_state.GetProp(CStr(Defaults(i, 0)))
             If i = 0 Then v = AppFiles.Relative(CStr(v), dir)

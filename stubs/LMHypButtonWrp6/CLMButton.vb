@@ -110,9 +110,9 @@ Public Class CLMButton
         {"TexteUpStyle", 1}, {"TexteDnStyle", 1}, {"TexteOverStyle", 1},
         {"PressUseTxtRaisedText", True}, {"PressUseTxtRaisedSetting", True}, {"PressUseTxtRaisedColorSetting", True},
         {"OverUseTxtRaisedText", True}, {"OverUseTxtRaisedSetting", True}, {"OverUseTxtRaisedColorSetting", True},
-        {"BgGColorRaisedStr", "ARGB:FFC0C0C0"}, {"BgGColorPressedStr", "ARGB:FFC0C0C0"}, {"BgGColorOverStr", "ARGB:FFC0C0C0"},
-        {"FrameColorRaisedStr", "ARGB:FF000000"}, {"FrameColorPressedStr", "ARGB:FF000000"}, {"FrameColorOverStr", "ARGB:FF000000"},
-        {"TexteUpColorStr", "ARGB:FF000000"}, {"TexteDnColorStr", "ARGB:FF000000"}, {"TexteOverColorStr", "ARGB:FF000000"}}
+        {"BgGColorRaisedStr", "192, 192, 192"}, {"BgGColorPressedStr", "192, 192, 192"}, {"BgGColorOverStr", "192, 192, 192"},
+        {"FrameColorRaisedStr", "0, 0, 0"}, {"FrameColorPressedStr", "0, 0, 0"}, {"FrameColorOverStr", "0, 0, 0"},
+        {"TexteUpColorStr", "0, 0, 0"}, {"TexteDnColorStr", "0, 0, 0"}, {"TexteOverColorStr", "0, 0, 0"}}
     Private Shared ReadOnly Files As String() = {"FilenameBitmapNotPress", "FilenameBitmapPress", "FilenameBitmapMouseOver"}
     Private Shared ReadOnly States As String() = {"Raised", "Pressed", "Over"}
 
@@ -555,6 +555,14 @@ Public Class CLMButton
         Get
             Return Masks(0).Length + Masks(1).Length + Masks(2).Length > 0
         End Get
+    End Property
+    ' Something to regenerate: masks on a state (the answer follows them, nothing sets it).
+    Public Overrides Property supportsRegenerate() As Boolean
+        Get
+            Return IsMaskAvailable
+        End Get
+        Set(ByVal value As Boolean)
+        End Set
     End Property
 
     ' Each state with masks gets its picture built from its mask source and masks (w x h when no file gives a size).

@@ -43,6 +43,14 @@ Public Class CLMImage
             Return Masks().Length > 0
         End Get
     End Property
+    ' Something to regenerate: the masks (the answer follows them, nothing sets it).
+    Public Overrides Property supportsRegenerate() As Boolean
+        Get
+            Return IsMaskAvailable
+        End Get
+        Set(ByVal value As Boolean)
+        End Set
+    End Property
 
     ' Builds the picture from the mask source and the masks (at w x h when no file gives a size) and uses it.
     Public Overrides Sub ReGenerate()

@@ -24,7 +24,7 @@ Friend Module KindsShared
         Return k
     End Function
 
-    ' ---- colours: a palette colour's name or "ARGB:AARRGGBB" ----
+    ' ---- colours: a palette colour's name, "ARGB:AARRGGBB" or "r, g, b" (as the program's colour editors write it) ----
     Public Function ToColor(ByVal k As CLMKernel, ByVal s As String, ByVal def As Color) As Color
         If String.IsNullOrEmpty(s) Then Return def
         Dim a As Double = 1, r, g, b As Integer
@@ -39,11 +39,13 @@ Friend Module KindsShared
             Catch
             End Try
         End If
+        Dim rgb As String() = s.Split(","c)
+        If rgb.Length = 3 AndAlso IsNumeric(rgb(0)) AndAlso IsNumeric(rgb(1)) AndAlso IsNumeric(rgb(2)) Then Return Color.FromArgb(CInt(rgb(0)) And 255, CInt(rgb(1)) And 255, CInt(rgb(2)) And 255)
         Return def
     End Function
 
     Public Function ColorStr(ByVal r As Integer, ByVal g As Integer, ByVal b As Integer) As String
-        Return "ARGB:FF" & (r And 255).ToString("X2") & (g And 255).ToString("X2") & (b And 255).ToString("X2")
+        Return (r And 255) & ", " & (g And 255) & ", " & (b And 255)
     End Function
 
     ' ---- bags ----

@@ -772,10 +772,15 @@ Public Class CLMKernel
         End Set
     End Property
 
-    ' A colour string is a palette colour's name or "ARGB:AARRGGBB"; alpha is 0 (clear) to 1 (opaque).
+    ' A colour string is a palette colour's name, "ARGB:AARRGGBB" or "r, g, b"; alpha is 0 (clear) to 1 (opaque).
     Public Sub FindColorInPalette(ByVal colorstr As String, ByRef alpha As Double, ByRef r As Integer, ByRef g As Integer, ByRef b As Integer)
         alpha = 1 : r = 0 : g = 0 : b = 0
         If colorstr Is Nothing Then Return
+        Dim rgb As String() = colorstr.Split(","c)
+        If rgb.Length = 3 AndAlso IsNumeric(rgb(0)) AndAlso IsNumeric(rgb(1)) AndAlso IsNumeric(rgb(2)) Then
+            r = CInt(rgb(0)) : g = CInt(rgb(1)) : b = CInt(rgb(2))
+            Return
+        End If
         If colorstr.StartsWith("ARGB:", StringComparison.OrdinalIgnoreCase) AndAlso colorstr.Length >= 13 Then
             Dim v As Long = Convert.ToInt64(colorstr.Substring(5, 8), 16)
             alpha = ((v >> 24) And 255) / 255.0 : r = CInt((v >> 16) And 255) : g = CInt((v >> 8) And 255) : b = CInt(v And 255)
@@ -891,8 +896,12 @@ Public Class CLMKernel
         Directory.CreateDirectory(dir)
     End Sub
 
+    ' The registry base key, ending with "\": the one the program handed to CLMDocument.Initialise (which sets
+    ' RegKeyBase); the stand-in's own for a kernel made without a document.
+    Public Property RegKeyBase() As String = "Software\WebEditorStandIn\6.0\"
+
     Public Sub GetRegKeyBase(ByRef key As String)
-        key = "Software\WebEditorStandIn\6.0\"
+        key = RegKeyBase & If(RegKeyBase.EndsWith("\"), "", "\")
     End Sub
 
     Public Sub GetAppliactionLanguage(ByRef lang As String)
@@ -977,7 +986,9 @@ Public Class CLMKernel
         Next
         Dim objs As New XElement("objects")
         For Each o As CLMObject In m_objects : objs.Add(o.SaveXml()) : Next
-        Dim doc As New XElement("lmpage", New XElement("page", m_page.SaveXml()), objs,
+        ' The page's title, as the program's page lists read it: the line after "PAGE {" ("NULL" for none).
+        Dim title As String = CStr(m_page.GetProp("CaptionTitle", ""))
+        Dim doc As New XElement("lmpage", New XComment(vbLf & "PAGE {" & vbLf & If(title = "", "NULL", title) & vbLf & "}" & vbLf), New XElement("page", m_page.SaveXml()), objs,
             New XElement("lmscript", m_lmScript), New XElement("w3cscript", m_w3cScript), pal)
         Dim dir As String = Path.GetDirectoryName(Path.GetFullPath(filename))
         If dir <> "" Then Directory.CreateDirectory(dir)

@@ -227,12 +227,16 @@ Public Class CLMObject
             SetProp("EffectAppId", value)
         End Set
     End Property
+    ' One value with the Message of the object's tooltip (the bag's "ToolTip", which the kinds' GetToolTip hand out).
     Public Overridable Property TextToolTip() As String Implements ILMObject.TextToolTip
         Get
-            Return CStr(GetProp("TextToolTip", ""))
+            Dim t As CLMToolTip = TryCast(GetProp("ToolTip"), CLMToolTip)
+            Return If(t Is Nothing, "", t.Message)
         End Get
         Set(ByVal value As String)
-            SetProp("TextToolTip", value)
+            Dim t As CLMToolTip = TryCast(GetProp("ToolTip"), CLMToolTip)
+            If t Is Nothing Then t = New CLMToolTip() : SetProp("ToolTip", t)
+            t.Message = value
         End Set
     End Property
     Public Overridable Property GroupName() As String

@@ -1,8 +1,7 @@
 ' Stand-in for the native engine's tooltip (LMHypKernelWrp6.CLMToolTip) and sound preview (CLMPreviewSound).
 ' The tooltip keeps its text, delay, sound, colours and font (FontDesc: a FontConverter invariant string) as state.
 ' Font handles: GetFont returns a number registered in the AppDomain as "LMFONT:<n>" -> this tooltip, so that
-' LMUtilCOM6.CLMUtil.ChooseFontA can read and set FontDesc through it; GetHFont returns a GDI font handle where
-' System.Drawing can make one (else 0).
+' LMUtilCOM6.CLMUtil.ChooseFontA can read and set FontDesc through it.
 Imports System.Collections.Generic
 Imports System.Xml.Linq
 
@@ -69,13 +68,6 @@ Public Class CLMToolTip
     Public Sub GetFont(ByRef handle As Long)
         handle = Threading.Interlocked.Increment(s_next)
         AppDomain.CurrentDomain.SetData("LMFONT:" & handle, Me)
-    End Sub
-    Public Sub GetHFont(ByRef handle As Long)
-        handle = 0
-        Try
-            handle = CType(New System.Drawing.FontConverter().ConvertFromInvariantString(FontDesc), Font).ToHfont().ToInt64()
-        Catch
-        End Try
     End Sub
 
     Public Function Clone() As Object Implements ICloneable.Clone

@@ -6,6 +6,7 @@ Public Class CLMPage
 
     Public Sub New()
         Kind = "LMPAGE"
+        SetProp("BgGColorStr", "255, 255, 255")
     End Sub
 
     Public Property CaptionTitle() As String

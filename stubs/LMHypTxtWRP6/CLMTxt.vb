@@ -8,7 +8,7 @@ Public Class CLMTxt
 
     Public Sub New()
         Kind = "LMTXT"
-        SetProp("BgColorStr", "ARGB:FFFFFFFF") : SetProp("BgColorInvisible", True)
+        SetProp("BgColorStr", "255, 255, 255") : SetProp("BgColorInvisible", True)
     End Sub
 
     Private Function I(ByVal key As String) As Integer
