@@ -896,8 +896,8 @@ Public Class CLMKernel
         Directory.CreateDirectory(dir)
     End Sub
 
-    ' The registry base key, ending with "\": the one the program handed to CLMDocument.Initialise (which sets
-    ' RegKeyBase); the stand-in's own for a kernel made without a document.
+    ' The registry base key the program handed to CLMDocument.Initialise (which sets RegKeyBase); the stand-in's own
+    ' for a kernel made without a document. GetRegKeyBase answers it ending with "\", as its callers add subkeys.
     Public Property RegKeyBase() As String = "Software\WebEditorStandIn\6.0\"
 
     Public Sub GetRegKeyBase(ByRef key As String)
