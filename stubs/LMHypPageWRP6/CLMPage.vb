@@ -6,7 +6,6 @@ Public Class CLMPage
 
     Public Sub New()
         Kind = "LMPAGE"
-        SetProp("BgGColorStr", "255, 255, 255")
     End Sub
 
     Public Property CaptionTitle() As String
@@ -59,7 +58,15 @@ Public Class CLMPage
         End Set
     End Property
 
-    ' background colour: the bag's BgGColorStr, "r, g, b" as the colour editors write it
+    ' background colour: the bag's BgGColorStr, "r, g, b" as the colour editors write it (white until one is set)
+    Public Overrides Property BgGColorStr() As String
+        Get
+            Return CStr(GetProp("BgGColorStr", "255, 255, 255"))
+        End Get
+        Set(ByVal value As String)
+            SetProp("BgGColorStr", value)
+        End Set
+    End Property
     Public Sub SetColor(ByVal r As Byte, ByVal g As Byte, ByVal b As Byte, ByVal flag As Boolean)
         BgGColorStr = r & ", " & g & ", " & b
         SetProp("ColorFlag", flag)
