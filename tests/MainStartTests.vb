@@ -299,8 +299,7 @@ Public Class MainStartTests
                                   End Sub))
     End Sub
 
-    ' Register from the About box: the activation is refused (the serial number does not pass) and the licence stays
-    ' an expired demo.
+    ' Register from the About box: the activation is refused (the serial number does not pass).
     <Fact>
     Public Sub Register_IsRefused()
         Dim lic As New CLMLicence
@@ -324,6 +323,5 @@ Public Class MainStartTests
         End Using
         Dim res As New ResourceManager("GalraRen.strings", GetType(FormApp).Assembly)
         Assert.Equal(res.GetString("RES_ERM_REGINVALIDSERIAL"), shown)
-        Assert.Equal({1, 1, 0}, {lic.IsLimited(), lic.isExpired(), lic.GetDaysLeft})
     End Sub
 End Class

@@ -227,15 +227,15 @@ Public Property Objet() As CLMObject
     ''' </summary>
     Public Function IsCanOpenInNewWindow(ByVal LinkTo As String) As Boolean
 
-        If UCase(Mid(m_branch.LinkTo, 1, 6)) = "GADGET" And m_branch.GadgetID > 0 Then
+        If UCase(Mid(LinkTo, 1, 6)) = "GADGET" And m_branch.GadgetID > 0 Then
             Return (False)
         End If
         'Gadgets - No LinkTo - no Objectname - 07/09/07(Changes)
-        If Len(m_branch.LinkTo) = 0 Then
+        If Len(LinkTo) = 0 Then
             Return (False)
         End If
         'End Change
-        If UCase(Mid(m_branch.LinkTo, 1, 6)) = "MAILTO" Then
+        If UCase(Mid(LinkTo, 1, 6)) = "MAILTO" Then
             Return (False)
         Else
             Return (True)

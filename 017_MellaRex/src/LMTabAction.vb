@@ -242,7 +242,8 @@ Public Class LMTabAction
         End If
 
         If m_ObjectName <> m_object.ObjectName Then
-            RenameObjectNameInTab(m_ObjectName)
+            RenameObjectNameInTab(m_object.ObjectName)
+            m_ObjectName = m_object.ObjectName
         End If
         UcEventAction21.NotifyOK()
 
@@ -425,7 +426,7 @@ Public Class LMTabAction
         Exit Sub
 err_delay:
         Dim res As Integer
-        res = MsgBox("RES_ACTION_BAD_DELAY", MsgBoxStyle.Exclamation, ResMan.GetString("RES_ERROR"))
+        res = MsgBox(ResMan.GetString("RES_ACTION_BAD_DELAY"), MsgBoxStyle.Exclamation, ResMan.GetString("RES_ERROR"))
         If res = MsgBoxResult.Cancel Then
             txtDelay.Undo()
         Else

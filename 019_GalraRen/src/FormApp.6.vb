@@ -307,7 +307,7 @@ Partial Public Class FormApp
         End If
         C1CmdSelectAll.Enabled = flagproject
         Dim clipboardinfo As Object
-        clipboardinfo = VBHelpers.GetClipboardPasteInfo
+        clipboardinfo = LMWebCreatorProjectRes6.VBHelpers.GetClipboardPasteInfo
         C1CmdPaste.Enabled = CType((clipboardinfo And flagproject), Boolean)
         C1CmdLink.Enabled = CType((flagEstat And flagproject), Boolean) 
 
@@ -404,6 +404,7 @@ Partial Public Class FormApp
         ' Follow-link requires exactly one selected object whose first branch links to a .PAG
         ' file. The extension test ignores case.
         If doc.m_kernel.GetNSelect() = 1 Then
+            C1CmdFollowLink.Enabled = False
 
             Dim strIDList() As String
             doc.m_kernel.GetListNameSelect(strIDList)

@@ -164,6 +164,12 @@ Partial Public Class FormApp
         Me.PreferencesItem_Click(Nothing, Nothing)
     End Sub
 
+    Private Sub MenuItemLibraryManager_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItemLibraryManager.Click
+        '------------------------------------------------------------------------------------------------------------------------------
+
+        Me.C1CmdLibManager_Click(Nothing, Nothing)
+    End Sub
+
     Private Sub FormApp_DragOver(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles Me.DragOver
         '---------------------------------------------------------------------------------------------------------------------------
 

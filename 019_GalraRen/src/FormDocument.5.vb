@@ -388,6 +388,7 @@ Partial Public Class FormDocument
         Me.C1SubAddGroup.Shortcut = CType(resources.GetObject("C1SubAddGroup.Shortcut"), System.Windows.Forms.Shortcut)
         Me.C1SubAddGroup.Text = resources.GetString("C1SubAddGroup.Text")
         Me.C1SubAddGroup.ToolTipText = resources.GetString("C1SubAddGroup.ToolTipText")
+        Me.C1CommandLink3.Command = Me.C1CmdNewGroup
         Me.C1CommandLink3.Text = resources.GetString("C1CommandLink3.Text")
         Me.C1CommandLink15.Command = Me.C1CmdRemoveGroup
         Me.C1CommandLink15.Text = resources.GetString("C1CommandLink15.Text")

@@ -284,7 +284,7 @@ Partial Public Class FormDocument
 #Region " right click menu management "
 
     Public Sub ContextMenu1_Popup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenu1.Popup
-        Me.C1CmdPaste.Enabled = VBHelpers.GetClipboardPasteInfo()
+        Me.C1CmdPaste.Enabled = LMWebCreatorProjectRes6.VBHelpers.GetClipboardPasteInfo()
         Me.PopulateGroupMenu(Me.C1SubAddGroup)
         ' The main form's menu states are recomputed first, so the values copied below are
         ' current. Paste is taken from the main form after this, not from the clipboard check

@@ -397,9 +397,8 @@ Public Class FormOpenProject
 
         m_baseDir = str
         m_kernel.SetOpenFileInitialDirectory("Path_Projects", m_baseDir)
-        ' This only repaints the path; the list is reloaded by Timer1_Tick under its
-        ' subfolder-count rule.
         Panel2.Invalidate()
+        RefreshDlg()
 
     End Sub
 

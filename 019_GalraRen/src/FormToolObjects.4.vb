@@ -128,7 +128,7 @@ Partial Public Class FormToolObjects
                 MsgBox(m_ResMan.GetString("RES_RENPAG_EXISTS"), MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, m_ResMan.GetString("RES_ERROR"))
             Else
                 Dim fs2 As New IO.FileInfo(outFilename)
-                If Not UCase(fs2.DirectoryName).StartsWith(UCase(pKernel.ScnPath)) And Not UCase(pKernel.ScnPath) = UCase(fs2.DirectoryName) Then
+                If Not UCase(fs2.DirectoryName).StartsWith(UCase(pKernel.ScnPath)) And Not UCase(pKernel.ScnPath) = UCase(fs2.DirectoryName & IO.Path.DirectorySeparatorChar) Then
                     MsgBox("Les pages d'un projet doivent être dans le répertoire de celui-ci ou dans un de ses sous-répertoires")
                     saveFileDialog1.InitialDirectory = pKernel.ScnPath
                 Else

@@ -3,7 +3,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' The program's shared pieces: the edition flag, the lock and repair of the C1 command layout kept in the
-''' program's .config file, and the paste check of the menus.
+''' program's .config file.
 ''' </summary>
 Public Module VBHelpers
     ' True for the Pro edition (set by FormApp's constructor from the executable's name).
@@ -33,10 +33,4 @@ Public Module VBHelpers
             ConfigurationManager.RefreshSection("appSettings")
         End If
     End Sub
-
-    ' True when the Windows clipboard holds something to paste.
-    Public Function GetClipboardPasteInfo() As Boolean
-        Dim data As IDataObject = Clipboard.GetDataObject()
-        Return data IsNot Nothing AndAlso data.GetFormats().Length > 0
-    End Function
 End Module
