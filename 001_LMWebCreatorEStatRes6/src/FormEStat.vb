@@ -201,11 +201,11 @@ Partial Class FormEStat
     End Sub
 
     Private Sub ButAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButAbout.Click
-        System.Diagnostics.Process.Start("http://www.vendor.example/estat/about.asp")
+        MellaRex.Util.StartAddress("http://www.vendor.example/estat/about.asp")
     End Sub
 
     Private Sub ButViewAccount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButViewAccount.Click
-        System.Diagnostics.Process.Start("http://www.vendor.example/estat/account.asp")
+        MellaRex.Util.StartAddress("http://www.vendor.example/estat/account.asp")
     End Sub
 
     ''' <summary>SetTitle : Modifie le titre du formulaire en fonction du nouveau nom d'objet saisi dans l'onglet General</summary>
@@ -233,6 +233,11 @@ Partial Class FormEStat
         HelpDlg()
         hlpevent.Handled = True
     End Sub
+
+    ' Mono validates every box of the form when it closes, Windows only the one being left: do as Windows.
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
 
     ' PROCESSDIALOGKEY - On désactive Enter et Escape
     ' -----------------------------------------------

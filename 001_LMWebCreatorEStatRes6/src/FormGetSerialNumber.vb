@@ -227,10 +227,10 @@ Public Class FormGetSerialNumber
 
 
     Private Sub LinkCharte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkChartes.Click
-        System.Diagnostics.Process.Start("http://www.sitetools.example/webcreator/webcreator3/CharteEstat.asp")
+        MellaRex.Util.StartAddress("http://www.sitetools.example/webcreator/webcreator3/CharteEstat.asp")
     End Sub
     Private Sub LinkConditions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LinkConditions.Click
-        System.Diagnostics.Process.Start("http://www.sitetools.example/webcreator/webcreator3/CharteEstat.asp")
+        MellaRex.Util.StartAddress("http://www.sitetools.example/webcreator/webcreator3/CharteEstat.asp")
     End Sub
 
 

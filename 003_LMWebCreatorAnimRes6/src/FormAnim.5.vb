@@ -620,6 +620,11 @@ ErrHandler:
 		hlpevent.Handled = True
 	End Sub
 	
+	' Mono validates every box of the form when it closes, Windows only the one being left: do as Windows.
+	Public Overrides Function ValidateChildren() As Boolean
+		Return Validate()
+	End Function
+
 	''' <summary>
 	''' Escape closes with Cancel. Enter commits the action tab through ButOk_Click and closes with
 	''' OK.

@@ -213,6 +213,11 @@ Public Class FormFormulaire
 
     End Sub
 
+    ' Mono validates every box of the form when it closes, Windows only the one being left: do as Windows.
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
+
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
 
         If keyData = Keys.Escape Then

@@ -246,6 +246,11 @@ ByeBye:
         hlpevent.Handled = True
     End Sub
 
+    ' Mono validates every box of the form when it closes, Windows only the one being left: do as Windows.
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
+
     Protected Overrides Function ProcessDialogKey( _
     ByVal keyData As System.Windows.Forms.Keys) As Boolean
 

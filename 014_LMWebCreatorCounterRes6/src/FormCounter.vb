@@ -193,6 +193,11 @@ Partial Public Class FormCounter
         Me.TextHtmlCode.ResetText()
     End Sub
 
+    ' Mono validates every box of the form when it closes, Windows only the one being left: do as Windows.
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
+
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         ' Si l'utilisateur presse la touche escape on ferme simplement la fenêtre. 
         If keyData = Keys.Escape Then

@@ -50,7 +50,7 @@ Public Class FormDelta
 	
 	Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
 		Dim url As String = ResMan.GetString("RES_HOSTING_URL")
-		System.Diagnostics.Process.Start(url)
+		Util.StartAddress(url)
 
 	End Sub
 

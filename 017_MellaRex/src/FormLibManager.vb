@@ -36,6 +36,9 @@ Public Class FormLibManager
         m_kernel = _kernel
         ' Needs m_kernel for the registry path, so it must run after the kernel is set.
         LoadWindowState()
+        ' Mono scales the form again as it is shown (AutoScaleBaseSize), after these bounds: nothing is saved
+        ' until Load has restored them once more.
+        m_loadingReg = True
 
         ' Masquer le bouton du site internet si local
         Dim strLanguage As String
@@ -276,7 +279,7 @@ Public Class FormLibManager
     End Sub
 
     Private Sub butInternet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butInternet.Click
-        Process.Start(Me.m_kernel.LibraryURL)
+        Util.StartAddress(Me.m_kernel.LibraryURL)
     End Sub
 
     Private Sub HelpDlg()
@@ -377,6 +380,10 @@ Public Class FormLibManager
 
         m_loadingReg = False
     End Function
+
+    Private Sub FormLibManager_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadWindowState()
+    End Sub
 
     Private Sub FormSelectProject_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         Me.SaveWindowState()

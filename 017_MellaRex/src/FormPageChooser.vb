@@ -11,6 +11,9 @@ Public Class FormPageChooser
 		' This must follow the assignment of m_kernel, because both registry methods do nothing
 		' while the kernel is Nothing.
 		LoadWindowState()
+		' Mono scales the form again as it is shown (AutoScaleBaseSize), after these bounds: nothing is saved
+		' until Load has restored them once more.
+		m_loadingReg = True
 		' Add any initialization after the InitializeComponent() call
 		Me.UcPageSelection1.Init(m_kernel)
         m_apputil.ValidQuicktimeAndOS()
@@ -173,6 +176,10 @@ Public Class FormPageChooser
 
 
     End Function
+	Private Sub FormPageChooser_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+		LoadWindowState()
+	End Sub
+
 	Private Sub FormSelectPage_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
 		SaveWindowState()
     End Sub

@@ -45,6 +45,9 @@ Public Class FormSelectMenu
         ' Must follow the m_kernel assignment, because the registry base path comes from the
         ' kernel; with no kernel nothing is restored.
         Me.LoadWindowState()
+        ' Mono scales the form again as it is shown (AutoScaleBaseSize), after these bounds: nothing is saved
+        ' until Load has restored them once more.
+        m_loadingReg = True
 
         butImport.Visible = False
 
@@ -342,6 +345,10 @@ Public Class FormSelectMenu
             m_loadingReg = False
         End If
     End Function
+
+    Private Sub FormSelectMenu_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadWindowState()
+    End Sub
 
     Private Sub FormSelectSound_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         SaveWindowState()

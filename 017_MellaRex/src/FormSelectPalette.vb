@@ -17,6 +17,9 @@ Public Class FormSelectPalette
         'Add any initialization after the InitializeComponent() call
         m_kernel = kern
         Call LoadWindowState()
+        ' Mono scales the form again as it is shown (AutoScaleBaseSize), after these bounds: nothing is saved
+        ' until Load has restored them once more.
+        m_loadingReg = True
     End Sub
 
     Private m_blnInitDone As Boolean = False
@@ -234,6 +237,10 @@ Public Class FormSelectPalette
         m_loadingReg = False
     End Function
 
+
+    Private Sub FormSelectPalette_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadWindowState()
+    End Sub
 
     Private Sub FormSelectSound_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         Call SaveWindowState()

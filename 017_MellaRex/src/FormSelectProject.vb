@@ -19,9 +19,16 @@ Public Class FormSelectProject
         InitializeComponent()
 
         m_kernel = kern
+        ' m_baseDir is used as a folder ending with a backslash. Names are appended to it
+        ' directly, and other code trims its last character for display. It is read here, as the
+        ' folder panel may be painted before the first activation (Mono).
+        m_kernel.GetOpenFileInitialDirectory("Path_Projects", m_baseDir)
         ' Must follow the m_kernel assignment, since LoadWindowState does nothing without a
         ' kernel. It runs before the form is shown, so the stored bounds override the designer's.
         LoadWindowState()
+        ' Mono scales the form again as it is shown (AutoScaleBaseSize), after these bounds: nothing is saved
+        ' until Load has restored them once more.
+        m_loadingReg = True
         lang = lng
         slang = slng
     End Sub
@@ -70,10 +77,6 @@ Public Class FormSelectProject
         Dim fi As New System.IO.FileInfo(Application.ExecutablePath)
 
         apppath = fi.Directory.FullName & "\"
-
-        ' m_baseDir is used as a folder ending with a backslash. Names are appended to it
-        ' directly, and other code trims its last character for display.
-        m_kernel.GetOpenFileInitialDirectory("Path_Projects", m_baseDir)
 
         Dim batiStr As Object = m_ResMan.GetString("RES_PROJECTSTR")
         Dim extnTempStr As Object = 1
@@ -487,6 +490,10 @@ Public Class FormSelectProject
     End Function
 
 #End Region
+
+    Private Sub FormSelectProject_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadWindowState()
+    End Sub
 
     Private Sub FormSelectProject_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         SaveWindowState()

@@ -103,4 +103,16 @@ Public Class Util
 
     End Function
 
+    ''' <summary>
+    ''' Starts a web or mailto address with the system's handler; where the system cannot (Mono), hands it to
+    ''' xdg-open.
+    ''' </summary>
+    Public Shared Sub StartAddress(ByVal address As String)
+        Try
+            System.Diagnostics.Process.Start(address)
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("xdg-open", address)
+        End Try
+    End Sub
+
 End Class

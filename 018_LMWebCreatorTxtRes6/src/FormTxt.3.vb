@@ -246,6 +246,11 @@ Partial Public Class FormTxt
         ' This marks the F1 request as handled so it does not go on to the parent.
         hlpevent.Handled = True
     End Sub
+    ' Mono validates every box of the form when it closes, Windows only the one being left: do as Windows.
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
+
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         ' Escape closes without ButOk_Click, so margins are not saved. Colour, transparency and
         ' marquee edits were already written to txt by their handlers.

@@ -279,6 +279,11 @@ Partial Public Class FormTxtBranch
        hlpevent.Handled = True
    End Sub
 
+   ' Mono validates every box of the form when it closes, Windows only the one being left: do as Windows.
+   Public Overrides Function ValidateChildren() As Boolean
+       Return Validate()
+   End Function
+
    Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
        ' Escape closes with Cancel and skips ButOk_Click, so nothing is written back.
        If keyData = Keys.Escape Then

@@ -36,9 +36,9 @@ Public Class FormAbout
     Private Sub FireLink(ByVal link As String)
         ' Any text containing "@" is treated as an e-mail address.
         If link.IndexOf("@") <> -1 Then
-            System.Diagnostics.Process.Start("mailto:" & link)
+            MellaRex.Util.StartAddress("mailto:" & link)
         Else
-            System.Diagnostics.Process.Start(link)
+            MellaRex.Util.StartAddress(link)
         End If
     End Sub
 

@@ -126,8 +126,6 @@ Partial Public Class FormApp
 
         Dim app_reg_base_key As String = m_ResMan2.GetString("RES_APPREGBASEKEY")
 
-        Dim maxve As Long, leftve As Long, topve As Long, widthve As Long, heightve As Long, cno As Double
-
         m_apputil = New LMHypAppWRP6.CLMAppUtil
 
         m_apputil.ValidQuicktimeAndOS()
@@ -240,13 +238,6 @@ Partial Public Class FormApp
         AddHandler m_manager.ContextMenu, AddressOf Me.MagickContextMenuHandler
 
         OpenFile.m_kernel = m_bidonkernel
-        ' Only position and size are applied here; the maximised flag goes to globalmax.
-        m_preference.GetApplicationBound(maxve, leftve, topve, widthve, heightve, cno)
-        Me.Left = leftve
-        Me.Top = topve
-        Me.Width = widthve
-        Me.Height = heightve
-        globalmax = maxve
 
         form_wait.Close()
         form_wait = Nothing

@@ -514,15 +514,15 @@ Partial Public Class FormApp
     ' ------------------------------------------------
     Private Sub FAQItem_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdFAQ.Click
         Dim path = m_ResMan.GetString("RES_URLFAQ")
-        ' Process.Start hands the resource string to the shell, which opens it with the
+        ' StartAddress hands the resource string to the system, which opens it with the
         ' default handler for that kind of address.
-        System.Diagnostics.Process.Start(path)
+        MellaRex.Util.StartAddress(path)
     End Sub
     '       check for updates
     ' ------------------------------------------------
     Private Sub CheckForUpdatesItem_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdUpdate.Click
         Dim path = m_ResMan.GetString("RES_URLUPDATES")
-        System.Diagnostics.Process.Start(path)
+        MellaRex.Util.StartAddress(path)
     End Sub
     '       about
     ' ------------------------------------------------
@@ -540,7 +540,7 @@ Partial Public Class FormApp
     ' ------------------------------------------------
     Private Sub DidactItem_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdDidact.Click
         Dim path = m_ResMan2.GetString("RES_DIDACT")
-        System.Diagnostics.Process.Start(path)
+        MellaRex.Util.StartAddress(path)
     End Sub
     '       How to create a web page using templates
     ' ------------------------------------------------
@@ -577,7 +577,7 @@ Partial Public Class FormApp
     ' ------------------------------------------------
     Private Sub WebCreatorOnLineItem_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdWC3Online.Click
         Dim path = m_ResMan2.GetString("RES_MINDMINISITES")
-        System.Diagnostics.Process.Start(path)
+        MellaRex.Util.StartAddress(path)
     End Sub
 
 

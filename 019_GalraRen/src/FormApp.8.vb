@@ -135,6 +135,15 @@ Partial Public Class FormApp
 
 
     Private Sub FormApp_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The saved bounds are applied at Load, after the form's autoscaling (Mono scales it again as it is
+        ' shown). Only position and size are applied here; the maximised flag goes to globalmax.
+        Dim maxve As Long, leftve As Long, topve As Long, widthve As Long, heightve As Long, cno As Double
+        m_preference.GetApplicationBound(maxve, leftve, topve, widthve, heightve, cno)
+        Me.Left = leftve
+        Me.Top = topve
+        Me.Width = widthve
+        Me.Height = heightve
+        globalmax = maxve
 
         ' The statistics command is added to the toolbar only for fr-FR. For every other language,
         ' it is hidden along with its how-to and the online command.

@@ -319,9 +319,6 @@ Partial Public Class FormApp
     Private Sub C1CmdUpgrade_Click(ByVal sender As Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdUpgrade.Click
 
         Dim webpage As Object = m_ResMan.GetString("RES_URLUPGRADE")
-        Dim URLExec As New System.Diagnostics.Process
-        ' Start is called through an instance but is the shared overload, so the URL opens with
-        ' the shell's default handler.
-        URLExec.Start(webpage)
+        MellaRex.Util.StartAddress(webpage)
     End Sub
 End Class

@@ -140,7 +140,7 @@ Partial Public Class FormRegister
 
         Catch
             ' il y a eu un problème, lancer le manuel
-            Call Process.Start(m_ResMan.GetString("RES_URLREGISTER"))
+            Call MellaRex.Util.StartAddress(m_ResMan.GetString("RES_URLREGISTER"))
 
         End Try
 
@@ -239,7 +239,7 @@ Partial Public Class FormRegister
         If pos > 0 Then
             opt &= "?batch=" & CStr(m_licence.GetBatchNumber)
         End If
-        Call Process.Start(opt)
+        Call MellaRex.Util.StartAddress(opt)
     End Sub
 
 
