@@ -67,9 +67,6 @@ Public Class DocumentTests
     <Fact>
     Public Sub NewProject_FromTheLibraryIsOpened()
         app.m_bidonkernel.SetOpenFileInitialDirectory("Path_Projects", m_scn & Path.DirectorySeparatorChar)
-        ' without a window manager the chooser paints before its first activation has read its folder: let it go on
-        Dim early As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
-        AddHandler Application.ThreadException, early
         Drive(Sub() Click(app, "C1CmdNewProject"),
               [Step]("FormSelectProject", Sub(f)
                                               Ctl(Of TextBox)(f, "TextProjectName").Text = "Shop"
@@ -78,7 +75,6 @@ Public Class DocumentTests
                                               it.Selected = True
                                               Ctl(Of Button)(f, "butOK").PerformClick()
                                           End Sub))
-        RemoveHandler Application.ThreadException, early
         doc = CType(app.ActiveMdiChild, FormDocument)
         Assert.Equal(Path.Combine(m_scn, "Shop", "Shop.lwc"), New FileInfo(doc.m_project.filename).FullName)
         Assert.Equal(Path.Combine(m_scn, "Shop", "index.pag"), New FileInfo(doc.m_kernel.GetCurrentPageFilename()).FullName)

@@ -48,9 +48,7 @@ Friend Module MediaFiles
         Return steps.ToArray()
     End Function
 
-    ' Keeps the text of, and closes, any message box that no step expects. Mono's Form.Close validates every field of
-    ' every tab (Windows only the focused one): the unused tooltip-delay and window-name boxes of MellaRex's Action and
-    ' Link tabs then refuse their empty text, so closing FormSound or FormAnim shows their messages.
+    ' Keeps the text of, and closes, any message box that no step expects.
     Public Class BoxGuard
         Implements IDisposable
         Public ReadOnly Texts As New List(Of String)

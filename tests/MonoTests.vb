@@ -102,11 +102,18 @@ Public Class MonoTests
     Public Sub SavedSizes_AreTheSizesRestored()
         Dim pref As New CLMPreference
         pref.Load(New Resources.ResourceManager("GalraRen.webcreator", GetType(FormApp).Assembly).GetString("RES_APPREGBASEKEY"))
-        pref.SetApplicationBound(0, 20, 30, 910, 640, 0.3)
+        Dim st, l, t, w, h As Long, pct As Double
+        pref.GetApplicationBound(st, l, t, w, h, pct)
+        pref.SetApplicationBound(0, l, t, 910, 640, pct)
         pref.Save()
-        Using app As FormApp = NewApp()
-            Assert.Equal(New Drawing.Size(910, 640), app.Size)
-        End Using
+        Try
+            Using app As FormApp = NewApp()
+                Assert.Equal(New Drawing.Size(910, 640), app.Size)
+            End Using
+        Finally
+            pref.SetApplicationBound(st, l, t, w, h, pct)
+            pref.Save()
+        End Try
         Dim k As New CLMKernel()
         k.ScnPath = m_dir & Path.DirectorySeparatorChar
         Dim base As String = Nothing

@@ -47,11 +47,6 @@ Public Class PageTests
         k.ScnPath = scn
         Dim err As String = Path.Combine(scn, "Pages", "Denied.pag")
         Call New CLMKernel().SavePage(err)
-        ' MellaRex's page chooser keeps its size in the registry and, under Mono, grows it by its font scaling at each
-        ' opening until it can no longer be drawn (see the report): it starts from its designed size here.
-        Dim key As String = ""
-        k.GetRegKeyBase(key)
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(key & "Environnement\PageChooser", False)
         Return err
     End Function
 

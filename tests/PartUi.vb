@@ -13,12 +13,6 @@ Imports Xunit
 Friend Module PartUi
     Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
 
-    ' Mono scales each old-style autoscaled dialog again at every opening, so the window sizes that dialogs save
-    ' would grow from run to run: each run starts from none.
-    Sub New()
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\WebEditorStandIn\6.0\Environnement", False)
-    End Sub
-
     Public Function Ctl(Of T)(ByVal o As Object, ByVal name As String) As T
         Dim ty As Type = o.GetType()
         While ty IsNot Nothing

@@ -67,10 +67,6 @@ Public Class ProjectTests
         Dim pr As CLMProject = NewProject(k)
         Dim page As String = k.ScnPath & "Pages" & Path.DirectorySeparatorChar & "p2.pag"
         Dim f As FormProject = NewForm(k, pr)
-        ' the chooser's saved placement grows on each opening under Mono: start it from its default
-        Dim key As String = Nothing
-        k.GetRegKeyBase(key)
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(key & "Environnement\PageChooser", False)
         Drive(Sub() f.ShowDialog(),
               [Step]("FormProject", Sub(d) d.BeginInvoke(New Action(Sub() Ctl(Of Button)(d, "ButFirstPageFile").PerformClick()))),
               [Step]("FormPageChooser", Sub(d)

@@ -159,12 +159,7 @@ Public Class TxtTests
     Private Shared Function BranchDialog(ByVal txt As CLMTxt, ByVal tb As CLMTxtBranch, ByVal br As CLMBranch, ByVal act As Action(Of Form)) As Long
         Dim ret As Long
         Dim t As Object = txt, tbo As Object = tb, bo As Object = br, tip As Object = New CLMToolTip()
-        ' Mono validates every box when a form closes, and LMTabBranch refuses an empty window name with a message
-        Dim named As Action(Of Form) = Sub(f)
-                                           Ctl(Of TextBox)(Ctl(Of Object)(f, "LmTabBranch1"), "txtWindowName").Text = "LinkWindow"
-                                           act(f)
-                                       End Sub
-        Drive(Sub() ret = New ComTxtBranch().ModifyDialog(t, tbo, bo, tip, txt.ObjectName, "en-US"), [Step]("FormTxtBranch", named))
+        Drive(Sub() ret = New ComTxtBranch().ModifyDialog(t, tbo, bo, tip, txt.ObjectName, "en-US"), [Step]("FormTxtBranch", act))
         Return ret
     End Function
 
