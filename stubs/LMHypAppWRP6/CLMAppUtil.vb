@@ -123,6 +123,13 @@ Friend Module AppFiles
         Return sb.ToString()
     End Function
 
+    ' The files an object shows or plays (picture, sound, Flash, an animation's images), absolute.
+    Public Function UsedFiles(ByVal o As CLMObject, ByVal scn As String) As List(Of String)
+        Dim l As New List(Of String)(If(CBool(o.GetProp("IsIAnim", False)), CType(o.GetProp("ListAnimFilenames", New String() {}), String()), New String() {CStr(o.GetProp("Filename", ""))}))
+        l.Add(CStr(o.GetProp("SoundFilename", "")))
+        Return l.FindAll(Function(f) f <> "").ConvertAll(Function(f) Resolve(f, scn))
+    End Function
+
     Public Function IsPage(ByVal f As String) As Boolean
         Return f.EndsWith(".pag", StringComparison.OrdinalIgnoreCase)
     End Function
@@ -342,9 +349,24 @@ Public Class CLMDiffusion
             Next
         End If
         Directory.CreateDirectory(outputPath)
+        Dim lang As String = ""
+        m_kernel.GetAppliactionLanguage(lang)
         For Each p As String In pages
             If Not File.Exists(p) Then Continue For
             Dim k As CLMKernel = LoadPageKernel(p, scn)
+            ' An object whose file is missing: MellaRex.ComFileNotFound asks (0 deletes it from the page, 1 ignores
+            ' it, -1 stops publishing).
+            For Each o As CLMObject In Objects(k)
+                Dim missing As String = UsedFiles(o, scn).Find(Function(f) Not File.Exists(f))
+                If missing Is Nothing Then Continue For
+                Select Case CLng(CLMKernel.CreateComObject("MellaRex.ComFileNotFound").Execute(missing, p, o.ObjectName, lang))
+                    Case 0
+                        k.DeleteOneSelectObjets(o.ObjectName)
+                        k.SaveClick()
+                        If kernel IsNot Nothing AndAlso Same(p, kernel.GetCurrentPageFilename()) Then kernel.DeleteOneSelectObjets(o.ObjectName)
+                    Case -1 : Return
+                End Select
+            Next
             Dim html As String = PageHtml(k, proj.MetaTags,
                 Function(l) If(IsPage(l), htmlOf(l), l),
                 Function(f)
@@ -358,6 +380,12 @@ Public Class CLMDiffusion
             Directory.CreateDirectory(DirOf(outFile))
             File.WriteAllText(outFile, html, Encoding.UTF8)
         Next
+        ' After a whole project, MellaRex.ComDelta asks whether the changes since the last publishing go into the delta
+        ' folder.
+        If Not String.IsNullOrEmpty(pageFile) Then Return
+        Dim delta As Object = CLMKernel.CreateComObject("MellaRex.ComDelta")
+        delta.SetScnPath(scn)
+        If delta.CheckFTP(lang, kernel) = 1 Then delta.DoDelta()
     End Sub
 
     Public Sub Dispose()

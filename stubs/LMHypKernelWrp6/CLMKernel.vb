@@ -647,6 +647,12 @@ Public Class CLMKernel
         GetAppliactionLanguage(lang)
         Dim arg As Object = o
         Dim ok As Boolean
+        ' The dialogs write into the object while the user edits: its state (tooltip included, its text through the
+        ' tooltip's own member) is kept and put back when the dialog is cancelled.
+        Dim kept As CLMObject = o.CloneState()
+        Dim tip As CLMToolTip = ToolTipOf(o)
+        Dim tipKept As String = If(tip Is Nothing, Nothing, tip.Message)
+        Dim dirty As Boolean = m_dirty
         m_editing = o
         Try
             ok = If(param Is Nothing, CBool(p.ModifyDialog(arg, lang)), CBool(p.ModifyDialog(arg, lang, param)))
@@ -656,8 +662,22 @@ Public Class CLMKernel
         If ok Then
             m_dirty = True
             RaiseEvent OnElementModified()
+        Else
+            Dim cur As String = o.ObjectName
+            o.CopyStateFrom(kept)
+            ObjectRenamed(o, cur, o.ObjectName)
+            If tip IsNot Nothing Then ToolTipOf(o).Message = tipKept
+            m_dirty = dirty
         End If
         Return ok
+    End Function
+
+    ' The object's tooltip, for the kinds that have one.
+    Private Shared Function ToolTipOf(ByVal o As CLMObject) As CLMToolTip
+        If o.GetType().GetMethod("GetToolTip") Is Nothing Then Return Nothing
+        Dim tip As CLMToolTip = Nothing
+        CObj(o).GetToolTip(tip)
+        Return tip
     End Function
 
     Public Sub ElementsModifyClick()
@@ -665,10 +685,25 @@ Public Class CLMKernel
         If sel.Count > 0 Then ModifyDialogOf(sel(0), Nothing)
     End Sub
 
-    ' The link is edited in the object's own dialog (its link tab).
+    ' The selected object's first link is edited by MellaRex.ComBranch on a copy, kept when it answers True.
     Public Sub LinkClick()
-        ElementsModifyClick()
+        Dim sel As List(Of CLMObject) = Selected()
+        If sel.Count = 0 Then Return
+        Dim b As CLMBranch = Nothing
+        sel(0).GetBranch(0, b)
+        Dim edited As Object = b.Clone()
+        Dim lang As String = ""
+        GetAppliactionLanguage(lang)
+        If Not CBool(CreateComObject("MellaRex.ComBranch").Execute(edited, lang)) Then Return
+        CType(edited, CLMBranch).CopyTo(b)
+        m_dirty = True
+        RaiseEvent OnElementModified()
     End Sub
+
+    ' A COM class of the program's libraries, by its full name (Namespace.Class of the assembly named as the namespace).
+    Public Shared Function CreateComObject(ByVal name As String) As Object
+        Return Activator.CreateInstance(System.Type.GetType(name & ", " & name.Substring(0, name.LastIndexOf("."c)), True))
+    End Function
 
     Public Sub PageModifyClick()
         If ModifyDialogOf(m_page, "") Then RaiseEvent OnPageChange()
@@ -948,9 +983,14 @@ Public Class CLMKernel
         m_page.SetProp("Filename", m_pageFile)
     End Sub
 
-    ' 1 when the page may be used as saved (changes are written first).
+    ' 1 when the page may be used as saved. With unsaved changes the user is asked: Yes saves them, No leaves them
+    ' unsaved, Cancel answers 0.
     Public Function IsSave() As Integer
-        If m_dirty AndAlso m_pageFile <> "" Then SaveClick()
+        If Not m_dirty OrElse m_pageFile = "" Then Return 1
+        Select Case MessageBox.Show("Save the changes to " & Path.GetFileName(m_pageFile) & "?", "", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+            Case DialogResult.Yes : SaveClick()
+            Case DialogResult.Cancel : Return 0
+        End Select
         Return 1
     End Function
 
