@@ -218,16 +218,17 @@ Public Class DocumentTests
         Assert.Equal("<b>1</b>", c.HtmlCode)
     End Sub
 
-    ' Link: the selected object's dialog opens (where its link is edited).
+    ' Link: the selected object's first link opens in the link dialog; Cancel leaves it as it was.
     <Fact>
     Public Sub Link_OpensTheSelectedObjectsDialog()
-        Sel(Open(), "Text1")
-        Dim title As String = Nothing
-        Drive(Sub() Click(app, "C1CmdLink"), [Step]("FormTxt", Sub(f)
-                                                                   title = f.Text
-                                                                   Ctl(Of Button)(f, "ButCancel").PerformClick()
-                                                               End Sub))
-        Assert.Contains("Text1", title)
+        Dim k As CLMKernel = Sel(Open(), "Text1")
+        Drive(Sub() Click(app, "C1CmdLink"), [Step]("FormBranch", Sub(f)
+                                                                      Ctl(Of Button)(Ctl(Of Object)(f, "LmTabBranch1"), "butDelLink").PerformClick()
+                                                                      Ctl(Of Button)(f, "butCancel").PerformClick()
+                                                                  End Sub))
+        Dim b As CLMBranch = Nothing
+        k.FindObject("Text1").GetBranch(0, b)
+        Assert.Equal(m_other, b.LinkTo)
     End Sub
 
     ' Insert > Password opens the page's properties (title, password); the page's meta tags open them on their tab.
@@ -313,7 +314,7 @@ Public Class DocumentTests
         Assert.False(File.Exists(browser.LocationURL))
     End Sub
 
-    ' Save writes the page; Close asks the engine whether the page may be left (it saves the changes) and closes.
+    ' Save writes the page; Close asks the engine whether the page may be left (Yes saves the changes) and closes.
     <Fact>
     Public Sub SaveAndClose_WriteThePage()
         Dim k As CLMKernel = Open()
@@ -321,7 +322,7 @@ Public Class DocumentTests
         Click(app, "C1CmdSave")
         Assert.Contains("Counter1", File.ReadAllText(m_index))
         k.AddObject("LMSND")
-        Click(app, "C1CmdClose")
+        Drive(Sub() Click(app, "C1CmdClose"), [Step]("MessageBoxForm", Sub(m) m.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()))
         Assert.Empty(app.MdiChildren)
         Assert.Contains("Sound1", File.ReadAllText(m_index))
     End Sub

@@ -213,7 +213,7 @@ Public Class MainStartTests
     <Fact>
     Public Sub Publish_WritesThePagesIntoTheSiteFolder()
         app.OpenDocument(m_lwc, False)
-        Click(app, "C1CmdDistributeProject")
+        Drive(Sub() Click(app, "C1CmdDistributeProject"), [Step]("FormDelta", Sub(f) Ctl(Of Button)(f, "butOK").PerformClick()))
         Dim site As String = Doc().m_kernel.ScnPath & app.m_ResMan.GetString("DIFFUSION_PATH_FULL")
         Assert.Contains("Text1", File.ReadAllText(Path.Combine(site, Doc().m_project.startPage)))
         Assert.True(File.Exists(Path.Combine(site, "Pages", "Other.html")))
@@ -231,7 +231,7 @@ Public Class MainStartTests
         pref.InternetExplorer = browser
         Try
             Doc().m_kernel.AddObject("LMCOUN")
-            Click(app, "C1CmdIE")
+            Drive(Sub() Click(app, "C1CmdIE"), [Step]("MessageBoxForm", Sub(m) m.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()))
             Assert.Contains("Counter1", Written(seen))
             Assert.Contains("Counter1", File.ReadAllText(Path.Combine(m_scn, "index.pag")))
         Finally
@@ -274,7 +274,7 @@ Public Class MainStartTests
         Doc().m_kernel.AddObject("LMCOUN")
         app.WindowState = FormWindowState.Normal
         app.Bounds = New Drawing.Rectangle(31, 42, 700, 500)
-        Click(app, "C1CmdExit")
+        Drive(Sub() Click(app, "C1CmdExit"), [Step]("MessageBoxForm", Sub(m) m.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()))
         Assert.True(app.IsDisposed OrElse Not app.Visible)
         Assert.Contains("Counter1", File.ReadAllText(Path.Combine(m_scn, "index.pag")))
         Dim pref As New CLMPreference

@@ -296,7 +296,7 @@ Partial Public Class FormToolObjects
         ''' </summary>
         Public Function GetObject() As CLMObject
             Dim obj As CLMObject
-            GetKernel().GetObjectFromName(UserID, obj)
+            If GetKernel() IsNot Nothing Then GetKernel().GetObjectFromName(UserID, obj)
             If obj Is Nothing Then
                 obj = m_objetCache
             Else
