@@ -297,7 +297,7 @@ Public Class AnimTests
                                          Ctl(Of Button)(f, "ButHelp").PerformClick()
                                      Next
                                      guard = New BoxGuard()
-                                     Run(f, "ProcessDialogKey", Keys.Escape)
+                                     Ctl(Of Button)(f, "ButOk").PerformClick()
                                  End Sub))
         guard.Dispose()
         Assert.Equal({"2 KB", "20", "10"}, sizes)

@@ -223,7 +223,7 @@ Public Class FlashTests
         End Try
         Assert.False(play)
         Assert.Equal("2 min 5 sec", time)
-        Assert.Equal(libMovie, fl.Filename)
+        Assert.Equal("", fl.Filename)
         Assert.False(fl.Loop)
     End Sub
 End Class

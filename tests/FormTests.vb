@@ -103,7 +103,7 @@ Public Class FormTests
                                                                           Ctl(Of TextBox)(g, "txtName").Text = "Contact"
                                                                           Run(g, "txtName_Validating", Nothing, New CancelEventArgs())
                                                                           title = f.Text
-                                                                          Ctl(Of Button)(f, "ButCancel").PerformClick()
+                                                                          Ctl(Of Button)(f, "ButOk").PerformClick()
                                                                       End Sub))
         Assert.Equal("Contact", o.ObjectName)
         Assert.EndsWith(" (Contact)", title)

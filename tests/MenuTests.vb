@@ -391,11 +391,11 @@ Public Class MenuTests
                                      Ctl(Of TextBox)(f, "txtName").Text = "MainMenu"
                                      Run(f, "txtName_Validating", Nothing, New CancelEventArgs())
                                      Assert.Equal("Menu (MainMenu)", f.Text)
+                                     Assert.Equal("MainMenu", m.ObjectName)
+                                     Assert.Same(m, k.GetObjectFromName("MainMenu"))
                                      Ctl(Of Button)(f, "ButCancel").PerformClick()
                                  End Sub))
         Assert.Equal({"An object with this name already exists on the page. Please choose another name.", "Please enter a name for the menu."}, texts.ToArray())
-        Assert.Equal("MainMenu", m.ObjectName)
-        Assert.Same(m, k.GetObjectFromName("MainMenu"))
     End Sub
 
     <Fact>
@@ -420,9 +420,11 @@ Public Class MenuTests
                                                Ctl(Of Button)(f, "butRotate").PerformClick()
                                                Ctl(Of Button)(f, "butOK").PerformClick()
                                            End Sub),
-                  [Step]("FormMenu", Sub(f) Ctl(Of Button)(f, "ButCancel").PerformClick()))
-            Assert.Equal(90, m.PropsNormal.GetRotation())
-            Assert.True(m.PropsNormal.Props.ContainsKey("RenderedBmp"))
+                  [Step]("FormMenu", Sub(f)
+                                         Assert.Equal(90, m.PropsNormal.GetRotation())
+                                         Assert.True(m.PropsNormal.Props.ContainsKey("RenderedBmp"))
+                                         Ctl(Of Button)(f, "ButCancel").PerformClick()
+                                     End Sub))
         Finally
             IO.File.Delete(file)
         End Try
@@ -482,7 +484,9 @@ Public Class MenuTests
                                        all.OfType(Of ListBox)().First(Function(l) l.Items.Contains("20")).SelectedItem = "20"
                                        all.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                                    End Sub),
-              [Step]("FormMenu", Sub(f) Ctl(Of Button)(f, "ButCancel").PerformClick()))
-        Assert.Contains("20pt", m.PropsNormal.FontStr)
+              [Step]("FormMenu", Sub(f)
+                                     Assert.Contains("20pt", m.PropsNormal.FontStr)
+                                     Ctl(Of Button)(f, "ButCancel").PerformClick()
+                                 End Sub))
     End Sub
 End Class

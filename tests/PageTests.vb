@@ -325,7 +325,7 @@ Public Class PageTests
                                      Assert.Equal("GlobalSelect", c1.Couleur)
                                      c1.Couleur = "ARGB:FF00FF00"
                                      Run(c1, "TextBoxTrans_LostFocus", Nothing, EventArgs.Empty)
-                                     Run(f, "ProcessDialogKey", Keys.Escape)
+                                     Ctl(Of Button)(f, "ButOk").PerformClick()
                                  End Sub))
         Dim mf As String = "", mc As String = ""
         pg.GetMask(0, mf, mc)

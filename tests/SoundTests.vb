@@ -192,7 +192,7 @@ Public Class SoundTests
                                               Ctl(Of Button)(f, "ButHelp").PerformClick()
                                           Next
                                           guard = New BoxGuard()
-                                          Run(f, "ProcessDialogKey", Keys.Escape)
+                                          Ctl(Of Button)(f, "ButOk").PerformClick()
                                       End Sub))
         Finally
             File.Delete(libFile)

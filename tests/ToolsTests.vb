@@ -174,7 +174,7 @@ Public Class ToolsTests
         Application.DoEvents()
         Assert.False(tw.skipPaint)
         PickPage(1)
-        Ctl(Of Button)(tw, "butGotoPage").PerformClick()
+        Drive(Sub() Ctl(Of Button)(tw, "butGotoPage").PerformClick(), [Step]("MessageBoxForm", Sub(m) m.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()))
         Assert.Equal(m_other, k.GetCurrentPageFilename())
         Assert.Equal({"Image1", "Page", "Project"}, Ids())
         Ctl(Of Button)(tw, "butRenamePage").PerformClick()
@@ -220,7 +220,7 @@ Public Class ToolsTests
         Try
             Open()
             Tab("TabPages")
-            Drive(Sub() Ctl(Of Button)(tw, "butNewPage").PerformClick(),
+            Drive(Sub() Ctl(Of Button)(tw, "butNewPage").PerformClick(), [Step]("MessageBoxForm", Sub(m) m.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()),
                   [Step]("FormSelectPage", Sub(f)
                                                Ctl(Of ListView)(f, "ListView").Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Home").Selected = True
                                                Ctl(Of Button)(f, "butOK").PerformClick()

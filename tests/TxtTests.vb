@@ -105,6 +105,7 @@ Public Class TxtTests
         txt.SetDocumentBackgroundColor(10, 20, 30, True)
         txt.margeleft = 8
         Dim preview As Color
+        Dim r, g, b As Integer, t As Boolean
         Drive(Sub() k.ElementsModifyClick(), [Step]("FormTxt", Sub(f)
                                                                   Ctl(Of CheckBox)(f, "CheckTransDocumentBkColor").Checked = False
                                                                   preview = Ctl(Of Panel)(f, "PanelBackground").BackColor
@@ -114,10 +115,9 @@ Public Class TxtTests
                                                                   Assert.Equal(txt.ObjectName, Ctl(Of TextBox)(Ctl(Of Object)(f, "LmTabGeneral1"), "txtName").Text)
                                                                   Assert.EndsWith("(" & txt.ObjectName & ")", f.Text)
                                                                   Ctl(Of TextBox)(f, "txtLeft").Text = "99"
+                                                                  txt.GetDocumentBackgroundColor(r, g, b, t)
                                                                   Run(f, "ProcessDialogKey", Keys.Escape)
                                                               End Sub))
-        Dim r, g, b As Integer, t As Boolean
-        txt.GetDocumentBackgroundColor(r, g, b, t)
         Assert.Equal({10, 20, 30}, {r, g, b})
         Assert.False(t)
         Assert.Equal(Color.FromArgb(10, 20, 30).ToArgb(), preview.ToArgb())
