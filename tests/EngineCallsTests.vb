@@ -108,7 +108,7 @@ Public Class EngineCallsTests
         Drive(Sub() Click(app, "C1CmdDistributeProject"), Answer("FormDelta", "radNo"))
         k.AddObject("LMCOUN")
         k.SaveClick()
-        Drive(Sub() Click(app, "C1CmdDistributeProject"), Answer("FormDelta", "radComplete"))
+        Drive(Sub() Click(app, "C1CmdDistributeProject"), Answer("FormDelta", "radDelta"))
         Assert.Equal({"index.html"}, Directory.GetFiles(Path.Combine(pub, "Changes"), "*", SearchOption.AllDirectories).Select(Function(f) Path.GetFileName(f)))
         Assert.Contains("Counter1", File.ReadAllText(Path.Combine(pub, "Changes", "index.html")))
         Assert.False(Directory.Exists(Path.Combine(pub, "Backup")))

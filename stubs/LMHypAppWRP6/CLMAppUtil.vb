@@ -380,12 +380,12 @@ Public Class CLMDiffusion
             Directory.CreateDirectory(DirOf(outFile))
             File.WriteAllText(outFile, html, Encoding.UTF8)
         Next
-        ' After a whole project, MellaRex.ComDelta asks whether the changes since the last publishing go into the delta
-        ' folder.
+        ' After a whole project, MellaRex.ComDelta asks how the site goes out (complete, changes only or not at all); for
+        ' either upload the changes since the last publishing go into the delta folder.
         If Not String.IsNullOrEmpty(pageFile) Then Return
         Dim delta As Object = CLMKernel.CreateComObject("MellaRex.ComDelta")
         delta.SetScnPath(scn)
-        If delta.CheckFTP(lang, kernel) = 1 Then delta.DoDelta()
+        If delta.CheckFTP(lang, kernel) <> 0 Then delta.DoDelta()
     End Sub
 
     Public Sub Dispose()
