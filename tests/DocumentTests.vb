@@ -81,6 +81,34 @@ Public Class DocumentTests
         Assert.Single(app.MdiChildren)
     End Sub
 
+    ' New > Project from a project saved by the editor and listed in a library: the copy opens, and its saves keep the
+    ' library it came from.
+    <Fact>
+    Public Sub NewProject_FromAProjectSavedByTheEditorIsOpened()
+        Dim libDir As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "Lib")
+        Dim id As String = Path.GetFileName(m_scn)
+        NewSite(Path.Combine(libDir, id))
+        Dim lml As String = Path.Combine(libDir, id & ".lml")
+        File.WriteAllLines(lml, {"Description {", "Test projects", "Projects", "Read_Write Removable", "}", "Projects {", "Site", "NULL", "Lib\" & id & "\Site.lwc", "}"})
+        Try
+            app.m_bidonkernel.SetOpenFileInitialDirectory("Path_Projects", m_scn & Path.DirectorySeparatorChar)
+            Drive(Sub() Click(app, "C1CmdNewProject"),
+                  [Step]("FormSelectProject", Sub(f)
+                                                  Dim it As ListViewItem = Ctl(Of ListView)(f, "ListView").Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Site")
+                                                  it.ListView.FocusedItem = it
+                                                  it.Selected = True
+                                                  Ctl(Of Button)(f, "butOK").PerformClick()
+                                              End Sub))
+            doc = CType(app.ActiveMdiChild, FormDocument)
+            Assert.Equal({"Text1"}, Names(doc.m_kernel))
+            Click(app, "C1CmdSave")
+            Assert.Contains(id & ".lml", File.ReadAllText(doc.m_project.filename))
+        Finally
+            File.Delete(lml)
+            Directory.Delete(Path.Combine(libDir, id), True)
+        End Try
+    End Sub
+
     ' New > Page: a page of the library is copied into the project and loaded.
     <Fact>
     Public Sub NewPage_FromTheLibraryIsLoaded()
@@ -212,6 +240,23 @@ Public Class DocumentTests
                                         Ctl(Of Button)(f, "ButOk").PerformClick()
                                     End Sub))
         Assert.Equal("<b>1</b>", c.HtmlCode)
+    End Sub
+
+    ' Insert > Image, linked to another page in the link dialog: Link and Follow link go on; Follow link loads that page.
+    <Fact>
+    Public Sub InsertedImage_LinkedToAPage_FollowLinkLoadsIt()
+        Dim k As CLMKernel = Open()
+        Click(app, "C1CmdImage")
+        app.UpdateMenu()
+        Assert.True(Ctl(Of C1Command)(app, "C1CmdLink").Enabled)
+        Drive(Sub() Click(app, "C1CmdLink"), [Step]("FormBranch", Sub(f)
+                                                                      Ctl(Of CLMBranch)(Ctl(Of Object)(f, "LmTabBranch1"), "m_branch").LinkTo = m_other
+                                                                      Ctl(Of Button)(f, "butOK").PerformClick()
+                                                                  End Sub))
+        app.UpdateMenu()
+        Assert.True(Ctl(Of C1Command)(app, "C1CmdFollowLink").Enabled)
+        Drive(Sub() Click(app, "C1CmdFollowLink"), [Step]("MessageBoxForm", Sub(m) m.Controls.OfType(Of Button)().First(Function(b) b.Text = "No").PerformClick()))
+        Assert.Equal(m_other, k.GetCurrentPageFilename())
     End Sub
 
     ' Link: the selected object's first link opens in the link dialog; Cancel leaves it as it was.

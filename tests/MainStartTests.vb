@@ -80,7 +80,6 @@ Friend Module MainApp
         Dim b As CLMBranch = Nothing
         t.GetBranch(0, b)
         b.LinkTo = other
-        t.haveDefaultLink = True
         k.SavePage(Path.Combine(dir, "index.pag"))
         Dim p As New CLMProject(k)
         p.LoadFile(Path.Combine(dir, "Site.lwc"))

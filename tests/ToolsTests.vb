@@ -104,6 +104,16 @@ Public Class ToolsTests
         Assert.Equal({1}, List().SelectedIndices.Cast(Of Integer)().ToArray())
     End Sub
 
+    ' The page's entry chosen in the list: Properties goes on, and a double-click opens the page's dialog.
+    <Fact>
+    Public Sub Elements_PageEntryDoubleClickOpensThePageDialog()
+        Open()
+        List().SetSelected(2, True)
+        app.UpdateMenu()
+        Assert.True(Ctl(Of C1.Win.C1Command.C1Command)(app, "C1CmdProperties").Enabled)
+        Drive(Sub() Run(tw, "ListBox1_DoubleClick", List(), EventArgs.Empty), [Step]("FormPage", Sub(f) Ctl(Of Button)(f, "ButCancel").PerformClick()))
+    End Sub
+
     ' The eye (after its tip) hides an object in the editor; the lock locks it, and a locked object is not selected.
     <Fact>
     Public Sub Elements_EyeAndLockToggles()

@@ -35,7 +35,10 @@ Module Program
         txt.GetBranch(0, br)
         br.LinkTo = "http://example.org/" : br.BrowserOpenInNewWindow = True : br.BrowserWindowName = "LinkWindow"
         Dim tb As New CLMTxtBranch(), tip As New CLMToolTip()
-        ret = CreateObject("LMWebCreatorTxtRes6.ComTxtBranch").ModifyDialog(txt, tb, br, tip, txt.ObjectName, lang)
+        ' the dialog's tabs write into what they are handed while the user edits: it gets copies, kept only on OK
+        Dim edited As Object = br.Clone(), editedTip As Object = tip.Clone()
+        ret = CreateObject("LMWebCreatorTxtRes6.ComTxtBranch").ModifyDialog(txt, tb, edited, editedTip, txt.ObjectName, lang)
+        If ret <> -1 Then CType(edited, CLMBranch).CopyTo(br) : tip = CType(editedTip, CLMToolTip)
         Dim used, strike, under As Boolean, br1, bg1, bb1 As Integer
         tb.GetDataActiveLink(used, r, g, b, strike, under, br1, bg1, bb1, trans)
         Console.WriteLine("ComTxtBranch.ModifyDialog answered " & ret & If(ret = -1, " (Cancel)", " (OK)") & "; link " & br.LinkTo &

@@ -76,6 +76,8 @@ Public Class CLMProject
     Private m_filename As String = ""
     ' The settings live in an object's bag so that the kernel's undo (PushUndoModifyObject) restores them.
     Private ReadOnly m_state As New CLMObject
+    ' The LIB_FROM block of the project file's comment (the library a template came from), kept as read.
+    Private m_libFrom As String
     Private Shared ReadOnly Defaults As Object(,) = {{"FirstPageFilename", ""}, {"startPage", "index.html"}, {"fillPct", 0}, {"projectAlignment", 0}, {"MetaTags", ""}, {"SoundFilename", ""}, {"LoopSound", 0}, {"LMLFilename", ""}, {"LMLDescription", ""}}
 
     Public Sub New(Optional ByVal kernel As CLMKernel = Nothing)
@@ -85,6 +87,7 @@ Public Class CLMProject
 
     Private Sub Reset()
         m_state.Props.Clear()
+        m_libFrom = "LIB_FROM {" & vbLf & "}"
         For i As Integer = 0 To Defaults.GetUpperBound(0) : m_state.SetProp(CStr(Defaults(i, 0)), Defaults(i, 1)) : Next
     End Sub
 
@@ -186,6 +189,8 @@ Public Class CLMProject
         Try
             If IO.File.Exists(m_filename) Then
                 Dim x As XElement = XElement.Load(m_filename)
+                Dim libFrom As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(x.ToString(), "(?ms)^LIB_FROM.*?^}")
+                If libFrom.Success Then m_libFrom = libFrom.Value
                 For i As Integer = 0 To Defaults.GetUpperBound(0)
                     Dim e As XElement = x.Element(CStr(Defaults(i, 0)))
                     If e IsNot Nothing Then m_state.SetProp(CStr(Defaults(i, 0)), Convert.ChangeType(e.Value, Defaults(i, 1).GetType(), Globalization.CultureInfo.InvariantCulture))
@@ -208,8 +213,9 @@ Public Class CLMProject
     Public Sub Save()
         If m_filename = "" Then Return
         Dim dir As String = AppFiles.DirOf(m_filename)
-        ' The first page's name, as the program's open box reads it: the line after "GENERAL {".
-        Dim x As New XElement("lwcproject", New XAttribute("version", 1), New XComment(vbLf & "GENERAL {" & vbLf & AppFiles.Relative(FirstPageFilename, dir) & vbLf & "}" & vbLf))
+        ' The first page's name, as the program's open box reads it: the line after "GENERAL {"; then the LIB_FROM block
+        ' that the library's project chooser rewrites in a copy of a template.
+        Dim x As New XElement("lwcproject", New XAttribute("version", 1), New XComment(vbLf & "GENERAL {" & vbLf & AppFiles.Relative(FirstPageFilename, dir) & vbLf & "}" & vbLf & m_libFrom & vbLf))
         For i As Integer = 0 To Defaults.GetUpperBound(0)
             Dim v As Object = m_state.GetProp(CStr(Defaults(i, 0)))
             If i = 0 Then v = AppFiles.Relative(CStr(v), dir)

@@ -286,7 +286,7 @@ Public Class CLMKernel
         If names IsNot Nothing Then
             For Each n As Object In CType(names, IEnumerable)
                 Dim o As CLMObject = FindObject(CStr(n))
-                If o IsNot Nothing AndAlso o IsNot m_page AndAlso Not m_sel.Contains(o.ObjectName) Then m_sel.Add(o.ObjectName)
+                If o IsNot Nothing AndAlso Not m_sel.Contains(o.ObjectName) Then m_sel.Add(o.ObjectName)
             Next
         End If
         RaiseEvent OnElementSelectionChange()
@@ -682,7 +682,8 @@ Public Class CLMKernel
 
     Public Sub ElementsModifyClick()
         Dim sel As List(Of CLMObject) = Selected()
-        If sel.Count > 0 Then ModifyDialogOf(sel(0), Nothing)
+        If sel.Count = 0 Then Return
+        If sel(0) Is m_page Then PageModifyClick() Else ModifyDialogOf(sel(0), Nothing)
     End Sub
 
     ' The selected object's first link is edited by MellaRex.ComBranch on a copy, kept when it answers True.

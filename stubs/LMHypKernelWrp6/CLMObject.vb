@@ -375,9 +375,10 @@ Public Class CLMObject
             SetProp("HtmlCode", value)
         End Set
     End Property
+    ' The kinds whose dialogs edit the object's link (the link tab LMTabBranch, the text's link dialog) carry one.
     Public Overridable Property haveDefaultLink() As Boolean
         Get
-            Return CBool(GetProp("haveDefaultLink", False))
+            Return CBool(GetProp("haveDefaultLink", Array.IndexOf({"LMTXT", "LMIMG", "LMBUT", "LMFLC", "LMSND", "LMFLASH", "LMPAGE"}, Kind) >= 0))
         End Get
         Set(ByVal value As Boolean)
             SetProp("haveDefaultLink", value)
