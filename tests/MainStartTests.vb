@@ -57,7 +57,7 @@ Friend Module MainApp
         dif.Load(app.m_bidonkernel)
         SetF(app, "m_diffusion", dif)
         Run(app, "InitializeComponent")
-        Ctl(Of C1CommandHolder)(app, "C1CmdHolder").LayoutLoadFromAppConfig()
+        VBHelpers.LockC1Config() ' as the constructor does; Load loads the toolbar layout and unlocks it
         Dim dm As New Crownwood.Magic.Docking.DockingManager(app, Crownwood.Magic.Common.VisualStyle.IDE)
         dm.OuterControl = Ctl(Of Control)(app, "StatusBar1")
         SetF(app, "m_manager", dm)

@@ -8,7 +8,7 @@ Imports GalraRen
 Imports Xunit
 
 ' Jobs that Mono runs otherwise than Windows: painting before activation, web addresses, closing a dialog that
-' hosts MellaRex's tabs, and the saved window sizes of old-style autoscaled forms.
+' hosts MellaRex's tabs, and the saved window sizes and toolbar places of old-style autoscaled forms.
 Public Class MonoTests
     Implements IDisposable
 
@@ -48,6 +48,30 @@ Public Class MonoTests
             Click(app, "C1CmdFAQ")
             Assert.Equal(app.m_ResMan.GetString("RES_URLFAQ"), Written(seen).Trim())
         End Using
+    End Sub
+
+    ' The About box's five links and the publishing dialog's hosting link hand the program's own addresses to the opener.
+    <Fact>
+    Public Sub AboutAndHostingLinks_HandTheProgramsAddressesToTheOpener()
+        Dim seen As String = Path.Combine(m_dir, "seen.txt")
+        Script(Path.Combine(m_dir, "xdg-open"), "echo ""$1"" > '" & seen & "'")
+        Environment.SetEnvironmentVariable("PATH", m_dir & ":" & m_path)
+        Dim opened As New List(Of String)
+        Dim clickLinks = Sub(f As Form)
+                             For Each l As LinkLabel In f.Controls.OfType(Of LinkLabel)()
+                                 File.Delete(seen)
+                                 Run(l, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(l.Links(0)))
+                                 opened.Add(Written(seen).Trim())
+                             Next
+                             f.Close()
+                         End Sub
+        Using app As FormApp = NewApp()
+            Drive(Sub() Click(app, "C1CmdAbout"), [Step]("FormAbout", clickLinks))
+            app.OpenDocument(NewSite(m_dir), False)
+            Drive(Sub() Click(app, "C1CmdDistributeProject"), [Step]("FormDelta", clickLinks))
+        End Using
+        Assert.Equal(6, opened.Count)
+        Assert.All(opened, Sub(a) Assert.Matches("^(http://www\.vendor\.example/\S*|mailto:\w+@vendor\.example)$", a))
     End Sub
 
     ' The dialog of the last object added, opened as the engine opens it.
@@ -136,5 +160,21 @@ Public Class MonoTests
         check("PageChooser", "FormPageChooser", Function() New MellaRex.FormPageChooser(k))
         check("LibSon", "FormSelectPalette", Function() New MellaRex.FormSelectPalette(k))
         check("LibSon", "FormSelectMenu", Function() New MellaRex.FormSelectMenu(k, k.ScnPath, ""))
+        check("OpenProjects", "FormOpenProject", Function() New FormOpenProject(k, "en", "US", New Collection))
+    End Sub
+
+    ' Exit keeps the toolbars' places; at the next start they come back there, not scaled again by Mono. (A new start
+    ' reads the .config file anew; Mono's ConfigurationManager keeps the appSettings it first read for the whole
+    ' process, RefreshSection notwithstanding, so the second start is given a fresh read.)
+    <Fact>
+    Public Sub Toolbar_ComesBackWhereExitLeftIt()
+        Using app As FormApp = NewApp()
+            Ctl(Of Control)(app, "C1ToolBar2").Location = New Drawing.Point(60, 0)
+            Click(app, "C1CmdExit")
+        End Using
+        SetF(GetType(Configuration.ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), "cfg", Nothing)
+        Using app As FormApp = NewApp()
+            Assert.Equal(New Drawing.Point(60, 0), Ctl(Of Control)(app, "C1ToolBar2").Location)
+        End Using
     End Sub
 End Class

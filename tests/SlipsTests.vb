@@ -10,7 +10,7 @@ Imports Xunit
 
 ' Slips seen to give wrong results (issue 34), each tried through the program's own code: the action tab of an
 ' object's dialog, the main window's idle menu state and context menu, the document's context menu, the open-project
-' dialog's new folder, the copy of a page, the link editor's new window.
+' dialog's new folder, the copy of a page, the link editor's new window (also for an address replaced, issue 40).
 Public Class SlipsTests
     Implements IDisposable
 
@@ -198,6 +198,26 @@ Public Class SlipsTests
                                        Ctl(Of Button)(fb, "butOK").PerformClick()
                                    End Sub))
         Assert.Equal(doc, link.branch.LinkTo)
+        Assert.True(link.branch.BrowserOpenInNewWindow)
+    End Sub
+
+    ' The link editor: a link opening in a new window, its address replaced through URL, keeps the new window ticked.
+    <Fact>
+    Public Sub LinkEditor_UrlInPlaceOfANewWindowLink_KeepsNewWindow()
+        Dim link As MellaRex.CLink = NewEdited(New CLMKernel(), "LMTXT").m_Links(0)
+        link.branch.LinkTo = "http://www.example.org/"
+        link.branch.BrowserOpenInNewWindow = True
+        Drive(Sub() Call New MellaRex.CLinkEditor().EditValue(New GridHost With {.Inst = link}, Nothing, link),
+              [Step]("FormBranch", Sub(fb) fb.BeginInvoke(New MethodInvoker(Sub() Ctl(Of Button)(Ctl(Of Object)(fb, "LmTabBranch1"), "butURL").PerformClick()))),
+              [Step]("Form", Sub(f)
+                                 f.Controls.OfType(Of TextBox)().First().Text = "http://www.example.com/"
+                                 f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                             End Sub),
+              [Step]("FormBranch", Sub(fb)
+                                       Ctl(Of CheckBox)(Ctl(Of Object)(fb, "LmTabBranch1"), "chkNewWindow").Checked = True
+                                       Ctl(Of Button)(fb, "butOK").PerformClick()
+                                   End Sub))
+        Assert.Equal("http://www.example.com/", link.branch.LinkTo)
         Assert.True(link.branch.BrowserOpenInNewWindow)
     End Sub
 End Class

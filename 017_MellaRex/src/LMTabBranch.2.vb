@@ -207,6 +207,7 @@ Partial Public Class LMTabBranch
 
         ' browser info
         m_branch.BrowserOpenInNewWindow = False
+        chkNewWindow.Checked = False
         m_branch.CmdShow = True
         m_branch.IsProgDependant = False
         m_branch.IsCloseApp = False

@@ -221,10 +221,6 @@ Partial Public Class FormApp
         'the part dealing with preferencece will no work in SDI aswell
         '
         InitializeComponent()
-        ' The layout is loaded only after InitializeComponent has created the command holder.
-        C1CmdHolder.LayoutLoadFromAppConfig()
-
-        UnlockC1Config()
 
         '******************************************
         ' docking manager

@@ -144,6 +144,11 @@ Partial Public Class FormApp
         Me.Width = widthve
         Me.Height = heightve
         globalmax = maxve
+        ' The saved toolbar layout too, for the same reason; the C1 configuration, locked in the constructor, is
+        ' unlocked once it is loaded.
+        C1CmdHolder.LayoutLoadFromAppConfig()
+
+        UnlockC1Config()
 
         ' The statistics command is added to the toolbar only for fr-FR. For every other language,
         ' it is hidden along with its how-to and the online command.

@@ -25,6 +25,9 @@ Public Class FormOpenProject
         ' first.
         m_kernel = kern
         LoadWindowState()
+        ' Mono scales the form again as it is shown (AutoScaleBaseSize), after these bounds: nothing is saved
+        ' until Load has restored them once more.
+        m_loadingReg = True
         m_opened = colOpened
         lang = lng
         slang = slng
@@ -375,6 +378,10 @@ Public Class FormOpenProject
             m_loadingReg = False
         End If
     End Function
+
+    Private Sub FormOpenProject_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadWindowState()
+    End Sub
 
     Private Sub FormOpenProject_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.SizeChanged
         SaveWindowState()
