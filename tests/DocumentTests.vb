@@ -63,19 +63,24 @@ Public Class DocumentTests
         Assert.Equal({"Image1"}, Names(doc.m_kernel))
     End Sub
 
-    ' New > Project: the library's blank project is copied under the name given and opened.
-    <Fact>
-    Public Sub NewProject_FromTheLibraryIsOpened()
+    ' New > Project with the library's project of that title chosen (and the name given, if any); doc is the new window.
+    Private Sub NewProjectFrom(ByVal title As String, Optional ByVal name As String = Nothing)
         app.m_bidonkernel.SetOpenFileInitialDirectory("Path_Projects", m_scn & Path.DirectorySeparatorChar)
         Drive(Sub() Click(app, "C1CmdNewProject"),
               [Step]("FormSelectProject", Sub(f)
-                                              Ctl(Of TextBox)(f, "TextProjectName").Text = "Shop"
-                                              Dim it As ListViewItem = Ctl(Of ListView)(f, "ListView").Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Blank project")
+                                              If name IsNot Nothing Then Ctl(Of TextBox)(f, "TextProjectName").Text = name
+                                              Dim it As ListViewItem = Ctl(Of ListView)(f, "ListView").Items.Cast(Of ListViewItem)().First(Function(i) i.Text = title)
                                               it.ListView.FocusedItem = it
                                               it.Selected = True
                                               Ctl(Of Button)(f, "butOK").PerformClick()
                                           End Sub))
         doc = CType(app.ActiveMdiChild, FormDocument)
+    End Sub
+
+    ' New > Project: the library's blank project is copied under the name given and opened.
+    <Fact>
+    Public Sub NewProject_FromTheLibraryIsOpened()
+        NewProjectFrom("Blank project", "Shop")
         Assert.Equal(Path.Combine(m_scn, "Shop", "Shop.lwc"), New FileInfo(doc.m_project.filename).FullName)
         Assert.Equal(Path.Combine(m_scn, "Shop", "index.pag"), New FileInfo(doc.m_kernel.GetCurrentPageFilename()).FullName)
         Assert.Single(app.MdiChildren)
@@ -91,15 +96,7 @@ Public Class DocumentTests
         Dim lml As String = Path.Combine(libDir, id & ".lml")
         File.WriteAllLines(lml, {"Description {", "Test projects", "Projects", "Read_Write Removable", "}", "Projects {", "Site", "NULL", "Lib\" & id & "\Site.lwc", "}"})
         Try
-            app.m_bidonkernel.SetOpenFileInitialDirectory("Path_Projects", m_scn & Path.DirectorySeparatorChar)
-            Drive(Sub() Click(app, "C1CmdNewProject"),
-                  [Step]("FormSelectProject", Sub(f)
-                                                  Dim it As ListViewItem = Ctl(Of ListView)(f, "ListView").Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Site")
-                                                  it.ListView.FocusedItem = it
-                                                  it.Selected = True
-                                                  Ctl(Of Button)(f, "butOK").PerformClick()
-                                              End Sub))
-            doc = CType(app.ActiveMdiChild, FormDocument)
+            NewProjectFrom("Site")
             Assert.Equal({"Text1"}, Names(doc.m_kernel))
             Click(app, "C1CmdSave")
             Assert.Contains(id & ".lml", File.ReadAllText(doc.m_project.filename))
