@@ -86,8 +86,9 @@ Public Class DocumentTests
         Assert.Single(app.MdiChildren)
     End Sub
 
-    ' New > Project from a project saved by the editor and listed in a library: the copy opens, and its saves keep the
-    ' library it came from.
+    ' New > Project from a project saved by the editor and listed in a library with a palette folder: the copy opens and
+    ' knows its library file and the template's description, under which the library's palette heads the tool window's
+    ' styles and sets the page's ten colours; its saves keep the library it came from, and so does File > Open.
     <Fact>
     Public Sub NewProject_FromAProjectSavedByTheEditorIsOpened()
         Dim libDir As String = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "Lib")
@@ -95,11 +96,32 @@ Public Class DocumentTests
         NewSite(Path.Combine(libDir, id))
         Dim lml As String = Path.Combine(libDir, id & ".lml")
         File.WriteAllLines(lml, {"Description {", "Test projects", "Projects", "Read_Write Removable", "}", "Projects {", "Site", "NULL", "Lib\" & id & "\Site.lwc", "}"})
+        File.WriteAllLines(Path.Combine(libDir, id, "site.lmpal"), {"MASKCOLOR {"}.Concat(Enumerable.Range(0, 10).Select(Function(i) "Lib" & i & " 0 " & i & " 1 2")))
+        Dim libraryPalette = Sub()
+                                 Assert.Equal({id & ".lml", "Site"}, {doc.m_project.LMLFilename, doc.m_project.LMLDescription})
+                                 Dim styles As ComboBox = Ctl(Of ComboBox)(app.m_FormToolbarElements, "cboStyles")
+                                 Assert.Equal("Site", styles.Items(0))
+                                 styles.SelectedIndex = 0
+                                 Dim name As Object = Nothing, r As Object = Nothing, g As Object = Nothing, b As Object = Nothing, t As Object = Nothing
+                                 doc.m_kernel.GetMaskColorAt(9, r, g, b, t, name)
+                                 Assert.Equal("Lib9 9 1 2 100", String.Join(" ", name, r, g, b, t))
+                             End Sub
         Try
             NewProjectFrom("Site")
             Assert.Equal({"Text1"}, Names(doc.m_kernel))
+            libraryPalette()
             Click(app, "C1CmdSave")
-            Assert.Contains(id & ".lml", File.ReadAllText(doc.m_project.filename))
+            Dim lwc As String = New FileInfo(doc.m_project.filename).FullName
+            Assert.Contains(id & ".lml", File.ReadAllText(lwc))
+            Click(app, "C1CmdClose")
+            Drive(Sub() Click(app, "C1CmdOpen"),
+                  [Step]("FormOpenProject", Sub(f)
+                                                Ctl(Of ListView)(f, "ListView").Items.Cast(Of ListViewItem)().First(Function(i) CType(i.Tag, FormOpenProject.CProject).Filename = lwc).Selected = True
+                                                Ctl(Of Button)(f, "butOK").PerformClick()
+                                            End Sub))
+            doc = CType(app.ActiveMdiChild, FormDocument)
+            Assert.Equal(lwc, New FileInfo(doc.m_project.filename).FullName)
+            libraryPalette()
         Finally
             File.Delete(lml)
             Directory.Delete(Path.Combine(libDir, id), True)

@@ -244,9 +244,9 @@ Partial Public Class FormToolObjects
         description = doc.m_project.LMLDescription
 
         Dim filename As String
-        ' For "site.lml" this looks in apppath & "lib\site". Only the first *.lmpal file found is
+        ' For "site.lml" this looks in apppath & "Lib\site". Only the first *.lmpal file found is
         ' read.
-        filename = apppath & "lib\" & doc.m_project.LMLFilename
+        filename = apppath & "Lib\" & doc.m_project.LMLFilename
         ' The extension check ignores case.
         If Not filename.ToUpper.EndsWith(".LML") Then Exit Sub
         filename = Mid(filename, 1, (filename.Length - 4))

@@ -76,9 +76,10 @@ Public Class CLMProject
     Private m_filename As String = ""
     ' The settings live in an object's bag so that the kernel's undo (PushUndoModifyObject) restores them.
     Private ReadOnly m_state As New CLMObject
-    ' The LIB_FROM block of the project file's comment (the library a template came from), kept as read.
+    ' The LIB_FROM block of the project file's comment (the library a template came from), kept as read: its first
+    ' line the library file, its second the library's description.
     Private m_libFrom As String
-    Private Shared ReadOnly Defaults As Object(,) = {{"FirstPageFilename", ""}, {"startPage", "index.html"}, {"fillPct", 0}, {"projectAlignment", 0}, {"MetaTags", ""}, {"SoundFilename", ""}, {"LoopSound", 0}, {"LMLFilename", ""}, {"LMLDescription", ""}}
+    Private Shared ReadOnly Defaults As Object(,) = {{"FirstPageFilename", ""}, {"startPage", "index.html"}, {"fillPct", 0}, {"projectAlignment", 0}, {"MetaTags", ""}, {"SoundFilename", ""}, {"LoopSound", 0}}
 
     Public Sub New(Optional ByVal kernel As CLMKernel = Nothing)
         m_kernel = kernel
@@ -166,15 +167,21 @@ Public Class CLMProject
 
     Public ReadOnly Property LMLFilename() As String
         Get
-            Return CStr(m_state.GetProp("LMLFilename"))
+            Return LibFromLine(1)
         End Get
     End Property
 
     Public ReadOnly Property LMLDescription() As String
         Get
-            Return CStr(m_state.GetProp("LMLDescription"))
+            Return LibFromLine(2)
         End Get
     End Property
+
+    ' Line n of the LIB_FROM block, or "" where the block ends before it.
+    Private Function LibFromLine(ByVal n As Integer) As String
+        Dim lines As String() = m_libFrom.Split(ControlChars.Lf)
+        Return If(n < lines.Length - 1, lines(n).TrimEnd(ControlChars.Cr), "")
+    End Function
 
     Public Sub PushUndo()
         If m_kernel IsNot Nothing Then m_kernel.PushUndoModifyObject(m_state)
