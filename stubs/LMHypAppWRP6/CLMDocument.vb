@@ -77,7 +77,7 @@ Public Class CLMProject
     ' The settings live in an object's bag so that the kernel's undo (PushUndoModifyObject) restores them.
     Private ReadOnly m_state As New CLMObject
     ' The LIB_FROM block of the project file's comment (the library a template came from), kept as read: its first
-    ' line the library file, its second the library's description.
+    ' line the library file, its second the description of the library's entry it was made from.
     Private m_libFrom As String
     Private Shared ReadOnly Defaults As Object(,) = {{"FirstPageFilename", ""}, {"startPage", "index.html"}, {"fillPct", 0}, {"projectAlignment", 0}, {"MetaTags", ""}, {"SoundFilename", ""}, {"LoopSound", 0}}
 
