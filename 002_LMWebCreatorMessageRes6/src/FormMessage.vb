@@ -251,8 +251,9 @@ Public Class FormMessage
         ElseIf keyData = Keys.Enter Then
             ' Moving the focus to ButOk first runs the Validating of the control being left, such
             ' as txtName.
-            Me.ButOk.Focus()
-            Me.DialogResult = DialogResult.OK
+            If Me.ButOk.Focus() Then
+                Me.DialogResult = DialogResult.OK
+            End If
             Return True
         End If
         Return MyBase.ProcessDialogKey(keyData)
