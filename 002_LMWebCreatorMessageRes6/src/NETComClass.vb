@@ -255,7 +255,7 @@ Public Class NETComClass
             ' leaves the stored type unchanged.
             Dim i As Integer = 0
             Do
-                If (Value = GetAnimListBase(i)) Then
+                If (Value = GetAnimListBase(i)) And Not ((m_object.Target = 1) And ((i = 1) Or (i = 2))) Then
                     m_object.animationType = i
                 End If
                 i = i + 1
@@ -275,6 +275,7 @@ Public Class NETComClass
         m_TargetChoice(1) = ResMan.GetString("RES_TITLE_BAR")
         m_TargetChoice(2) = ResMan.GetString("RES_MESSAGE_BOX")
         ResetAnimTypeChoice()
+        SetObject = True
     End Function
 
     ''' <summary>
@@ -298,9 +299,8 @@ Public Class NETComClass
     End Function
 
     ''' <summary>
-    ''' Rebuilds the choice list in order 0, 1, 2 and then, except for a message box, 3, 4, 5. Each
-    ''' position therefore equals its animation type, and m_animTypeIdx holds the same number as
-    ''' text.
+    ''' Rebuilds the choice list in order 0, then, except for a title bar, 1, 2, and then, except
+    ''' for a message box, 3, 4, 5. m_animTypeIdx holds each entry's animation type as text.
     ''' </summary>
     Public Function ResetAnimTypeChoice()
         Dim ub As Integer = 0
@@ -309,6 +309,8 @@ Public Class NETComClass
         m_animTypeChoice(ub) = GetAnimListBase(0)
         m_animTypeIdx(ub) = CStr(0)
 
+        ' A title bar offers no bouncing or flashing.
+        If (m_object.target <> 1) Then
         ub = UBound(m_animTypeChoice) + 1
         ReDim Preserve m_animTypeChoice(ub)
         ReDim Preserve m_animTypeIdx(ub)
@@ -320,6 +322,7 @@ Public Class NETComClass
         ReDim Preserve m_animTypeIdx(ub)
         m_animTypeChoice(ub) = GetAnimListBase(2)
         m_animTypeIdx(ub) = CStr(2)
+        End If
 
         ' A message box offers only plain, bouncing and flashing.
         If (m_object.target <> 2) Then
@@ -416,9 +419,9 @@ Public Class NETComClass
                 C.m_kernel.ForceEventObjectModified()
             End If
             nSpeed = DSpeed.TrackBarSpeed.Value
+            If (DSpeed.DialogResult = DialogResult.OK) Then value = nSpeed
             DSpeed.Dispose()
             DSpeed = Nothing
-            value = nSpeed
             Return MyBase.EditValue(context, provider, value)
         End Function
 
