@@ -570,7 +570,7 @@ ErrHandler:
 		
 ErrHandler: 
 		Dim response As Integer
-		response = MsgBox(ResMan.GetString("RES_ANIM_BAD_NB_LOOPS"), MsgBoxStyle.Exclamation, ResMan.GetString("RES_ERROR"))
+		response = MsgBox(ResMan.GetString("RES_ANIM_BAD_NB_LOOPS"), MsgBoxStyle.OKCancel Or MsgBoxStyle.Exclamation, ResMan.GetString("RES_ERROR"))
 		If response = MsgBoxResult.Cancel Then ' User chose Cancel.
 			txtNLoop.Undo()
 		Else
