@@ -63,6 +63,7 @@ Public Class NETComClass
 #Region "interface Methods"
     Public Function SetObject(ByRef obj As Object) As Boolean
         SetObjectBase(obj)
+        SetObject = True
     End Function
 
     Public Function ModifyDialog(ByRef formparam As Object, ByVal lang As String) As Boolean
