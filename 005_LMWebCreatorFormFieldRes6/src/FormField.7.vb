@@ -8,8 +8,8 @@ Partial Public Class FormField
 	''' <summary>
 	''' Splits a list item shown as "text  [value]" back into its parts; the two spaces before "["
 	''' are why the text ends at i - 3. Example: "Red  [r1]" has "[" at 6 and "]" at 9, giving value
-	''' "Red" (3 chars) and associate "r1" (9 - 6 - 1 = 2 chars). Text with no "[" comes back whole
-	''' with an empty associate.
+	''' "Red" (3 chars) and associate "r1" (9 - 6 - 1 = 2 chars). Text not ending in "  [...]" comes
+	''' back whole with an empty associate.
 	''' </summary>
 	Private Sub GetValueAndAssValueFormString(ByVal str As String,ByRef value As String,ByRef associate As String)
 		Dim i As Object
@@ -18,9 +18,10 @@ Partial Public Class FormField
 		value = str
 		associate = ""
         
-		i = InStr(value,"[")
-		If i > 0 Then
-			j = InStrRev(value,"]")
+		i = InStrRev(value,"  [")
+		If i > 0 AndAlso value.EndsWith("]") Then
+			i = i + 2
+			j = Len(value)
 			value = Mid(str,1,i - 3)
 			associate = Mid(str,i + 1,j - i - 1)
 		End If
