@@ -65,6 +65,7 @@ Public Class NETComClass
         ' The current type is recorded so that the first FFType read does not see a change and
         ' refresh the grid.
         m_CurrentFFType = m_object.Type
+        SetObject = True
     End Function
 
     Public Overloads Overrides Sub Init(ByVal _kernel As LMHypKernelWrp6.CLMKernel, ByVal _propertygrid As System.Windows.Forms.PropertyGrid)
@@ -439,13 +440,16 @@ Public Class NETComClass
             Dim sName As String
             sName = m_ff.ObjectName
 
-            ' For Redo-Undo capabilities
-            m_kernel.PushUndoPropertyBSTR(sName, "Value", m_ff.Value)
+            Dim sOldValue As String = m_ff.Value
             ' setting the property object
             Try
                 m_ff.Value = CStr(Value)
-            Catch
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation, m_ResMan.GetString("RES_ERROR"))
+                Exit Property
             End Try
+            ' For Redo-Undo capabilities
+            m_kernel.PushUndoPropertyBSTR(sName, "Value", sOldValue)
 
 
         End Set
