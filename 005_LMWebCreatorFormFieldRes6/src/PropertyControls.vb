@@ -261,6 +261,7 @@ Public Class CItemsEditor
             ctl.m_kernel.ForceEventObjectModified()
             ctl.m_kernel.ReflectPropertyChange(ff.ObjectName)
         End If
+        m_fpf.Dispose()
         ' The items are written straight to the form field, so the incoming value is returned
         ' unchanged and the grid sees no value change of its own.
         Return value
