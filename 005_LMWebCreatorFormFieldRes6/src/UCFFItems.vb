@@ -23,14 +23,15 @@ Public Class UCFFItems
         associate = ""
         Dim i As Object
         Dim j As Object
-        i = InStr(value, "[")
-        If i > 0 Then
-            j = InStrRev(value, "]")
+        i = InStrRev(value, "  [")
+        If i > 0 AndAlso value.EndsWith("]") Then
+            i = i + 2
+            j = Len(value)
             ' The label is stored as value, two spaces, then "[assoc]", so i - 3 drops the bracket
             ' and both spaces. For "Red  [1]", i is 6 and the value is "Red".
             value = Mid(str, 1, CInt((i - 3)))
-            ' Takes the text between the first "[" and the last "]". For "Red  [1]", i is 6 and j
-            ' is 8, giving the length-1 text "1".
+            ' Takes the text between the last "  [" and the closing "]". For "Red  [1]", i is 6
+            ' and j is 8, giving the length-1 text "1".
             associate = Mid(str, CInt(i + 1), CInt((j - i - 1)))
         End If
     End Sub
@@ -101,6 +102,7 @@ Public Class UCFFItems
             CheckedListBoxCombo.Items.Add(Label1)
 
         End If
+        p1.Dispose()
         p1 = Nothing
     End Sub
 
@@ -146,6 +148,7 @@ Public Class UCFFItems
                 End If
                 CheckedListBoxCombo.Items(CheckedListBoxCombo.SelectedIndex) = NewLabel
             End If
+            .Dispose()
         End With
 
     End Sub
