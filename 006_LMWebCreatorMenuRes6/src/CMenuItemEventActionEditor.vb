@@ -57,6 +57,7 @@ Public Class CMenuItemEventActionEditor
         If dlgAction.DialogResult = DialogResult.OK Then
             dlgAction.SaveToObject()
         End If
+        dlgAction.Dispose()
 
 
         ' The dialog saves through SaveToObject, so the incoming value is returned unchanged.
