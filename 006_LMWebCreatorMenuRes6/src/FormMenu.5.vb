@@ -101,6 +101,8 @@ Partial Public Class FormMenu
     End Sub
 
     Private Sub ButOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButOk.Click
+        Dim intSize As Integer
+
         '-- Validate the size values...
         If radRootFixed.Checked Then
             '-- Validate the root width...
@@ -112,9 +114,9 @@ Partial Public Class FormMenu
             Catch
             End Try
 
-            ' Only an empty box or one that normalized to "0" is rejected here. Any failed check
+            ' Text that is not a whole number above zero is rejected here. Any failed check
             ' shows a message and returns without setting DialogResult, so the dialog stays open.
-            If txtRootWidth.Text = "" Or txtRootWidth.Text = "0" Then
+            If Not Integer.TryParse(txtRootWidth.Text, intSize) OrElse intSize <= 0 Then
                 MsgBox(ResMan.GetString("RES_MUST_SUPPLY_ROOT_WIDTH"), MsgBoxStyle.Exclamation, "")
                 Exit Sub
             End If
@@ -125,7 +127,7 @@ Partial Public Class FormMenu
             Catch
             End Try
 
-            If txtRootHeight.Text = "" Or txtRootHeight.Text = "0" Then
+            If Not Integer.TryParse(txtRootHeight.Text, intSize) OrElse intSize <= 0 Then
                 MsgBox(ResMan.GetString("RES_MUST_SUPPLY_ROOT_HEIGHT"), MsgBoxStyle.Exclamation, "")
                 Exit Sub
             End If
@@ -139,7 +141,7 @@ Partial Public Class FormMenu
             Catch
             End Try
 
-            If txtSubWidth.Text = "" Or txtSubWidth.Text = "0" Then
+            If Not Integer.TryParse(txtSubWidth.Text, intSize) OrElse intSize <= 0 Then
                 MsgBox(ResMan.GetString("RES_MUST_SUPPLY_SUB_WIDTH"), MsgBoxStyle.Exclamation, "")
                 Exit Sub
             End If
@@ -150,7 +152,7 @@ Partial Public Class FormMenu
             Catch
             End Try
 
-            If txtSubHeight.Text = "" Or txtSubHeight.Text = "0" Then
+            If Not Integer.TryParse(txtSubHeight.Text, intSize) OrElse intSize <= 0 Then
                 MsgBox(ResMan.GetString("RES_MUST_SUPPLY_SUB_HEIGHT"), MsgBoxStyle.Exclamation, "")
                 Exit Sub
             End If
@@ -275,6 +277,8 @@ Partial Public Class FormMenu
     ''' OnActivated fires on every activation; m_blnInitDone limits the setup to the first one.
     ''' </summary>
     Protected Overrides Sub OnActivated(ByVal e As System.EventArgs)
+        MyBase.OnActivated(e)
+
         '-- Are we already initted?...
         If m_blnInitDone Then Exit Sub
 
