@@ -519,6 +519,7 @@ Public Class CItemsEditor
         End If
         ' The duplicate is disposed on both paths. On OK its data already lives in menu1.
         menu.Dispose()
+        frm.Dispose()
         Return value
     End Function
 End Class
