@@ -541,7 +541,8 @@ Public Class CMenuItemRollOverEditor
             End If
         End If
 
-
+        ctrl.Dispose()
+        ctrl = Nothing
         Return value
 
     End Function
