@@ -48,7 +48,7 @@ Public Class UCImageProps
     Private Sub butConfigure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butConfigure.Click
 
         'Img Configure
-        Dim ImgSetup As New LMImageSetup.FormImageSetup(m_kernel)
+        Using ImgSetup As New LMImageSetup.FormImageSetup(m_kernel)
         ' Without a filename the dialog is never shown.
         If m_props.BmpFilename = "" Then
             Exit Sub
@@ -91,6 +91,7 @@ Public Class UCImageProps
         ' Redraw only after every setter has run, so the picture reflects all the dialog's changes
         ' together.
         m_props.RenderBitmap()
+        End Using
 
     End Sub
 
