@@ -29,6 +29,7 @@ Public Class UCItemProps
         LmShadowLine6.Width = TabControl2.Width - 24
         LmShadowLine9.Width = TabControl2.Width - 24
         LmShadowLine10.Width = TabControl2.Width - 24
+        MyBase.OnSizeChanged(e)
     End Sub
 
     Public Sub Init(ByRef menu As LMHypMenuWRP6.CLMMenu, ByRef propsNormal As LMHypMenuWRP6.CLMMenuProps, ByRef propsMouseOver As LMHypMenuWRP6.CLMMenuProps, ByRef kern As LMHypKernelWrp6.CLMKernel, ByVal lng As String, ByVal slng As String, ByVal isOverride As Boolean)
