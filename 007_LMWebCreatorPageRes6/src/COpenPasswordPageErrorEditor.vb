@@ -30,6 +30,7 @@ Public Class COpenPasswordPageErrorEditor
         If (FPC.DialogResult = DialogResult.OK) Then
             objet.PasswordPageError = FPC.PageName
         End If
+        FPC.Dispose()
         Return value
     End Function
 
