@@ -29,6 +29,7 @@ Public Class NETComClass
 
     Public Shadows Function SetObject(ByRef obj As Object) As Boolean
         Call SetObjectBase(obj)
+        SetObject = True
     End Function
 
     Public Overrides Sub Init(ByVal _kernel As CLMKernel, ByVal _propertygrid As System.Windows.Forms.PropertyGrid)
@@ -104,7 +105,7 @@ Public Class NETComClass
 
     <Browsable(False)> Public Shadows ReadOnly Property PublishOnInternet() As Boolean
         Get
-            PublishOnInternet = MyBase.Visible
+            PublishOnInternet = MyBase.PublishOnInternet
         End Get
     End Property
 
@@ -331,6 +332,14 @@ Public Class NETComClass
 
             str = m_object.ObjectName
 
+            ' Efface le nom de la page tuile si une couleur est déjà spécifiée
+            If Value <> "" Then
+                ' This call goes through the TuileFile setter, which records its own undo step. It
+                ' gets an empty value, so it does not call BGColor back, and the two setters
+                ' cannot loop.
+                TuileFile = ""
+            End If
+
             m_kernel.PushUndoPropertyBSTR(str, "BgGColorStr", m_object.BgGColorStr)
             ' An empty colour still records an undo step but changes nothing on the page.
             If Value <> "" Then
@@ -339,14 +348,6 @@ Public Class NETComClass
                 cmspage.BackgroundFileFlag = False
             End If
             m_kernel.ReflectPropertyChange(str)
-
-            ' Efface le nom de la page tuile si une couleur est déjà spécifiée
-            If Value <> "" Then
-                ' This call goes through the TuileFile setter, which records its own undo step. It
-                ' gets an empty value, so it does not call BGColor back, and the two setters
-                ' cannot loop.
-                TuileFile = ""
-            End If
         End Set
     End Property
 
