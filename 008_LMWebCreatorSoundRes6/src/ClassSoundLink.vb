@@ -224,13 +224,16 @@ Public Class COpenLibrairieEditor
       ' it closes, whatever the result.
       p.CreatePreview()
 
-      form = New MellaRex.FormSelectSound(SoundCast.m_kernel)
+      Try
+        form = New MellaRex.FormSelectSound(SoundCast.m_kernel)
 
-      mydialogresult = form.ShowDialog()
+        mydialogresult = form.ShowDialog()
+      Finally
+        p.DestroyPreview()
+      End Try
 
-      p.DestroyPreview()
 
-
+      Try
       If mydialogresult = DialogResult.OK Then
 
         If Not form.SoundSelect Is Nothing Then
@@ -264,8 +267,12 @@ Public Class COpenLibrairieEditor
           Return value
         End If
       End If
+      Finally
+        form.Dispose()
+      End Try
 
     End With
+    Return value
 
   End Function
 End Class
