@@ -111,9 +111,9 @@ Partial Public Class FormSound
             lblTime.Text = Seconds & " sec"
         End If
         m_sound.GetFileSize(Filesize)
-        ' 1100 bytes gives 1.07 + 0.5 = 1.57, shown as 2 KB. An empty file gives 0.5, which CInt
-        ' rounds to 0.
-        lblSize.Text = CInt(Filesize / 1024 + 0.5) & " " & ResMan.GetString("RES_SOUND_KBSTRING")
+        ' 1100 bytes gives 1.07, rounded up and shown as 2 KB. An empty file gives 0, shown as
+        ' 0 KB.
+        lblSize.Text = CInt(Math.Ceiling(Filesize / 1024)) & " " & ResMan.GetString("RES_SOUND_KBSTRING")
 
     End Sub
 
