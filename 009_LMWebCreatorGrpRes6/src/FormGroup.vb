@@ -86,7 +86,7 @@ Public Class FormGroup
                 m_ListSelectedNames(loop1) = str
             Next loop1
 
-            If ibl Then
+            If ibl And warnOtherGroup Then
                 ' OkOnly is zero, so only the Yes/No buttons apply. Only No stops the save.
                 Dim result As Integer = MsgBox(m_ResMan.GetString("RES_OBJ_FROM_OTHER_GROUP"), MsgBoxStyle.OkOnly Or MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, m_ResMan.GetString("RES_WARNING"))
                 If result = MsgBoxResult.No Then Return (False)
@@ -233,7 +233,7 @@ Public Class FormGroup
 
             ' Groups are never listed. Free elements and members of this group appear by name.
             ' Others appear only in show-all mode, with the "  (GroupName)" suffix.
-            If Not (lmObject.IsGroup) Then
+            If (Not (lmObject Is Nothing)) AndAlso Not (lmObject.IsGroup) Then
                 If lmObject.GroupName = "" Then
                     Me.lbElements.Add(namesList(CInt(i)), str, 0, Me.m_hbitmaps(CInt(i)))
                 ElseIf lmObject.GroupName = Me.m_group.ObjectName Then
