@@ -81,6 +81,7 @@ Public Class FormProject
         If FilePageChooser.DialogResult = DialogResult.OK Then
             TextFirstPage.Text = FilePageChooser.PageName
         End If
+        FilePageChooser.Dispose()
     End Sub
 
     '****************************************************************
@@ -362,6 +363,7 @@ OuiteString:
         If SherlockDlg.blnOkPressed = True Then
             txtMetaTags.Text = SherlockDlg.generatedtexte
         End If
+        SherlockDlg.Dispose()
     End Sub
 
     '****************************************************************
