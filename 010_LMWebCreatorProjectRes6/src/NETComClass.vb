@@ -257,15 +257,14 @@ Public Class NETComClass : Inherits MellaRex.GlobalizedObject
             End If
         End Get
         Set(ByVal Value As String)
-            ' The HTMLStretchValue assignment below pushes a second undo step and already
-            ' applies the position. The code after it applies the same position again from the
+            ' The fill is stored directly and the position is applied once below from the
             ' new fillPct.
             m_object.PushUndo()
 
             If (StrComp(Value, m_StretchChoice(0)) = 0) Then
-                HTMLStretchValue = "0"
+                m_object.fillPct = 0
             Else
-                HTMLStretchValue = "100"
+                m_object.fillPct = 100
             End If
 
             Dim zoom, fill As Double
@@ -302,14 +301,20 @@ Public Class NETComClass : Inherits MellaRex.GlobalizedObject
         Set(ByVal Value As String)
             Dim zoom, fill As Double
             Dim mode As Integer
+            Dim idx As Integer
+            Dim oldFill As Integer = m_object.fillPct
+
+            Try
+                ' CInt rounds ("50.5" gives 50) and throws on non-numeric text. Such text is
+                ' ignored: no undo step is pushed, nothing is changed and nothing is saved.
+                idx = CInt(Value)
+            Catch
+                Exit Property
+            End Try
 
             m_object.PushUndo()
 
             Try
-                ' CInt rounds ("50.5" gives 50) and throws on non-numeric text. The Catch then
-                ' leaves fillPct and the position unchanged, but the undo step is already
-                ' pushed and Save still runs.
-                Dim idx As Integer = CInt(Value)
                 ' Clamped to 0 to 100, e.g. -5 becomes 0 and 150 becomes 100. Entering 0
                 ' switches the stretch to none and locks this row.
                 If idx < 0 Then
@@ -332,7 +337,8 @@ Public Class NETComClass : Inherits MellaRex.GlobalizedObject
 
                 DirectCast(m_kernel, ILMKernel).SetDHTMLProjectPosition(mode, m_object.projectAlignment, fill, zoom)
             Catch
-
+                ' If the kernel call fails, the fill goes back to the one the position matches.
+                m_object.fillPct = oldFill
             End Try
 
             m_object.Save()
