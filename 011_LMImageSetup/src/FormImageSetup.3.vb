@@ -580,6 +580,7 @@ Partial Public Class FormImageSetup
         myBrush = New System.Drawing.SolidBrush(c)
 
         e.Graphics.FillRectangle(myBrush, panTransPreview.DisplayRectangle)
+        myBrush.Dispose()
 
     End Sub
 
@@ -768,11 +769,11 @@ Partial Public Class FormImageSetup
             ' already be loaded, which Activated does for every entry.
             If imgInfo(x).cropLeft < 0 Then imgInfo(x).cropLeft = 0
             If imgInfo(x).cropTop < 0 Then imgInfo(x).cropTop = 0
-            If imgInfo(x).cropRight - imgInfo(x).cropLeft + 1 > imgWidth Then
-                imgInfo(x).cropRight = imgWidth - imgInfo(x).cropLeft - 1
+            If imgInfo(x).cropRight + 1 > imgWidth Then
+                imgInfo(x).cropRight = imgWidth - 1
             End If
-            If imgInfo(x).cropBottom - imgInfo(x).cropTop + 1 > imgHeight Then
-                imgInfo(x).cropBottom = imgHeight - imgInfo(x).cropTop - 1
+            If imgInfo(x).cropBottom + 1 > imgHeight Then
+                imgInfo(x).cropBottom = imgHeight - 1
             End If
         Next x
 
