@@ -132,6 +132,7 @@ Partial Public Class FormLibButton
             Return True
         ElseIf keyData = Keys.F1 Then
             HelpDlg()
+            Return True
         Else
             Return MyBase.ProcessDialogKey(keyData)
         End If
