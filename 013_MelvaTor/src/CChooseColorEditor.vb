@@ -143,11 +143,10 @@ Public Class CChooseColorEditor
 				End If
 			Next
 			' On any difference the dialog opens with the state's default colours. Color2 is
-			' replaced only when there are more than two masks, so with exactly two it keeps the
-			' first button's colour.
+			' replaced only when there are at least two masks.
 			If I < nethylis.Length Then
 				Color1 = defcolor1
-				If nmasks > 2 Then
+				If nmasks >= 2 Then
 					Color2 = defcolor2
 				End If
 			End If
