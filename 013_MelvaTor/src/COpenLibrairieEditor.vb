@@ -446,7 +446,10 @@ Public Class COpenLibrairieEditor
         Dim F As New FormSelectButton(Clss.m_kernel)
         Dim r As System.Windows.Forms.DialogResult = F.ShowDialog
         If r = System.Windows.Forms.DialogResult.OK Then
-            If F.ButtonSelect Is Nothing Then Exit Function
+            If F.ButtonSelect Is Nothing Then
+                F.Dispose()
+                Return value
+            End If
             ' Nothing is applied unless the chosen library button has at least one of the
             ' three states.
             If Not F.ButtonSelect.Press Is Nothing Or Not F.ButtonSelect.Raise Is Nothing Or Not F.ButtonSelect.Over Is Nothing Then
@@ -514,8 +517,9 @@ Public Class COpenLibrairieEditor
             ' buttons together.
             Clss.m_kernel.UndoPropertyMarkEnd()
             Clss.m_kernel.ForceEventObjectModified()
-            Return value
         End If
+        F.Dispose()
+        Return value
     End Function
 End Class
 #End Region
