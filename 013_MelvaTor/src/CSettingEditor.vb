@@ -25,7 +25,7 @@ Public Class CSettingEditor
         Dim I As Object, J As Object, trans As ImageInfo
         J = 0
         For I = 0 To 2
-            If button.GetBmpFilename(I) <> "" Then
+            If button.GetBmpFilename(I) <> "" AndAlso formimgsetup.imgInfo IsNot Nothing AndAlso J < formimgsetup.imgInfo.Length Then
                 trans = formimgsetup.imgInfo(J)
                 button.SetRotation(I, trans.Rotation)
                 button.SetTransColor(I, trans.R, trans.G, trans.B, trans.Invisible)
@@ -91,6 +91,7 @@ Public Class CSettingEditor
         ' event fires.
         If formimgsetup.ShowDialog() <> DialogResult.OK Then
             hyli.Dispose()
+            formimgsetup.Dispose()
             Return value
         End If
         If TypeOf context.Instance Is System.Array Then
@@ -103,6 +104,7 @@ Public Class CSettingEditor
             SetObjet(formimgsetup, nethyli.m_object)
         End If
         hyli.Dispose()
+        formimgsetup.Dispose()
         ' Changes go straight to the objects, and the value passed in is returned unchanged.
         nethyli.m_kernel.UndoPropertyMarkEnd()
         nethyli.m_kernel.ForceEventObjectModified()
