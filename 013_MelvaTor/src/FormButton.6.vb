@@ -14,7 +14,7 @@ Partial Public Class FormButton
         LmTabAction.OK()
     End Sub
     Private Sub butConfigure_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butConfigure.Click
-        Dim fr As New LMImageSetup.FormImageSetup(m_kernel)
+        Using fr As New LMImageSetup.FormImageSetup(m_kernel)
         Dim j As Integer
 Dim nb As Integer = 0
 
@@ -71,6 +71,7 @@ For j = 0 To 2
     If TabControl.SelectedTab Is TabOver Then UpdatePreviewOver()
 
 Next j
+        End Using
 
     End Sub
     Private Sub btnSelFromLib_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSelFromLib.Click
