@@ -463,7 +463,7 @@ Partial Public Class FormButton
         Dim l_hfinal As Integer, l_wfinal As Integer, l_leftfinal As Integer, l_topfinal As Integer
         l_w1 = PanelBackPreview.Width - 4
         l_h1 = PanelBackPreview.Height - 4
-        If button.w > PanelBackPreview.Width Or button.h > l_h1 Then
+        If button.w > l_w1 Or button.h > l_h1 Then
             ' When the button is larger than the preview area, GetBestFitRect works out a scaled
             ' rectangle; otherwise the button is centred at its real size. For example, a 100x100
             ' back panel gives a 96x96 area, and a 50x30 button is placed at left 23, top 33. With
