@@ -233,6 +233,7 @@ Partial Public Class NETComClass
             dlg = New FormButton(lang)
         Catch e As Exception
             MsgBox(e.Message, MsgBoxStyle.Critical, "UNHANDLED EXCEPTION")
+            Return False
         End Try
         ' CType throws InvalidCastException if butparam is not a CLMButton.
         dlg.button = CType(butparam, CLMButton)
