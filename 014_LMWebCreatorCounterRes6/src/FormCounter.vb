@@ -94,6 +94,7 @@ Partial Public Class FormCounter
     ' Purpose: Idem ReadValues, mais à l'activation de la fenêtre
     '-------------------------------------------------------------------
     Protected Overrides Sub OnActivated(ByVal e As System.EventArgs)
+        MyBase.OnActivated(e)
         ' check that we don't do it more than once
         If m_blnInitDone Then Return
         ' keep current form title for later use
