@@ -37,11 +37,18 @@ Public Class COpenLibrairieEditor
         ' The dialog is given the kernel of the first selected object.
         fo = New FormSelectFlash(CurrentObject.m_kernel)
         ' Cancel, or OK with no movie selected, leaves every object untouched.
-        If (fo.ShowDialog() <> System.Windows.Forms.DialogResult.OK) Then Exit Function
+        If (fo.ShowDialog() <> System.Windows.Forms.DialogResult.OK) Then
+            fo.Dispose()
+            Return value
+        End If
 
-        If (fo.FlashSelect Is Nothing) Then Exit Function
+        If (fo.FlashSelect Is Nothing) Then
+            fo.Dispose()
+            Return value
+        End If
 
         fout = fo.FlashSelect.Filename
+        fo.Dispose()
 
         ' A library entry with an empty file name is treated like a cancel.
         If (fout <> "") Then
