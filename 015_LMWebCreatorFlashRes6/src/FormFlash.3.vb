@@ -65,7 +65,7 @@ Partial Public Class FormFlash
         End If
         m_flash.GetFileSize(j)
         ' Rounds to the nearest KB: 2560 bytes gives 2.5 + 0.5 = 3 KB.
-        Me.lblSize.Text = CStr(CInt(j / 1024 + 0.5)) & " " & ResMan.GetString("RES_FLASH_KBSTRING")
+        Me.lblSize.Text = CStr(Int(j / 1024 + 0.5)) & " " & ResMan.GetString("RES_FLASH_KBSTRING")
     End Sub
 
     Private Sub btnSelFromLib_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelFromLib.Click
@@ -75,6 +75,7 @@ Partial Public Class FormFlash
         ' Removes any running preview before another file is chosen.
         butStop_Click(Nothing, Nothing)
         flashSelectDialog = New FormSelectFlash(m_kernel)
+        Try
         Dim retVal As Object
         retVal = flashSelectDialog.ShowDialog()
         ' On cancel the current filename is left untouched.
@@ -84,6 +85,9 @@ Partial Public Class FormFlash
         m_flash.Filename = flashSelectDialog.FlashSelect.Filename
 
         ChangeFilenameInForm(m_flash.Filename)
+        Finally
+            flashSelectDialog.Dispose()
+        End Try
 
     End Sub
 
@@ -243,6 +247,7 @@ Partial Public Class FormFlash
     ''' The player control is created on each Play and released by Stop or by unchecking Preview.
     ''' </summary>
     Private Sub butPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butPlay.Click
+        butStop_Click(Nothing, Nothing)
         Me.Flash = New AxShockwaveFlashObjects.AxShockwaveFlash
         Me.panPreview.Controls.Add(Me.Flash)
         Me.Flash.Dock = System.Windows.Forms.DockStyle.Fill
