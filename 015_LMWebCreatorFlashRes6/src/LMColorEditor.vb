@@ -77,6 +77,7 @@ Public Class LMColorEditor
         ' R=255, G=128, B=0 gives "255, 128, 0", the same form parsed above.
         cl_rgb = CStr(r) + ", " + CStr(g) + ", " + CStr(b)
 
+        CurrentObject.m_kernel.UndoPropertyMarkBegin()
         If (TypeOf context.Instance Is System.Array) Then
             tabrgb = CType(context.Instance, System.Array)
             For j = 0 To tabrgb.Length - 1
