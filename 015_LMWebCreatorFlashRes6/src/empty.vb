@@ -119,6 +119,7 @@ Public Class NETComClass
 
     Public Overloads Function SetObject(ByRef obj As Object) As Boolean
         SetObjectBase(obj)
+        Return True
     End Function
 
 
