@@ -184,6 +184,7 @@ Public Class CChooseColorEditor
         Srvc.ShowDialog(DlgCtl)     ' a modal dialog to avoid the user to go elsewhere to leave the control.
 
         If DlgCtl.DialogResult = System.Windows.Forms.DialogResult.OK Then
+            obj.m_kernel.UndoPropertyMarkBegin()
             If TypeOf context.Instance Is Array Then
                 c = CType(context.Instance, Array)
 
@@ -213,9 +214,6 @@ Public Class CChooseColorEditor
             End If
 
             ' In the array case obj is the last image here, so its kernel closes the undo step.
-            obj.m_kernel.UndoPropertyMarkEnd()
-            obj.m_kernel.ForceEventObjectModified()
-
             obj.m_kernel.UndoPropertyMarkEnd()
             obj.m_kernel.ForceEventObjectModified()
         End If
