@@ -117,6 +117,8 @@ Public Class COpenLibrairieEditor
         EditValue = value
       End If
     End If
+    f.Dispose()
+    EditValue = value
 
   End Function 'EditValue
 
