@@ -138,7 +138,7 @@ Partial Public Class FormImage
         ' An empty filename means the object has no picture yet, so it may take the default size
         ' and position.
         If m_img.Filename = "" Then DefSize = True
-        Dim aFrmSelectImg As New MellaRex.FormSelectImage(m_kernel)
+        Using aFrmSelectImg As New MellaRex.FormSelectImage(m_kernel)
 
         If aFrmSelectImg.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
             If aFrmSelectImg.ImageSelect Is Nothing Then Exit Sub
@@ -193,6 +193,7 @@ Partial Public Class FormImage
             UpdateMaskColors()
             UpdatePreview()
         End If
+        End Using
 
     End Sub
 
