@@ -54,6 +54,7 @@ Imports LMWebCreatorButtonLibRes6
   Public Overloads Function SetObject(ByRef obj As Object) As Boolean
 
     SetObjectBase(obj)
+    SetObject = True
 
   End Function 'SetObject
 
@@ -155,6 +156,11 @@ Imports LMWebCreatorButtonLibRes6
       ' Clears the cached descriptors so the next grid query rebuilds them, with Color shown or
       ' hidden by the current mask count.
       globalizedProps = Nothing
+    End If
+
+    ' Once the dialog is closed, the property grid owns those windows again.
+    If Not m_propertygrid Is Nothing Then
+      MyDialog.m_img.SetWindowOwner(m_propertygrid.Handle)
     End If
 
     MyDialog.Dispose()
