@@ -195,11 +195,11 @@ Public Class CBrowserWindowExpandableObjectConverter
         If TypeOf (tdesc.Instance) Is Array Then
             ' Spécifique au PropertiesBrowser d'ICSharpCode
             myArr = tdesc.Instance
-            ' The loop returns on its first pass, so only the first link's flag decides. An empty
+            ' Every selected link must open in a new window. An empty
             ' array gives True.
             For count = 0 To myArr.Length - 1
                 OneLink = myArr(count)
-                Return OneLink.branch.BrowserOpenInNewWindow
+                If Not OneLink.branch.BrowserOpenInNewWindow Then Return False
             Next
             Return True
         Else
