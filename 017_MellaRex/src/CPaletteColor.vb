@@ -189,7 +189,7 @@ Public Class CPaletteColor
             Return VBHelpers.ConvertColorName(sn)
         End Get
         Set(ByVal Value As String)
-            ' Any exception in the rename is caught here and not reported to the grid.
+            ' Any exception in the rename is passed on to the grid.
             Try
                 If Value = "" Then
                     MsgBox(m_ResMan.GetString("RES_EMPTY_COLORNAME"), MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, m_ResMan.GetString("RES_ERROR"))
@@ -242,7 +242,7 @@ Public Class CPaletteColor
                     m_control.Refresh()
                 End If
             Catch
-
+                Throw
             End Try
         End Set
     End Property
@@ -389,13 +389,16 @@ Public Class CPaletteColorEditor
                 R = 255 - R
                 G = 255 - G
                 B = 255 - B
+                br.Dispose()
                 br = New SolidBrush(Color.FromArgb(R, G, B))
                 Dim fo As New Font(Control.DefaultFont.FontFamily, 7, FontStyle.Regular, GraphicsUnit.Pixel)
                 Dim size As SizeF
                 size = e.Graphics.MeasureString(s, fo, New SizeF(CType(e.Bounds.Width, Single), CType(e.Bounds.Height, Single)), StringFormat.GenericDefault, Len(s), 1)
                 ' The text is centered in the swatch and moved 1 pixel right.
                 e.Graphics.DrawString(s, fo, br, CType(e.Bounds.X + ((e.Bounds.Width - size.Width) / 2) + 1, Single), CType(e.Bounds.Y + ((e.Bounds.Height - size.Height) / 2), Single))
+                fo.Dispose()
             End If
+            br.Dispose()
         End If
     End Sub
 
