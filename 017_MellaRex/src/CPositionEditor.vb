@@ -97,6 +97,7 @@ Public Class CPositionEditor
 
 		' Cancelling leaves every selected object untouched.
 		If TextPos.DialogResult <> DialogResult.OK then
+			TextPos.Dispose()
 			Return value
 		end if
 
@@ -110,6 +111,7 @@ Public Class CPositionEditor
 		Else
 			Call SetValue(item, CType(TextPos.TextPos.Position,string))
 		End if
+		TextPos.Dispose()
 
 		kernel = GetKernel(item)
 		' This runs once, after all selected objects have been updated.
