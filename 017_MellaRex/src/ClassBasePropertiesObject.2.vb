@@ -39,7 +39,7 @@ Public Class GlobalizedBaseObjectPropertyDescriptor
                 basePropertyDescriptor.Name = "Width" Or basePropertyDescriptor.Name = "Height" Then
                 ' This test runs before the kernel check, so a maximized object's position and
                 ' size stay locked whatever the selection count.
-                If m_object.IsMaximize = True Then
+                If Not m_object Is Nothing AndAlso m_object.IsMaximize = True Then
                     Return True
                 End If
             End If
