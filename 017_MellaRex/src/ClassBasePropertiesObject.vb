@@ -322,6 +322,7 @@ Public Class ClassBasePropertiesObject
             Catch
                 MsgBox(m_ResMan.GetString("RES_GENERAL_BAD_WIDTH"), MsgBoxStyle.Exclamation, m_ResMan.GetString("RES_ERROR"))
             End Try
+            m_kernel.UndoPropertyMarkEnd()
         End Set
 
     End Property
