@@ -156,24 +156,29 @@ Public Class ComDelta
                             ' files get different numbers.
                             cfile = FreeFile()
                             FileOpen(cfile, cinfo.FullName, OpenMode.Binary, OpenAccess.Read, OpenShare.Shared)
-                            cfile2 = FreeFile()
-                            FileOpen(cfile2, bfilename, OpenMode.Binary, OpenAccess.Read, OpenShare.Shared)
+                            Try
+                                cfile2 = FreeFile()
+                                FileOpen(cfile2, bfilename, OpenMode.Binary, OpenAccess.Read, OpenShare.Shared)
+                                Try
+                                    Dim bytec As Byte
+                                    Dim byte2 As Byte
 
-                            Dim bytec As Byte
-                            Dim byte2 As Byte
-
-                            ' Both lengths are equal here, so reading that many bytes stays inside
-                            ' both files. Empty files count as unchanged.
-                            For l = 0 To (bfileinfo.Length - 1)
-                                FileGet(cfile, bytec, -1)
-                                FileGet(cfile2, byte2, -1)
-                                If bytec <> byte2 Then
-                                    ccheck = True
-                                    Exit For
-                                End If
-                            Next
-                            FileClose(cfile)
-                            FileClose(cfile2)
+                                    ' Both lengths are equal here, so reading that many bytes stays inside
+                                    ' both files. Empty files count as unchanged.
+                                    For l = 0 To (bfileinfo.Length - 1)
+                                        FileGet(cfile, bytec, -1)
+                                        FileGet(cfile2, byte2, -1)
+                                        If bytec <> byte2 Then
+                                            ccheck = True
+                                            Exit For
+                                        End If
+                                    Next
+                                Finally
+                                    FileClose(cfile2)
+                                End Try
+                            Finally
+                                FileClose(cfile)
+                            End Try
 
                         End If
 
