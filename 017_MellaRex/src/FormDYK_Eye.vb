@@ -26,6 +26,7 @@ Public Class FormDYK_Eye
             ' A missing key leaves RKey Nothing, so the error is skipped and iDontShow stays 0. A
             ' missing value also reads as 0, so the tip shows.
             iDontShow = CInt(RKey.GetValue("NePasAfficherInfoOeil"))
+            RKey.Close()
             If iDontShow = 0 Then
                 Return False
             Else
@@ -49,6 +50,7 @@ Public Class FormDYK_Eye
             Else
                 RKey.SetValue("NePasAfficherInfoOeil", 0)
             End If
+            RKey.Close()
         End Set
     End Property
 
