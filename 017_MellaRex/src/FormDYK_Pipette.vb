@@ -26,6 +26,7 @@ Public Class FormDYK_Pipette
             sBase = sBase & "Environnement"
             regKey = Registry.CurrentUser.OpenSubKey(sBase, False)
             Dim i As Integer = regKey.GetValue("NePasAfficherSaviezVousPipette")
+            regKey.Close()
             ' Any nonzero value counts as "don't show".
             If i = 0 Then
                 Return False
@@ -46,6 +47,7 @@ Public Class FormDYK_Pipette
             Else
                 regKey.SetValue("NePasAfficherSaviezVousPipette", 0)
             End If
+            regKey.Close()
         End Set
     End Property
 
