@@ -76,6 +76,7 @@ Public Class FormDelta
         End If
         If keyData = Keys.F1 Then
             HelpDlg()
+            Return True
         Else
             Return MyBase.ProcessDialogKey(keyData)
         End If
