@@ -148,7 +148,11 @@ Public Class FormLibManager
     Private Sub LoadFile(ByVal libfilename As String)
         Dim filenum As Integer = FreeFile()
         Dim catname As String
-        FileOpen(filenum, libfilename, OpenMode.Input)
+        Try
+            FileOpen(filenum, libfilename, OpenMode.Input)
+        Catch ex As Exception
+            Exit Sub
+        End Try
         Try
             'Création d'une déclaration de catégorie
             Dim category As Categorie
@@ -199,7 +203,7 @@ Public Class FormLibManager
     End Sub
 
     Private Sub LoadLibFiles()
-        Dim FicLibs() As String
+        Dim FicLibs() As String = New String() {}
         Categories = New Collection
         'Charger la librairie par défaut par acquis des références
         LoadFile(apppath + "Lib\default.lml")
@@ -270,7 +274,7 @@ Public Class FormLibManager
             ' Supprimer le dossier images correspondant
             Dim folder As New IO.DirectoryInfo(imgstr)
             ' Deletes the folder recursively, with all its images.
-            folder.Delete(True)
+            If folder.Exists Then folder.Delete(True)
         Next
 
         ' Recharge les librairies
@@ -348,6 +352,7 @@ Public Class FormLibManager
             Base_Key.SetValue("X", Me.Location.X)
             Base_Key.SetValue("Y", Me.Location.Y)
         End If
+        Base_Key.Close()
 
 
     End Function
@@ -377,6 +382,7 @@ Public Class FormLibManager
         ' The state is applied after the bounds, so a maximized window still has its saved normal
         ' bounds to restore to.
         Me.WindowState = CInt(Base_Key.GetValue("WindowState", FormWindowState.Normal))
+        Base_Key.Close()
 
         m_loadingReg = False
     End Function
