@@ -61,9 +61,9 @@ Partial Public Class FormLinkMask
 
     Public ReadOnly Property GreyValue() As Integer
         Get
-            Dim value As Integer = 0
+            Dim value As Integer = -1
             Try
-                ' Any text that fails to convert leaves the value at 0.
+                ' Any text that fails to convert leaves the value at -1, outside the valid range.
                 value = CType(txtGreyValue.Text, Integer)
             Catch ex As Exception
             End Try
