@@ -40,9 +40,10 @@ Public Class FormMaskAdmin
         Get
             Dim sTmp As String
             sTmp = txtGreyValue.Text
-            Dim iGreyValue As Integer = 0
+            Dim iGreyValue As Integer = -1
             Try
-                ' Text that cannot be converted gives 0 instead of an exception.
+                ' Text that cannot be converted gives -1, outside the 0 to 255 range, instead of an
+                ' exception.
                 iGreyValue = CInt(sTmp)
             Catch
             End Try
@@ -82,8 +83,6 @@ Public Class FormMaskAdmin
             MsgBox(ResMan.GetString("RES_MUST_SELECT_SOURCE_FILE"), MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, ResMan.GetString("RES_ERROR"))
             Exit Sub
         End If
-        ' The empty check is needed because empty text converts to 0, which would pass the 0 to
-        ' 255 range test.
         If radGreyValue.Checked AndAlso (GreyValue < 0 Or GreyValue > 255 Or txtGreyValue.Text = "") Then
             MsgBox(ResMan.GetString("RES_BAD_GREY_VALUE"), MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, ResMan.GetString("RES_ERROR"))
             Exit Sub
@@ -328,6 +327,7 @@ Public Class FormMaskAdmin
             Return True
         ElseIf keyData = Keys.F1 Then
             HelpDlg()
+            Return True
         Else
             Return MyBase.ProcessDialogKey(keyData)
         End If
