@@ -33,7 +33,7 @@ Public Class FormMetaGenerator
         Me.generatedtexte = Me.generatedtexte + "<META NAME=""" & "AUTHOR" & """ CONTENT=""" & Me.TextAuthor.Text & """>" & ControlChars.CrLf
         Me.generatedtexte = Me.generatedtexte + "<META NAME=""" & "CREATION_DATE" & """ CONTENT=""" & Me.TextCreationDate.Text & """>" & ControlChars.CrLf
         ' The last tag has no trailing line break.
-        generatedtexte = generatedtexte + "<META HTTP-EQUIV=""" & "CONTENT-LANGAGE" & """ CONTENT=""" & Me.TextLanguage.Text & """>"
+        generatedtexte = generatedtexte + "<META HTTP-EQUIV=""" & "CONTENT-LANGUAGE" & """ CONTENT=""" & Me.TextLanguage.Text & """>"
         Me.Close()
 
     End Sub
