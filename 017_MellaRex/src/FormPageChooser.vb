@@ -132,6 +132,7 @@ Public Class FormPageChooser
 				regKey.SetValue("X", Me.Location.X)
 				regKey.SetValue("Y", Me.Location.Y)
 			End If
+			regKey.Close()
 		End If
 
 
@@ -169,6 +170,7 @@ Public Class FormPageChooser
 			' The window state is restored last so the normal bounds are already in place when the
 			' form is maximized.
 			Me.WindowState = CType(regKey.GetValue("WindowState", FormWindowState.Normal), FormWindowState)
+			regKey.Close()
 
 			Me.m_loadingReg = False
 		End If
