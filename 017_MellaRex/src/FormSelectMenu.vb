@@ -88,9 +88,9 @@ Public Class FormSelectMenu
                 ' Create a FileInfo object on the selection
                 Dim fi As New System.IO.FileInfo(m_fullNames.Item(i))
 
-                ' Plain case-sensitive string compare, so a path differing only in case is not
-                ' selected.
-                If fi.FullName = m_initialFilename Then
+                ' Case-insensitive compare, as Windows paths are, so a path differing only in case
+                ' is selected.
+                If String.Compare(fi.FullName, m_initialFilename, True) = 0 Then
                     ListBoxMenus.SelectedIndex = i - 1
                     Exit For
                 End If
@@ -127,7 +127,7 @@ Public Class FormSelectMenu
             For i = 1 To m_fullNames.Count
                 Dim fi As New System.IO.FileInfo(m_fullNames.Item(i))
 
-                If fi.FullName = m_initialFilename Then
+                If String.Compare(fi.FullName, m_initialFilename, True) = 0 Then
                     bIsFileInList = True
                 End If
             Next
@@ -167,6 +167,10 @@ Public Class FormSelectMenu
         ' The Delete key calls this directly, so the disabled state must be checked here too.
         If butDelete.Enabled() Then
             Dim i As Integer
+            Dim selNames As New Collection
+            For Each selIndex As Integer In ListBoxMenus.SelectedIndices
+                selNames.Add(m_fullNames.Item(selIndex + 1))
+            Next
 
             For i = ListBoxMenus.SelectedIndices.Count - 1 To 0 Step -1
                 ' Answering No stops asking for the remaining selected entries.
@@ -174,7 +178,7 @@ Public Class FormSelectMenu
                     Exit For
                 Else
                     ' Create a FileInfo object on the selection
-                    Dim fi As New System.IO.FileInfo(m_fullNames.Item(ListBoxMenus.SelectedIndex + 1))
+                    Dim fi As New System.IO.FileInfo(selNames.Item(i + 1))
 
                     If fi.Exists Then
                         ' Delete the existing file
@@ -191,7 +195,7 @@ Public Class FormSelectMenu
                     End If
 
                     ' Cleared so UpdateListBox does not add the deleted entry back.
-                    If fi.FullName = m_initialFilename Then
+                    If String.Compare(fi.FullName, m_initialFilename, True) = 0 Then
                         m_initialFilename = ""
                     End If
 
@@ -307,6 +311,7 @@ Public Class FormSelectMenu
                     objSubKey.SetValue("X", Me.Location.X)
                     objSubKey.SetValue("Y", Me.Location.Y)
                 End If
+                objSubKey.Close()
             End If
         End If
     End Function
@@ -341,6 +346,7 @@ Public Class FormSelectMenu
             Me.Height() = CInt(objSubKey.GetValue("Height", Me.Height))
             Me.Location() = New Point(CInt(objSubKey.GetValue("X", Me.Location.X)), CInt(objSubKey.GetValue("Y", Me.Location.Y)))
             Me.WindowState() = CInt(objSubKey.GetValue("WindowState", FormWindowState.Normal))
+            objSubKey.Close()
 
             m_loadingReg = False
         End If
