@@ -82,17 +82,19 @@ Public Class FormSelectPalette
         Dim idx As Integer
         Dim rep As MsgBoxResult
         Dim fic As System.IO.FileInfo
-        For idx = ListBoxPalettes.SelectedIndices.Count - 1 To 0 Step -1
+        Dim selected(ListBoxPalettes.SelectedItems.Count - 1) As Object
+        ListBoxPalettes.SelectedItems.CopyTo(selected, 0)
+        For idx = selected.Length - 1 To 0 Step -1
             ' Asks once per selected entry; any answer but Yes stops without deleting the rest.
             rep = MsgBox(m_ResMan.GetString("RES_DELETE_PALETTE"), MsgBoxStyle.YesNo Or MsgBoxStyle.Exclamation, m_ResMan.GetString("RES_WARNING"))
             If rep <> MsgBoxResult.Yes Then
-                Exit Sub
+                Exit For
             End If
-            fic = New FileInfo(CStr(ListBoxPalettes.SelectedItem))
+            fic = New FileInfo(CStr(selected(idx)))
             fic.Delete()
-            UpdateListBox()
 
         Next idx
+        UpdateListBox()
     End Sub
 
     Private Sub butAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butAdd.Click
@@ -203,6 +205,7 @@ Public Class FormSelectPalette
             lmregkey.SetValue("X", Me.Location.X)
             lmregkey.SetValue("Y", Me.Location.Y)
         End If
+        lmregkey.Close()
     End Function
 
     Public Function LoadWindowState()
@@ -234,6 +237,7 @@ Public Class FormSelectPalette
         ' the stored normal bounds.
         Me.WindowState = CInt(lmregkey.GetValue("WindowState", FormWindowState.Normal))
         'end correct QXP00003908
+        lmregkey.Close()
         m_loadingReg = False
     End Function
 
@@ -259,38 +263,46 @@ Public Class FormSelectPalette
             Dim ifile As Integer
             ifile = FreeFile()
             FileOpen(ifile, fic.FullName, OpenMode.Input)
-            Dim strLine As String = LineInput(ifile).Trim
-            Dim parts() As String
-            ' The first colour fills a 32x48 block; the next three stack in a 15-pixel column
-            ' beside it, 32, 7 and 7 high. Drawing stops at the first line without five fields.
-            If strLine = "MASKCOLOR {" Then
-                strLine = LineInput(ifile).Trim
-                parts = strLine.Split(" ".ToCharArray)
-                If parts.Length = 5 Then
-                    ' Fields 2 to 4 are R, G and B; the opacity field is not used for the swatch.
-                    brush = New SolidBrush(Color.FromArgb(CInt(parts(2)), CInt(parts(3)), CInt(parts(4))))
-                    gr.FillRectangle(brush, e.Bounds.X + 1, e.Bounds.Y + 1, 32, 48)
+            Try
+                Dim strLine As String = LineInput(ifile).Trim
+                Dim parts() As String
+                ' The first colour fills a 32x48 block; the next three stack in a 15-pixel column
+                ' beside it, 32, 7 and 7 high. Drawing stops at the first line without five fields.
+                If strLine = "MASKCOLOR {" Then
                     strLine = LineInput(ifile).Trim
                     parts = strLine.Split(" ".ToCharArray)
                     If parts.Length = 5 Then
+                        ' Fields 2 to 4 are R, G and B; the opacity field is not used for the swatch.
                         brush = New SolidBrush(Color.FromArgb(CInt(parts(2)), CInt(parts(3)), CInt(parts(4))))
-                        gr.FillRectangle(brush, e.Bounds.X + 1 + 33, e.Bounds.Y + 1, 15, 32)
+                        gr.FillRectangle(brush, e.Bounds.X + 1, e.Bounds.Y + 1, 32, 48)
+                        brush.Dispose()
                         strLine = LineInput(ifile).Trim
                         parts = strLine.Split(" ".ToCharArray)
                         If parts.Length = 5 Then
                             brush = New SolidBrush(Color.FromArgb(CInt(parts(2)), CInt(parts(3)), CInt(parts(4))))
-                            gr.FillRectangle(brush, e.Bounds.X + 1 + 33, e.Bounds.Y + 1 + 33, 15, 7)
+                            gr.FillRectangle(brush, e.Bounds.X + 1 + 33, e.Bounds.Y + 1, 15, 32)
+                            brush.Dispose()
                             strLine = LineInput(ifile).Trim
                             parts = strLine.Split(" ".ToCharArray)
                             If parts.Length = 5 Then
                                 brush = New SolidBrush(Color.FromArgb(CInt(parts(2)), CInt(parts(3)), CInt(parts(4))))
-                                gr.FillRectangle(brush, e.Bounds.X + 1 + 33, e.Bounds.Y + 1 + 41, 15, 7)
+                                gr.FillRectangle(brush, e.Bounds.X + 1 + 33, e.Bounds.Y + 1 + 33, 15, 7)
+                                brush.Dispose()
+                                strLine = LineInput(ifile).Trim
+                                parts = strLine.Split(" ".ToCharArray)
+                                If parts.Length = 5 Then
+                                    brush = New SolidBrush(Color.FromArgb(CInt(parts(2)), CInt(parts(3)), CInt(parts(4))))
+                                    gr.FillRectangle(brush, e.Bounds.X + 1 + 33, e.Bounds.Y + 1 + 41, 15, 7)
+                                    brush.Dispose()
+                                End If
                             End If
                         End If
                     End If
                 End If
-            End If
-            FileClose(ifile)
+            Catch
+            Finally
+                FileClose(ifile)
+            End Try
         End If
         If e.State And DrawItemState.Selected Then
             brush = CType(SystemBrushes.HighlightText, SolidBrush)
@@ -302,6 +314,9 @@ Public Class FormSelectPalette
         End If
         ' The text starts at x+55, to the right of the swatches, which end at x+49.
         gr.DrawString(fic.Name, ListBoxPalettes.Font, brush, e.Bounds.X + 55, e.Bounds.Y + 18)
+        If Not Me.Enabled Then
+            brush.Dispose()
+        End If
 
     End Sub
 
@@ -334,12 +349,12 @@ Public Class FormSelectPalette
         If ofd.ShowDialog(Me) = DialogResult.Cancel Then
             Exit Sub
         End If
+        Dim fic As FileInfo = New FileInfo(ofd.FileName)
         Dim strExt As String = ofd.FileName.ToUpper
         ' Compared in upper case so that a lower-case extension also counts.
         If strExt.EndsWith(".LMPAL") = False Then
             ofd.FileName = ofd.FileName & ".LMPAL"
         End If
-        Dim fic As FileInfo = New FileInfo(ofd.FileName)
         ' ScnPath ends with a separator and DirectoryName does not, so the last character is
         ' dropped before comparing, e.g. "C:\Scn\" becomes "C:\Scn".
         If fic.DirectoryName.ToUpper = Mid(m_kernel.ScnPath, 1, m_kernel.ScnPath.Length - 1).ToUpper Then
@@ -347,7 +362,7 @@ Public Class FormSelectPalette
             Exit Sub
         End If
         ' Relies on the trailing separator of ScnPath.
-        ofd.FileName = m_kernel.ScnPath & fic.Name
+        ofd.FileName = m_kernel.ScnPath & Path.GetFileName(ofd.FileName)
         Dim fic2 As FileInfo = New FileInfo(ofd.FileName)
         If fic2.Exists Then
             Dim result As DialogResult = MsgBox(m_ResMan.GetString("RES_REPLACE_PALETTE"), MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, m_ResMan.GetString("RES_WARNING"))
