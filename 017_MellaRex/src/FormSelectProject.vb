@@ -111,6 +111,7 @@ Public Class FormSelectProject
         Dim ObjLib As LibProject
 
         ImageList.Images.Clear()
+        If cat Is Nothing Then Exit Sub
 
         ' One image per entry, in the same 1-based Collection order UpdateListView uses, so item i
         ' gets ImageIndex i - 1.
@@ -140,6 +141,7 @@ Public Class FormSelectProject
 
     Private Sub UpdateListView()
         ListView.Items.Clear()
+        If cat Is Nothing Then Exit Sub
         ListView.BeginUpdate()
 
         Dim i As Integer
@@ -259,7 +261,7 @@ Public Class FormSelectProject
         cat = Nothing
         LoadFile(apppath & "Lib\default.lml")
 
-        Dim AllFiles() As String
+        Dim AllFiles() As String = New String() {}
 
         Try
             AllFiles = System.IO.Directory.GetFiles(apppath & "Lib\", "*.lml")
@@ -313,7 +315,7 @@ Public Class FormSelectProject
 
         SaveWindowState()
 
-        Dim Item As ListViewItem = ListView.FocusedItem
+        Dim Item As ListViewItem = ListView.SelectedItems(0)
         If Not (Item Is Nothing) Then
 
             objLib = Item.Tag
@@ -338,6 +340,7 @@ Public Class FormSelectProject
 
             If Not (File.Exists(objLib.Filename)) Then
                 MsgBox(m_ResMan.GetString("RES_PROJECT_SRC_NOTFOUND"), MsgBoxStyle.Exclamation, m_ResMan.GetString("RES_ERROR"))
+                Directory.Delete(destDir)
                 Exit Sub
             End If
 
@@ -348,6 +351,7 @@ Public Class FormSelectProject
 
             If fileInfos.Length <> 1 Then
                 MsgBox(m_ResMan.GetString("RES_TO_MUCH_PROJECT"), MsgBoxStyle.Exclamation, m_ResMan.GetString("RES_ERROR"))
+                Directory.Delete(destDir)
                 Exit Sub
             End If
 
@@ -459,6 +463,7 @@ Public Class FormSelectProject
                     regkey.SetValue("X", CType(Me.Location.X, Integer))
                     regkey.SetValue("Y", CType(Me.Location.Y, Integer))
                 End If
+                regkey.Close()
             End If
         End If
     End Function
@@ -485,6 +490,7 @@ Public Class FormSelectProject
             Me.Height = CType(regkey.GetValue("Height", CType(Me.Height, Int32)), Int32)
             Me.Location = New Point(CType(regkey.GetValue("X", CType(Me.Location.X, Int32)), Int32), CType(regkey.GetValue("Y", CType(Me.Location.Y, Int32)), Int32))
             Me.WindowState = CType(regkey.GetValue("WindowState", FormWindowState.Normal), Int32)
+            regkey.Close()
             m_loadingReg = False
         End If
     End Function
@@ -504,6 +510,7 @@ Public Class FormSelectProject
         ' Drops the trailing backslash before passing the folder to the picker.
         Dim curdir As String = Mid(m_baseDir, 1, m_baseDir.Length - 1)
         If (lmutil.SelectDirectoryStr(Me.Handle.ToInt32, lang, slang, curdir) = 0) Then Exit Sub
+        If Not curdir.EndsWith("\") Then curdir = curdir & "\"
         m_baseDir = curdir
         m_kernel.SetOpenFileInitialDirectory("Path_Projects", m_baseDir)
         Panel2.Invalidate()
@@ -524,6 +531,7 @@ Public Class FormSelectProject
     Private Sub butLibrary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butLibrary.Click
         Dim form As New FormLibManager(m_kernel)
         form.ShowDialog()
+        form.Dispose()
         RefreshDlg()
     End Sub
 
