@@ -59,9 +59,6 @@ Public Class FormURL
 
     Private Sub butOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butOK.Click
 
-        blnOkPressed = True
-
-
         If UCase(Mid$(txtURL.Text, 1, 3)) = "WWW" Then
             txtURL.Text = "http://" & txtURL.Text
         End If
@@ -113,6 +110,7 @@ Public Class FormURL
         m_branch.BrowserStatus = Me.chkStatusBar.Checked
         m_branch.BrowserScrollBar = Me.chkScrollbars.Checked
 
+        blnOkPressed = True
         Me.Close()
     End Sub
 
@@ -172,6 +170,7 @@ Public Class FormURL
             Me.Close()
             Return True
         ElseIf keyData = System.Windows.Forms.Keys.Enter Then
+            If Not Me.Validate() Then Return True
             Call butOK_Click(Nothing, Nothing)
             Return True
         Else
