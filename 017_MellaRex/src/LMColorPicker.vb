@@ -59,6 +59,7 @@ Public Class LMColorPicker
         If Not form.DontShow Then
             form.ShowDialog()
         End If
+        form.Dispose()
 
         ' While the dialog is running, ColorPickerState exposes it to other code. Both fields are
         ' cleared once it returns.
