@@ -26,6 +26,7 @@ Partial Public Class LMTabBranch
         'General info
 
         Me.txtDelay.Text = Me.m_branch.delay
+        Me.txtLink.Text = ""
 
 
         'Caso 1)  link vuoto
@@ -116,9 +117,12 @@ Partial Public Class LMTabBranch
         End If
 
 
-        ' Changing this check fires chkNewWindow_CheckedChanged, which also writes
-        ' BrowserOpenInNewWindow and reloads the defaults.
+        ' The check is set without chkNewWindow_CheckedChanged, so the stored settings are read
+        ' before any defaults are loaded.
+        RemoveHandler chkNewWindow.CheckedChanged, AddressOf chkNewWindow_CheckedChanged
         chkNewWindow.Checked = m_branch.BrowserOpenInNewWindow
+        AddHandler chkNewWindow.CheckedChanged, AddressOf chkNewWindow_CheckedChanged
+        Me.PanelNewBrowser.Enabled = chkNewWindow.Checked
         If chkNewWindow.Checked Then
             txtWindowName.Text = m_branch.BrowserWindowName
             chkDimension.Checked = m_branch.BrowserSetDefaultWH
@@ -249,6 +253,7 @@ Partial Public Class LMTabBranch
             m_branch.LinkTo = f.PageName
             Me.PanWindow.Visible = True
         End If
+        f.Dispose()
     End Sub
 
 
@@ -316,6 +321,7 @@ BAD_FORMAT:
             m_branch.LinkTo = "GADGET : " & CStr(m_branch.GadgetID)
             Me.PanWindow.Visible = False
         End If
+        f.Dispose()
     End Sub
 
     ' LNK 2 ANCHOR
