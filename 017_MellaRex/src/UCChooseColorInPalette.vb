@@ -38,8 +38,8 @@ Public Class UCChooseColorInPalette
             ListBoxPalette.SelectedIndex = selectedMaskColor
         End If
         'Selected color
-        If ListBoxPalette.SelectedItem Is Nothing Then
-            ' No match selects the first entry; with zero colors this throws on the empty list.
+        If ListBoxPalette.SelectedItem Is Nothing AndAlso ListBoxPalette.Items.Count > 0 Then
+            ' No match selects the first entry; with zero colors nothing is selected.
             ListBoxPalette.SelectedIndex = 0
         End If
     End Sub
@@ -87,6 +87,7 @@ Public Class UCChooseColorInPalette
         g1.DrawRectangle(Pens.Black, e.Bounds.X + 1, e.Bounds.Y + 1, 22, 12)
         ' Fills inside the one-pixel outline drawn above; the name starts at X+24, right of it.
         g1.FillRectangle(fillBrush, e.Bounds.X + 2, e.Bounds.Y + 2, 21, 11)
+        fillBrush.Dispose()
 
         ' Draw the opacity value inside the swatch in the inverted color
         If Not (trans = 0) And Me.Enabled Then
@@ -103,6 +104,8 @@ Public Class UCChooseColorInPalette
             Dim textSize As SizeF = e.Graphics.MeasureString(opacityText, smallFont, New SizeF(22.0F, 12.0F), StringFormat.GenericDefault, charsFitted, linesFilled)
             ' Centers the text in the 22x12 swatch box, shifted one pixel right.
             e.Graphics.DrawString(opacityText, smallFont, fillBrush, e.Bounds.X + 1 + (22.0F - textSize.Width) / 2.0F + 1.0F, e.Bounds.Y + 1 + (12.0F - textSize.Height) / 2.0F)
+            smallFont.Dispose()
+            fillBrush.Dispose()
         End If
 
         ' Draw the text portion
@@ -115,6 +118,9 @@ Public Class UCChooseColorInPalette
             fillBrush = New SolidBrush(System.Drawing.Color.FromArgb(255, 192, 192, 192))
         End If
         g1.DrawString(VBHelpers.ConvertColorName(colorstr), ListBoxPalette.Font, fillBrush, e.Bounds.X + 24, e.Bounds.Y + 1)
+        If Not Me.Enabled Then
+            fillBrush.Dispose()
+        End If
 
     End Sub
     Private Sub ListBoxPalette_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBoxPalette.DoubleClick
