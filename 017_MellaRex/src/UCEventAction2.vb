@@ -265,30 +265,35 @@ Public Class UCEventAction2
         For i = 0 To count - 1
             objectname = lbElements.GetCheckedItem(i)
             m_kernel.GetObjectFromName(objectname, objects(i))
-            objects(i).GetActionsDescription(action)
-            For j = 0 To UBound(action)
-                finded = False
-                If Not acttitleALL Is Nothing Then
-                    For k = 0 To UBound(acttitleALL)
-                        If acttitleALL(k) = action(j) Then
-                            actcount(k) += 1
-                            finded = True
-                            Exit For
-                        End If
-                    Next
-                End If
-                If Not finded Then
-                    If acttitleALL Is Nothing Then
-                        ReDim acttitleALL(0)
-                        ReDim actcount(0)
-                    Else
-                        ReDim Preserve acttitleALL(UBound(acttitleALL) + 1)
-                        ReDim Preserve actcount(UBound(actcount) + 1)
+            action = Nothing
+            If Not objects(i) Is Nothing Then
+                objects(i).GetActionsDescription(action)
+            End If
+            If Not action Is Nothing Then
+                For j = 0 To UBound(action)
+                    finded = False
+                    If Not acttitleALL Is Nothing Then
+                        For k = 0 To UBound(acttitleALL)
+                            If acttitleALL(k) = action(j) Then
+                                actcount(k) += 1
+                                finded = True
+                                Exit For
+                            End If
+                        Next
                     End If
-                    acttitleALL(UBound(acttitleALL)) = action(j)
-                    actcount(UBound(actcount)) = 1
-                End If
-            Next
+                    If Not finded Then
+                        If acttitleALL Is Nothing Then
+                            ReDim acttitleALL(0)
+                            ReDim actcount(0)
+                        Else
+                            ReDim Preserve acttitleALL(UBound(acttitleALL) + 1)
+                            ReDim Preserve actcount(UBound(actcount) + 1)
+                        End If
+                        acttitleALL(UBound(acttitleALL)) = action(j)
+                        actcount(UBound(actcount)) = 1
+                    End If
+                Next
+            End If
         Next
         If acttitleALL Is Nothing Then
             Exit Sub
@@ -324,6 +329,8 @@ Public Class UCEventAction2
 
         Dim i As Integer
         Dim actionname() As String
+        Dim actiondesc() As String
+        Dim actidx As Integer
         Dim _lbea As String
         Dim object_ As CLMObject
         Dim eventname As String
@@ -338,13 +345,15 @@ Public Class UCEventAction2
             End If
 
             object_.GetActionsName(actionname)
+            object_.GetActionsDescription(actiondesc)
 
-            If actionname Is Nothing Then Exit Sub
+            If actionname Is Nothing Or actiondesc Is Nothing Then Exit Sub
 
-            ' The action combo index is used directly as a position in each object's name array.
-            ' This relies on names having the same order as the descriptions listed for every
-            ' checked object.
-            _lbea = m_ListEventsName(cbEAEvents.SelectedIndex) & " : " & object_.ObjectName & "." & actionname(cbEAActions.SelectedIndex)
+            ' The selected action description is looked up in this object's own descriptions, and
+            ' the name at the same position is used. This relies on each object's names having the
+            ' same order as its descriptions.
+            actidx = Array.IndexOf(actiondesc, CStr(cbEAActions.SelectedItem))
+            _lbea = m_ListEventsName(cbEAEvents.SelectedIndex) & " : " & object_.ObjectName & "." & actionname(actidx)
 
             lbEventAction.Items.Add(_lbea)
         Next i
