@@ -215,6 +215,7 @@ Public Class UCLibColorCombo
         ' Transparency percent becomes alpha: 25 gives 255 - 63.75, which CInt rounds to 191,
         ' written as "BF".
         Me.m_colorstr = "ARGB:" & MakeHex(CInt(255 - ((amount / 100) * 255))) & MakeHex(red) & MakeHex(green) & MakeHex(blue)
+        PanelColor.Refresh()
 
         ' Raised on every focus loss, even when the value did not change.
         RaiseEvent SettingChanged()
@@ -239,6 +240,7 @@ Public Class UCLibColorCombo
             ShowColorAndName()
             RaiseEvent SettingChanged()
         End If
+        Dlg.Dispose()
 
     End Sub
 
@@ -290,6 +292,7 @@ Public Class UCLibColorCombo
         colorBrush = New Drawing.SolidBrush(Color.FromArgb(red, green, blue))
 
         e.Graphics.FillRectangle(colorBrush, e.ClipRectangle)
+        colorBrush.Dispose()
 
         ' write the amount transparency
         If (amount <> 0) Then
@@ -305,6 +308,8 @@ Public Class UCLibColorCombo
             Dim amountFont As New System.Drawing.Font(Control.DefaultFont.FontFamily, 7, FontStyle.Regular, GraphicsUnit.Point)
             Dim textSize As SizeF = e.Graphics.MeasureString(amountStr, amountFont, New Drawing.SizeF(PanelColor.Width, PanelColor.Height), Drawing.StringFormat.GenericDefault, Len(amountStr), 1)
             e.Graphics.DrawString(amountStr, amountFont, colorBrush, (PanelColor.Width - textSize.Width) / 2 - 2, (PanelColor.Height - textSize.Height) / 2 - 2)
+            amountFont.Dispose()
+            colorBrush.Dispose()
         End If
     End Sub
 
