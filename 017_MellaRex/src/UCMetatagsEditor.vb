@@ -57,6 +57,7 @@ Public Class UCMetatagsEditor
         If Dialog.blnOkPressed = True Then
             Txt.Text = Dialog.generatedtexte
         End If
+        Dialog.Dispose()
 
     End Sub
 #End Region
