@@ -8,6 +8,7 @@ Public Class UCPageSelection
                                                              Me.GetType().Assembly)
 
     Private m_pagename As String
+    Private m_bitmaps As New System.Collections.Generic.List(Of System.Drawing.Image)
 
     Sub New()
         ' Cet appel est nécessaire pour le Concepteur Windows Form.
@@ -104,6 +105,10 @@ Public Class UCPageSelection
 
         Me.ImageList.Images.Clear()
         Me.ListView.Clear()
+        For Each oldBmp As System.Drawing.Image In m_bitmaps
+            oldBmp.Dispose()
+        Next
+        m_bitmaps.Clear()
         ' The list is cleared before this check, so no selected folder leaves the list empty.
         If Me.ComboBoxFolder.SelectedIndex < 0 Then Exit Sub
 
@@ -133,6 +138,7 @@ Public Class UCPageSelection
             End Try
 
             Me.ImageList.Images.Add(bmp)
+            m_bitmaps.Add(bmp)
             Dim buf As String = ""
             Dim fnum As Integer = FreeFile()
             Dim thisLine As String
@@ -169,7 +175,7 @@ Public Class UCPageSelection
 
     Private Sub ListView_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListView.SelectedIndexChanged
         If Me.ListView.SelectedIndices.Count <> 1 Then Exit Sub
-        Dim selItem As System.Windows.Forms.ListViewItem = Me.ListView.FocusedItem
+        Dim selItem As System.Windows.Forms.ListViewItem = Me.ListView.SelectedItems(0)
         If selItem Is Nothing Then Exit Sub
 
         ' The field is set directly so the list is not reselected through the property.
