@@ -42,15 +42,16 @@ Public Class Util
     Public Function GetNewPageFromLibrairie(ByVal kernel As LMHypKernelWrp6.CLMKernel, _
                                             ByRef pagename As String) As Boolean
 
-        Dim frmSp As New FormSelectPage(kernel)
-        Dim ret As Object
+        Using frmSp As New FormSelectPage(kernel)
+            Dim ret As Object
 
-        ret = frmSp.ShowDialog
-        If ret <> System.Windows.Forms.DialogResult.OK Then Return False
-        If frmSp.PageSelect Is Nothing Then Return False
+            ret = frmSp.ShowDialog
+            If ret <> System.Windows.Forms.DialogResult.OK Then Return False
+            If frmSp.PageSelect Is Nothing Then Return False
 
-        pagename = frmSp.PageSelect.Filename
-        Return True
+            pagename = frmSp.PageSelect.Filename
+            Return True
+        End Using
 
     End Function
 
@@ -59,30 +60,32 @@ Public Class Util
                                           ByVal lang As String, _
                                           ByVal slang As String) As Boolean
 
-        Dim frmSp As New FormSelectProject(kernel, lang, slang)
-        Dim ret As Object
+        Using frmSp As New FormSelectProject(kernel, lang, slang)
+            Dim ret As Object
 
-        ret = frmSp.ShowDialog
-        If ret <> System.Windows.Forms.DialogResult.OK Then Return False
-        If frmSp.ProjectSelect Is Nothing Then Return False
+            ret = frmSp.ShowDialog
+            If ret <> System.Windows.Forms.DialogResult.OK Then Return False
+            If frmSp.ProjectSelect Is Nothing Then Return False
 
-        pagename = frmSp.ProjectSelect.Filename
-        Return True
+            pagename = frmSp.ProjectSelect.Filename
+            Return True
+        End Using
 
     End Function
 
     Public Function GetSoundFromLibrairie(ByVal kernel As LMHypKernelWrp6.CLMKernel, _
                                          ByRef soundname As String) As Boolean
 
-        Dim frmsn As New FormSelectSound(kernel)
-        Dim ret As Object
+        Using frmsn As New FormSelectSound(kernel)
+            Dim ret As Object
 
-        ret = frmsn.ShowDialog
-        If ret <> System.Windows.Forms.DialogResult.OK Then Return False
-        If frmsn.SoundSelect Is Nothing Then Return False
+            ret = frmsn.ShowDialog
+            If ret <> System.Windows.Forms.DialogResult.OK Then Return False
+            If frmsn.SoundSelect Is Nothing Then Return False
 
-        soundname = frmsn.SoundSelect.Filename
-        Return True
+            soundname = frmsn.SoundSelect.Filename
+            Return True
+        End Using
     End Function
 
     ''' <summary>
@@ -91,15 +94,16 @@ Public Class Util
     Public Function GetImageFromLibrairie(ByVal kernel As LMHypKernelWrp6.CLMKernel, _
                                        ByRef libimage As FormSelectImage.LibImage) As Boolean
 
-        Dim frmSp As New FormSelectImage(kernel)
-        Dim ret As Object
+        Using frmSp As New FormSelectImage(kernel)
+            Dim ret As Object
 
-        ret = frmSp.ShowDialog
-        If ret <> System.Windows.Forms.DialogResult.OK Then Return False
-        If frmSp.ImageSelect Is Nothing Then Return False
+            ret = frmSp.ShowDialog
+            If ret <> System.Windows.Forms.DialogResult.OK Then Return False
+            If frmSp.ImageSelect Is Nothing Then Return False
 
-        libimage = frmSp.ImageSelect
-        Return True
+            libimage = frmSp.ImageSelect
+            Return True
+        End Using
 
     End Function
 
