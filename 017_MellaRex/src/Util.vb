@@ -96,6 +96,7 @@ Public Class CRollOverEditor
 
                     If TypeOf linkarr(li) Is ClassBasePropertiesObject Then
                         AsP = linkarr(li)
+                        objectname = ""
                     Else
                         linkobj = linkarr(li)
                         AsP = linkobj.m_netobject
@@ -314,7 +315,7 @@ Public Class CColorEditor
         r = 0
         g = 0
         b = 0
-        If str IsNot Nothing Then
+        If str IsNot Nothing AndAlso str <> "" Then
             ' The value must have three comma-separated components, each 0 to 255. The text
             ' written at the end, for example "255, 128, 0", parses back here.
             strarr = Split(str, ",")
@@ -375,6 +376,7 @@ Public Class CColorEditor
                                                                     greencolor, _
                                                                     bluecolor))
                 e.Graphics.FillRectangle(brush, e.Bounds)
+                brush.Dispose()
             End If
         End If
 
@@ -494,10 +496,11 @@ Public Class CFontEditor
         ' selected object's GetColor.
         colorbrush = New System.Drawing.SolidBrush(System.Drawing.Color.Black)
         If Not e.Value Is Nothing Then
-            If e.Value <> "" Then colorbrush = New System.Drawing.SolidBrush(GetColor(obj))
+            If e.Value <> "" Then colorbrush.Dispose() : colorbrush = New System.Drawing.SolidBrush(GetColor(obj))
         End If
 
         e.Graphics.FillRectangle(colorbrush, e.Bounds)
+        colorbrush.Dispose()
 
     End Sub
 
