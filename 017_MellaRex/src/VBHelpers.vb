@@ -5,7 +5,7 @@ Public Class VBHelpers
     Private jsKeywords As String() = { _
     "abstract", "boolean", "break", "byte", "case", "catch", "char", "class", "const", "continue", "default", "delete", _
     "do", "double", "else", "extends", "false", "final", "finally", "float", "for", "function", "goto", "if", "implements", _
-    "import", "in", "instanceof", "Int", "interface", "long", "native", "new", "null", "package", "private", "protected", _
+    "import", "in", "instanceof", "int", "interface", "long", "native", "new", "null", "package", "private", "protected", _
     "public", "return", "screen", "short", "static", "super", "switch", "synchronized", "this", "throw", "throws", "transient", _
     "true", "try", "typeof", "var", "void", "while", "with", "reset", "submit"}
 
@@ -128,8 +128,8 @@ Public Class VBHelpers
         If (subpath <> "") Then
             filenamedest = dirpath + subpath + "\"
         End If
-        ' Errors here are swallowed and the method still returns True, so a failed copy looks like
-        ' success. The caller's filenamedest may then be left as the bare directory or already
+        ' After an error the method returns True only when the destination file already exists.
+        ' The caller's filenamedest may then be left as the bare directory or already
         ' have the file name appended.
         Try
             System.IO.Directory.CreateDirectory(filenamedest)
@@ -139,7 +139,8 @@ Public Class VBHelpers
             filenamedest = filenamedest + f1.Name
             FileCopy(filenamesrc, filenamedest)
         Catch ex As Exception
-            'copy failed probably because the "ObjectFilename" already exists -> the copy is not necessary in this case --> do nothing
+            'copy failed: if the "ObjectFilename" already exists the copy is not necessary, otherwise report the failure
+            Return IO.File.Exists(filenamedest)
         End Try
 
         Return True
