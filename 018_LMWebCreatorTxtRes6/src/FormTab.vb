@@ -255,7 +255,7 @@ Public Class FormTab
             Exit Sub 'Bail out if bad number
         End Try
 
-        idx = ListBoxTab.FindStringExact(TextTab.Text)
+        idx = ListBoxTab.FindStringExact(blnObj.ToString())
 
         ' An existing position is not re-inserted; only its alignment and leader are overwritten
         ' below.
@@ -267,7 +267,7 @@ Public Class FormTab
             End If
 
             'Insert the new element (not allowed to insert an element in the array => recreate the array)
-            idx = InsertInListBox(ListBoxTab, TextTab.Text)
+            idx = InsertInListBox(ListBoxTab, blnObj.ToString())
             'Create a new integer with 1 elem more
             PrepareToInsertElem(positions, idx, ListBoxTab.Items.Count)
             PrepareToInsertElem(alignments, idx, ListBoxTab.Items.Count)
