@@ -116,7 +116,7 @@ Partial Public Class FormTxt
         txtBottom.Text = CStr(txt.margebottom)
         txtLeft.Text = CStr(txt.margeleft)
         txtRight.Text = CStr(txt.margeright)
-        CheckRuler.Checked = False
+        CheckRuler.Checked = txt.ShowTabRuler
 
         CheckMarquee.Checked = txt.marquee
         UpdatePreviewBackgound()
