@@ -69,6 +69,8 @@ Partial Public Class FormTxt
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
+            If TabAction IsNot Nothing AndAlso TabAction.Parent Is Nothing Then TabAction.Dispose()
+            If TabLink IsNot Nothing AndAlso TabLink.Parent Is Nothing Then TabLink.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
