@@ -7,6 +7,7 @@ Public Class FormAbout
     Dim m_initialise As Boolean = False
     Public m_ResMan As System.Resources.ResourceManager
     Public m_ResMan2 As System.Resources.ResourceManager
+    Private m_smallScreen As Image
 
     Public Sub New()
         MyBase.New()
@@ -25,7 +26,10 @@ Public Class FormAbout
         ' Keeps everything up to and including the last path separator, which is the executable's
         ' folder. If the bitmap is missing, Image.FromFile throws and construction fails.
         Dim posleft As Integer = InStrRev(Application.ExecutablePath, IO.Path.DirectorySeparatorChar)
-        PictureBox1.Image = Image.FromFile(Mid(Application.ExecutablePath, 1, posleft) & "SmallScreen.bmp")
+        Using img As Image = Image.FromFile(Mid(Application.ExecutablePath, 1, posleft) & "SmallScreen.bmp")
+            m_smallScreen = New Bitmap(img)
+        End Using
+        PictureBox1.Image = m_smallScreen
         Label1.Text = m_ResMan2.GetString("RES_APPNAME")
 
         ' Removes the menu mnemonic ampersand so it does not show in the title bar.
@@ -85,6 +89,10 @@ Public Class FormAbout
 
     Private Sub ButOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButOk.Click
         Me.Close()
+    End Sub
+
+    Private Sub FormAbout_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If m_smallScreen IsNot Nothing Then m_smallScreen.Dispose()
     End Sub
 
     Private Sub ButBuyNow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButBuyNow.Click
