@@ -40,6 +40,7 @@ Partial Public Class FormApp
         ' closed it.
         fp.m_prefs = Nothing
         fp.m_kernel = Nothing
+        fp.Dispose()
 
     End Sub
     ' undo
@@ -326,9 +327,9 @@ Partial Public Class FormApp
     ' distribute
     ' ------------------------------------------------
     Private Sub DistributeItem_Click(ByVal sender As System.Object, ByVal e As C1.Win.C1Command.ClickEventArgs) Handles C1CmdDistributeProject.Click
-        ' With On Error Resume Next, a failing folder step does not stop publishing: the next
-        ' step and Execute still run. The Exit Sub guards below still end the handler.
-        On Error Resume Next
+        ' A failing step stops publishing: the error is shown to the user and the diffusion is
+        ' cleaned up. The Exit Sub guards below still end the handler.
+        On Error GoTo DistributeError
         If ActiveMdiChild Is Nothing Then Exit Sub
         If m_diffusion Is Nothing Then Exit Sub
         Dim fdoc As FormDocument = CType(ActiveMdiChild, FormDocument)
@@ -373,9 +374,16 @@ Partial Public Class FormApp
         ' m_id_distribute and the project's start page, fill percentage and alignment are
         ' passed as they stand. The files are written to the freshly created full folder.
         m_diffusion.Execute(fdoc.m_kernel, fdoc.m_project.filename, m_ResMan.GetString("RES_LOGNAME"), m_id_distribute, MAJOR_PATH13, fdoc.m_project.startPage, fdoc.m_project.fillPct, fdoc.m_project.projectAlignment, Nothing)
-        ' CleanupDiffusion runs after Execute. Under On Error Resume Next it also runs when
-        ' Execute fails.
+        ' CleanupDiffusion runs after Execute, and after the error handler when a step fails.
+        ' An error in the cleanup itself is ignored.
+DistributeCleanup:
+        On Error Resume Next
         CleanupDiffusion()
+        Exit Sub
+
+DistributeError:
+        MessageBox.Show(Me, Err.Description)
+        Resume DistributeCleanup
 
     End Sub
     ' view in IE
