@@ -183,6 +183,7 @@ Partial Public Class FormApp
         ' Only a saved page can be published to measure its download time.
         If newDoc.m_kernel.IsSave = 0 Then Return
         pathTemp = GetTempHTMLDirectory()
+        If pathTemp = "" Then Return
 
 
         pathHtml = newDoc.m_kernel.GetCurrentPageFilename
@@ -305,6 +306,8 @@ Partial Public Class FormApp
         newDoc.C1CmdGroupSelectAll_Click(Nothing, Nothing)
     End Sub
 
+    Private m_groupMenuBoundDoc As FormDocument
+
     ''' <summary>
     ''' Rebuilds the "add to group" submenu from the active page's groups. Its handlers are bound to
     ''' whichever document is active at that moment.
@@ -333,10 +336,11 @@ Partial Public Class FormApp
         ' Removing before adding keeps C1CmdNewGroup bound exactly once to the current document's
         ' handler, even when the menu is rebuilt on every popup.
         Try
-            RemoveHandler C1CmdNewGroup.Click, AddressOf newDoc.C1CmdNewGroup_Click
+            If m_groupMenuBoundDoc IsNot Nothing Then RemoveHandler C1CmdNewGroup.Click, AddressOf m_groupMenuBoundDoc.C1CmdNewGroup_Click
         Catch
         End Try
         AddHandler C1CmdNewGroup.Click, AddressOf newDoc.C1CmdNewGroup_Click
+        m_groupMenuBoundDoc = newDoc
         Dim tabGroup() As String
         kernel.GetGroupList(tabGroup)
         ' A page with no groups leaves only the "new group" entry.
