@@ -187,9 +187,9 @@ Partial Public Class FormDocument
             End If
 
             m_project.LoadFile(ProjetName)
-            ' ProjetName is ByRef, so the caller gets the ".lwc" name. Replace changes every
-            ' ".xsc" in the full path, e.g. "C:\a.xsc\site.xsc" becomes "C:\a.lwc\site.lwc".
-            ProjetName = ProjetName.Replace(FichInf.Extension, ".lwc")
+            ' ProjetName is ByRef, so the caller gets the ".lwc" name. Only the file extension
+            ' changes, e.g. "C:\a.xsc\site.xsc" becomes "C:\a.xsc\site.lwc".
+            ProjetName = System.IO.Path.ChangeExtension(ProjetName, ".lwc")
         Else
             m_project.LoadFile(ProjetName)
         End If
@@ -555,6 +555,7 @@ Partial Public Class FormDocument
         ' References given to the dialog are cleared once it closes.
         formProject.m_kernel = Nothing
         formProject.project = Nothing
+        formProject.Dispose()
 
     End Sub
 
