@@ -182,6 +182,9 @@ Partial Public Class FormDocument
         If menuright_link Is Nothing Then
             Dim listsel() As String
             m_kernel.GetListNameSelect(listsel)
+            If listsel Is Nothing Then
+                Exit Sub
+            End If
             If listsel(0) = "" Then
                 Exit Sub
             End If
