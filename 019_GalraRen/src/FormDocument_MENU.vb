@@ -134,8 +134,9 @@ Partial Public Class FormDocument
 		Dim Obj As CLMObject
 		Dim gchilds() As String
 		
-		' This expects a non-empty selection, because UBound below needs listeSel to be filled.
+		' An empty selection leaves listeSel unset, and UBound below needs listeSel to be filled.
 		CType(m_kernel, ILMKernel).GetListNameSelect(listeSel)
+		If listeSel Is Nothing Then Exit Sub
 		
 		' n is the next free index, and ReDim Preserve grows the array by one slot per added
 		' child.
