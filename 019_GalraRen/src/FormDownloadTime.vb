@@ -29,9 +29,9 @@ Public Class FormDownloadTime
 
         Dim nbbytes As Long = SizePath(path, path)
 
-        ' Adding 0.5 before CInt rounds any part kilobyte up, so 1100 bytes shows 2 KB. An empty
-        ' folder gives CInt(0.5), which is 0.
-        lblPageSize.Text = CStr(CInt((nbbytes / 1024) + 0.5)) & " " & m_ResMan.GetString("RES_KB")
+        ' Math.Ceiling rounds any part kilobyte up, so 1100 bytes shows 2 KB. An empty
+        ' folder gives 0.
+        lblPageSize.Text = CStr(CLng(Math.Ceiling(nbbytes / 1024))) & " " & m_ResMan.GetString("RES_KB")
 
         Dim temps As Single
         Dim HighSpeed As Long
@@ -55,10 +55,10 @@ Public Class FormDownloadTime
     End Function
 
     Private Sub DistributeSeconds(ByVal nbSeconds As Integer, ByRef hours As Integer, ByRef minutes As Integer, ByRef seconds As Integer)
-        ' Subtracting 0.5 before CInt makes it round down, so 3599 seconds gives 0 hours, 59
+        ' Integer division rounds down, so 3599 seconds gives 0 hours, 59
         ' minutes and 59 seconds.
-        hours = CInt((nbSeconds / 3600) - 0.5)
-        minutes = CInt(((nbSeconds - (hours * 3600)) / 60) - 0.5)
+        hours = nbSeconds \ 3600
+        minutes = (nbSeconds - (hours * 3600)) \ 60
         seconds = nbSeconds - (hours * 3600) - (minutes * 60)
         If hours < 0 Then hours = 0
         If minutes < 0 Then minutes = 0
@@ -90,7 +90,7 @@ Public Class FormDownloadTime
 
             Dim itm As ListViewItem
             itm = ListView1.Items.Add(dif.Name)
-            itm.SubItems.Add(CStr(CInt((dif.Length / 1024) + 0.5)) & " " & m_ResMan.GetString("RES_KB"))
+            itm.SubItems.Add(CStr(CLng(Math.Ceiling(dif.Length / 1024))) & " " & m_ResMan.GetString("RES_KB"))
             Dim ds As Single
             Dim hspeed As Long
             hspeed = 256 * 1024 ' 256 kb/S is the highspeed access
