@@ -59,7 +59,7 @@ Partial Public Class FormToolObjects
 
         Try
             ' A folder whose files cannot be read is skipped silently. The GetDirectories call in
-            ' ProcessDirectory has no such guard.
+            ' ProcessDirectory is guarded the same way.
             fileEntries = Directory.GetFiles(path, "*.pag")
         Catch
             Exit Sub
@@ -85,7 +85,11 @@ Partial Public Class FormToolObjects
         Dim subdirectoryEntries As String()
 
 
-        subdirectoryEntries = Directory.GetDirectories(targetDirectory)
+        Try
+            subdirectoryEntries = Directory.GetDirectories(targetDirectory)
+        Catch
+            Exit Sub
+        End Try
 
         For Each subdirectoryEntry In subdirectoryEntries
             ProcessDirectory(subdirectoryEntry, ListBoxPages)
@@ -217,9 +221,9 @@ Partial Public Class FormToolObjects
                 Me.InProcess = False
                 Exit Sub
             End Try
-            ' An empty page returns before ClearList, so the list keeps its previous items and
-            ' gets no project entry.
+            ' An empty page clears the list and returns, so it gets no project entry.
             If listObjectName Is Nothing Then
+                Me.ClearList()
                 Me.InProcess = False
                 Exit Sub
             End If
@@ -398,6 +402,8 @@ skip_insertion:
 
 
             Catch
+                Me.PropertyGrid.SelectedObject = Nothing
+                Me.PropertyGrid.SelectedObjects = Nothing
             End Try
 
             ' This sits after the Try, so the list redraws and the guard resets even when a kernel
@@ -449,7 +455,8 @@ skip_insertion:
 
 
             Catch
-
+                Me.PropertyGrid.SelectedObject = Nothing
+                Me.PropertyGrid.SelectedObjects = Nothing
             End Try
 
             Me.InProcess = False
