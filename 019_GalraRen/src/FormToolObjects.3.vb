@@ -201,6 +201,7 @@ Partial Public Class FormToolObjects
         If CBool(s) Then
             brush = New SolidBrush(SystemColors.Highlight)
             e.Graphics.FillRectangle(brush, e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
+            brush.Dispose()
             firstCol = SystemColors.HighlightText
         Else
             e.DrawBackground()
@@ -256,6 +257,7 @@ Partial Public Class FormToolObjects
                 ' left, so the grey shows as a shadow.
                 brush2 = New SolidBrush(Color.FromArgb(150, 150, 150))
                 e.Graphics.FillRectangle(brush2, posx, posy, size, size)
+                brush2.Dispose()
                 rect = New Rectangle(posx - 2, posy - 2, size, size)
                 e.Graphics.DrawImage(info.thumb, rect, 0, 0, info.thumb.Width, info.thumb.Height, GraphicsUnit.Pixel)
             Else
@@ -265,7 +267,7 @@ Partial Public Class FormToolObjects
         End If
 
         If Not TextBox1.Visible Then
-            If info.logicalName = "" Then
+            If info.logicalName = "" AndAlso System.IO.File.Exists(CStr(ListBoxPages.Items.Item(e.Index))) Then
                 filen = FreeFile()
                 ' The title is the line after "PAGE {". "NULL" means no title, and a later match
                 ' overwrites an earlier one. An empty title is read from the file again on every
@@ -325,6 +327,8 @@ Partial Public Class FormToolObjects
                 e.Graphics.DrawString(info.logicalName, Font, brush, New PointF(X, Y - Me.Font.Height / 2))
                 e.Graphics.DrawString(str, Font, brush, New PointF(X, Y + Me.Font.Height / 2))
             End If
+            brush.Dispose()
+            Font.Dispose()
         End If
 
         s = e.State And DrawItemState.Focus
