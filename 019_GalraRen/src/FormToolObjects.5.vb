@@ -57,24 +57,30 @@ Partial Public Class FormToolObjects
             End If
 
             If pstyle.tnIdx <> -1 Then
-                g.DrawImage(ImageListStyleThumbs.Images(pstyle.tnIdx), e.Bounds.X + 1, _
-                    e.Bounds.Y + 1)
+                Using thumbImg As Image = ImageListStyleThumbs.Images(pstyle.tnIdx)
+                    g.DrawImage(thumbImg, e.Bounds.X + 1, _
+                        e.Bounds.Y + 1)
+                End Using
             Else
                 ' With no thumbnail, a 49x49 swatch is drawn: colour 0 as a 32x48 block, colours 1
                 ' to 3 stacked in a 15-wide column (heights 32, 7, 7 at offsets 0, 33, 41).
                 brush = New SolidBrush(Color.FromArgb(pstyle.r(0), pstyle.g(0), _
                     pstyle.b(0)))
                 g.FillRectangle(brush, e.Bounds.X + 1, e.Bounds.Y + 1, 32, 48)
+                brush.Dispose()
                 brush = New SolidBrush(Color.FromArgb(pstyle.r(1), pstyle.g(1), _
                     pstyle.b(1)))
                 g.FillRectangle(brush, e.Bounds.X + 1 + 33, e.Bounds.Y + 1, _
                     15, 32)
+                brush.Dispose()
                 brush = New SolidBrush(Color.FromArgb(pstyle.r(2), pstyle.g(2), _
                     pstyle.b(2)))
                 g.FillRectangle(brush, e.Bounds.X + 1 + 33, e.Bounds.Y + 1 + 33, 15, 7)
+                brush.Dispose()
                 brush = New SolidBrush(Color.FromArgb(pstyle.r(3), pstyle.g(3), _
                     pstyle.b(3)))
                 g.FillRectangle(brush, e.Bounds.X + 1 + 33, e.Bounds.Y + 1 + 41, 15, 7)
+                brush.Dispose()
             End If
         Catch
         End Try
@@ -92,6 +98,7 @@ Partial Public Class FormToolObjects
         ' Text at x + 55 clears the 49-pixel swatch or thumbnail area.
         g.DrawString(CStr(cboStyles.Items(e.Index)), cboStyles.Font, brush, _
         e.Bounds.X + 55, e.Bounds.Y + 18)
+        If Not Me.Enabled Then brush.Dispose()
     End Sub
 
     Private Sub butPalette_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butPalette.Click
@@ -119,6 +126,7 @@ Partial Public Class FormToolObjects
             RefreshColors()
             k.RegenerateObjects()
         End If
+        fsp.Dispose()
     End Sub
 
     'EXPERIMENTAL
@@ -182,7 +190,10 @@ Partial Public Class FormToolObjects
                     If thumbFI.Exists Then
                         Dim thumb As Bitmap
                         thumb = CType(System.Drawing.Bitmap.FromFile(temp), Bitmap)
+                        ' With the list handle in place, Add copies the bitmap into the list.
+                        Dim thumbsHandle As IntPtr = ImageListStyleThumbs.Handle
                         ImageListStyleThumbs.Images.Add(thumb)
+                        thumb.Dispose()
                         ' The style keeps the index of the thumbnail just appended.
                         pstyle.tnIdx = ImageListStyleThumbs.Images.Count - 1
                     Else
@@ -266,26 +277,31 @@ Partial Public Class FormToolObjects
         Dim pstyle As New PaletteStyle
         pstyle.styleName = description
         pstyle.tnIdx = -1
-        temp = LineInput(fNum).Trim
-        If temp <> "MASKCOLOR {" Then
-            FileClose(fNum)
-            Exit Sub
-        End If
-
-        For idx = 0 To 9
+        Try
             temp = LineInput(fNum).Trim
-            Dim td() As String
-            td = temp.Split(" ")
-            If td.Length <> 5 Then
+            If temp <> "MASKCOLOR {" Then
                 FileClose(fNum)
                 Exit Sub
             End If
-            pstyle.colorName(idx) = CStr(td(0))
-            pstyle.t(idx) = 100 - CInt(td(1))
-            pstyle.r(idx) = CType(td(2), Byte)
-            pstyle.g(idx) = CType(td(3), Byte)
-            pstyle.b(idx) = CType(td(4), Byte)
-        Next
+
+            For idx = 0 To 9
+                temp = LineInput(fNum).Trim
+                Dim td() As String
+                td = temp.Split(" ")
+                If td.Length <> 5 Then
+                    FileClose(fNum)
+                    Exit Sub
+                End If
+                pstyle.colorName(idx) = CStr(td(0))
+                pstyle.t(idx) = 100 - CInt(td(1))
+                pstyle.r(idx) = CType(td(2), Byte)
+                pstyle.g(idx) = CType(td(3), Byte)
+                pstyle.b(idx) = CType(td(4), Byte)
+            Next
+        Catch
+            FileClose(fNum)
+            Throw
+        End Try
 
         FileClose(fNum)
 
