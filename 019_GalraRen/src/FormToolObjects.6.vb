@@ -47,7 +47,9 @@ Partial Public Class FormToolObjects
 					e.Graphics.FillRectangle(System.Drawing.SystemBrushes.Highlight, e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
 					myColor = System.Drawing.SystemColors.HighlightText
 				Else
-					e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(224, 224, 224)), e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
+					myBrush = New SolidBrush(Color.FromArgb(224, 224, 224))
+					e.Graphics.FillRectangle(myBrush, e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
+					myBrush.Dispose()
 					myColor = System.Drawing.SystemColors.WindowText
 				End If
 				' Objects hidden at start are drawn grey, and this overrides the selection text
@@ -64,7 +66,11 @@ Partial Public Class FormToolObjects
 				End If
 				gPointFTitle = gPointFTitle + ImageListPlusMoins.ImageSize.Width + 4
 				gPointTTitle = e.Bounds.Y + 1
-				e.Graphics.DrawString(myItemInfo.UserID, New Font("Verdana", 8, FontStyle.Bold), New SolidBrush(myColor), gPointFTitle, gPointTTitle)
+				myFont = New Font("Verdana", 8, FontStyle.Bold)
+				myBrush = New SolidBrush(myColor)
+				e.Graphics.DrawString(myItemInfo.UserID, myFont, myBrush, gPointFTitle, gPointTTitle)
+				myFont.Dispose()
+				myBrush.Dispose()
 			Else
 				Dim offset As Integer
 				' Group members are indented 20 px and get a lighter background than plain
@@ -75,7 +81,9 @@ Partial Public Class FormToolObjects
 						e.Graphics.FillRectangle(System.Drawing.SystemBrushes.Highlight, e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
 						myColor = System.Drawing.SystemColors.HighlightText
 					Else
-						e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(240, 240, 240)), e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
+						myBrush = New SolidBrush(Color.FromArgb(240, 240, 240))
+						e.Graphics.FillRectangle(myBrush, e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
+						myBrush.Dispose()
 						myColor = System.Drawing.SystemColors.WindowText
 					End If
 				Else
@@ -116,10 +124,14 @@ Partial Public Class FormToolObjects
 					ImageText = myItemInfo.UserID
 					e.Graphics.DrawString(ImageText, myFont, myBrush, gPointFInfo, gPointTInfo)
 				End If
+				myFont.Dispose()
+				myFont2.Dispose()
+				myBrush.Dispose()
 			End If
 			Dim myPen As Pen
 			myPen = New Pen(Color.FromArgb(193, 193, 193), 1)
 			e.Graphics.DrawLine(myPen, 0, e.Bounds.Y + e.Bounds.Height - 1, e.Bounds.Width, e.Bounds.Y + e.Bounds.Height - 1)
+			myPen.Dispose()
 			' The last two rows get no eye or lock marker.
 			If e.Index < ListBox1.Items.Count - 2 Then
 				gPointFInfo = e.Bounds.X + ListBox1.Width - 55
@@ -174,6 +186,9 @@ Partial Public Class FormToolObjects
 				ImageText = myItemInfo.UserID
 				e.Graphics.DrawString(ImageText, myFont, myBrush, gPointFInfo, gPointTInfo)
 			End If
+			myFont.Dispose()
+			myFont2.Dispose()
+			myBrush.Dispose()
 		End If
 		If myItemChecked Then e.DrawFocusRectangle()
 	End Sub
