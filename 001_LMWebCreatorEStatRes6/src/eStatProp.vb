@@ -28,6 +28,7 @@ Public Class NETComClass
     Public Function SetObject(ByRef obj As Object) As Boolean
         SetObjectBase(obj)
         LoadEstatListFromRegistry()
+        SetObject = True
     End Function
 
 

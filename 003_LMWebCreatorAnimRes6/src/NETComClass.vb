@@ -22,7 +22,7 @@ Imports System.Resources
 
 	Public Function SetObject(ByRef obj As Object) As Boolean
 		SetObjectBase(obj)
-
+		SetObject = True
 	End Function
 
        Public Overrides Sub Init(ByVal _kernel As LMHypKernelWrp6.CLMKernel, ByVal _propertygrid As System.Windows.Forms.PropertyGrid)

@@ -166,8 +166,8 @@ Public Class NETComClass
     Public m_PropsOver As CPropsOver
 
     Function SetObject(ByRef obj As Object) As Boolean
-        ' The function never assigns a result, so it always returns False.
         SetObjectBase(obj)
+        SetObject = True
     End Function
 
     Public Overrides Sub Init(ByVal _kernel As LMHypKernelWrp6.CLMKernel, ByVal _propertygrid As System.Windows.Forms.PropertyGrid)

@@ -38,9 +38,8 @@ Imports LMUtilRes6
   '******************************************************************
 
   Public Function SetObject(ByRef obj As Object) As Boolean
-    ' Nothing converts to False, so this function always returns False.
     SetObjectBase(obj)
-    Return Nothing
+    Return True
   End Function
 
 

@@ -20,6 +20,7 @@ Public Class NETComClass
 
     Public Function SetObject(ByRef obj As Object) As Boolean
         Call SetObjectBase(obj)
+        SetObject = True
     End Function
 
     Public Function ModifyDialog(ByRef groupparam As Object, ByVal lang As String) As Boolean

@@ -30,6 +30,7 @@ Imports LMHypKernelWrp6
     '--------------------------------------------------------
     Public Function SetObject(ByRef obj As Object) As Boolean
         Call SetObjectBase(obj)
+        SetObject = True
     End Function
     Public Function ModifyDialog(ByRef counterparam As Object, ByVal lang As String) As Boolean
         Dim F As FormCounter

@@ -19,6 +19,7 @@ Public Class NETComClass
 
     Public Function SetObject(ByRef obj As Object) As Boolean
         SetObjectBase(obj)
+        SetObject = True
     End Function
     ''' <summary>
     ''' Runs the base Init before anything here reads m_object, m_kernel or m_Links.
