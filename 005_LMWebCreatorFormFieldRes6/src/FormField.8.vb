@@ -275,6 +275,7 @@ Partial Public Class FormField
             End If
             CheckedListBoxListBox.Items.Add(MyLabelItem)
         End If
+        NewItem.Dispose()
         NewItem = Nothing
     End Sub
     ''' <summary>
@@ -292,6 +293,7 @@ Partial Public Class FormField
             End If
             CheckedListBoxCombo.Items.Add(MyLabelItem)
         End If
+        NewItem.Dispose()
         NewItem = Nothing
     End Sub
     ''' <summary>
@@ -363,6 +365,7 @@ Partial Public Class FormField
             ' keeps its position in the list.
             CheckedListBoxListBox.Items(CheckedListBoxListBox.SelectedIndex) = MyNewLabelItem
         End If
+        NewItem.Dispose()
         NewItem = Nothing
 
     End Sub
@@ -393,6 +396,7 @@ Partial Public Class FormField
             End If
             CheckedListBoxCombo.Items(CheckedListBoxCombo.SelectedIndex) = MyNewLabelItem
         End If
+        NewItem.Dispose()
         NewItem = Nothing
     End Sub
 
