@@ -381,6 +381,7 @@ Partial Public Class FormButton
 
     'Called when the windows gets the focus each time it is activated
     Protected Overrides Sub OnActivated(ByVal e As System.EventArgs)
+        MyBase.OnActivated(e)
         ' Activated fires every time the window regains focus, so this guard makes the setup below
         ' run only once; m_blnInitDone is set last so that handlers checking it ignore the control
         ' changes made while filling.
