@@ -181,6 +181,18 @@ Public Class FormFieldTests
         Assert.Equal({0, 0, 1}, Lists(p.m_ff)(2))
         k.UndoClick()
         Assert.Equal({"Small", "Large"}, Lists(p.m_ff)(0))
+        ' A bracket in an item's own text is written back as it was.
+        p.m_ff.SetListValue({"Size [cm]", "Width"}, {"", "w"}, {0, 0})
+        Dim okHost As New GridHost With {.Inst = p}
+        okHost.OnShow = Function(f)
+                            f.Show()
+                            Ctl(Of Button)(f, "ButOk").PerformClick()
+                            f.Hide()
+                            Return f.DialogResult
+                        End Function
+        Call New LMWebCreatorFormFieldRes6.CItemsEditor().EditValue(okHost, okHost, "")
+        Assert.Equal({"Size [cm]", "Width"}, Lists(p.m_ff)(0))
+        Assert.Equal({"", "w"}, Lists(p.m_ff)(1))
     End Sub
 
     ' ---- FormField, opened by the engine (ElementsModifyClick -> NETComClass.ModifyDialog) ----

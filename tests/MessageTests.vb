@@ -30,6 +30,8 @@ Public Class MessageTests
         Props(p)("Target").SetValue(p, "Title bar")
         Assert.Equal(1, p.m_object.Target)
         Assert.Equal(0, p.m_object.animationType) ' bouncing is not for the title bar
+        Props(p)("AnimationType").SetValue(p, "Bouncing")
+        Assert.Equal(0, p.m_object.animationType)
         Assert.True(Props(p)("Speed").IsReadOnly)
         Props(p)("AnimationType").SetValue(p, "Marquee")
         Props(p)("Target").SetValue(p, "Message box")
@@ -74,7 +76,7 @@ Public Class MessageTests
                                      End Function
                        Return New LMWebCreatorMessageRes6.NETComClass.CSpeedEditor().EditValue(host, host, a.Speed)
                    End Function
-        edit(a, 55, False)
+        Assert.Equal(20, edit(a, 55, False))
         Assert.Equal(20, shown)
         Assert.Equal(800, a.m_object.speed)
         Assert.Equal(70, edit(New Object() {a, b}, 70, True))
@@ -132,6 +134,12 @@ Public Class MessageTests
                                                 End Sub)
         Drive(Sub() k.ElementsModifyClick(), tryName(""), closeBox, tryName("Page"), closeBox, tryName(other), closeBox, tryName("9lives"), closeBox,
               [Step]("FormMessage", Sub(f)
+                                        ' Enter with a refused name keeps the dialog open.
+                                        Ctl(Of TextBox)(f, "txtName").Focus()
+                                        Ctl(Of TextBox)(f, "txtName").Text = ""
+                                        f.BeginInvoke(New MethodInvoker(Sub() Run(f, "ProcessDialogKey", Keys.Enter)))
+                                    End Sub), closeBox,
+              [Step]("FormMessage", Sub(f)
                                         Dim e As New CancelEventArgs()
                                         Ctl(Of TextBox)(f, "txtName").Text = "Ticker"
                                         Run(f, "txtName_Validating", Nothing, e)
@@ -140,7 +148,7 @@ Public Class MessageTests
                                         Ctl(Of Button)(f, "ButOk").PerformClick()
                                     End Sub))
         Assert.Equal({"The name cannot be empty.", "This name is already used by another object.", "This name is already used by another object.",
-                      "The name must start with a letter and contain only letters, digits and underscores."}, texts.ToArray())
+                      "The name must start with a letter and contain only letters, digits and underscores.", "The name cannot be empty."}, texts.ToArray())
         Assert.Equal("Ticker", o.ObjectName)
         Assert.EndsWith(" (Ticker)", title)
     End Sub
