@@ -193,6 +193,35 @@ Public Class ImageSetupTests
         but.GetTransColor(1, r, g, b, inv)
         Assert.True(inv)
         Assert.Equal(40, r)
+        ' A crop wider than the smaller pressed picture (30 x 30) ends at its last column.
+        but = Configure(Sub(f)
+                            P013Ui.Ctl(Of TextBox)(f, "txtLeft").Text = "2"
+                            P013Ui.Ctl(Of TextBox)(f, "txtWidth").Text = "38"
+                            P013Ui.Ctl(Of Button)(f, "butCropApplyAll").PerformClick()
+                            OK(f)
+                        End Sub, True)
+        Assert.Equal("2,0,29,19", Crop(but, 1))
+    End Sub
+
+    <Fact>
+    Public Sub SelectionWhoseLaterButtonHasMorePicturesIsConfigured()
+        Dim kernel As New CLMKernel
+        Dim nc1 As MelvaTor.NETComClass = Nothing, nc2 As MelvaTor.NETComClass = Nothing
+        Dim but1 As CLMButton = P013Ui.NewButton(kernel, nc1)
+        Dim but2 As CLMButton = P013Ui.NewButton(kernel, nc2)
+        but1.ButtonStyle = 3
+        but1.FilenameBitmapNotPress = P013Ui.TempBmp(40, 20, Color.Red)
+        but2.ButtonStyle = 3
+        but2.FilenameBitmapNotPress = P013Ui.TempBmp(40, 20, Color.Red)
+        but2.FilenameBitmapPress = P013Ui.TempBmp(30, 30, Color.White)
+        P013Ui.WhenShown(Of FormImageSetup)(Sub(f)
+                                                P013Ui.Ctl(Of Button)(f, "butRotate").PerformClick()
+                                                OK(f)
+                                            End Sub)
+        Call New MelvaTor.CSettingEditor().EditValue(New GridHost With {.Inst = New Object() {nc1, nc2}}, Nothing, Nothing)
+        P013Ui.Check()
+        Assert.Equal(90, but1.GetRotation(0))
+        Assert.Equal(90, but2.GetRotation(0))
     End Sub
 
     <Fact>
