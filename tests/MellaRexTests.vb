@@ -94,12 +94,20 @@ Public Class MellaRexTests
         SetAndUndo(rows("Delai_DisApp"), p, "3", Function() o.DelayDisp, 3.0)
         SetAndUndo(rows("Effect"), p, "Fade", Function() o.EffectAppId, 16)
         SetAndUndo(rows("ToolTip"), p, "Hello", Function() o.TextToolTip, "Hello")
-        ' Width opens an undo group that the grid's caller closes.
+        ' Width is one undo step; the grid's caller then ends the step, as after every row.
         rows("Width").SetValue(p, "120")
         Assert.Equal(120, o.w)
         k.UndoPropertyMarkEnd()
         k.UndoClick()
         Assert.NotEqual(120, o.w)
+        ' with two objects selected the grid sets the width of each, then ends the step once; the next undo takes back
+        ' the next edit, and only that
+        Dim p2 As ClassBasePropertiesObject = Grid(k.AddObject("LMTXT"))
+        rows("Width").SetValue(p, "130")
+        TypeDescriptor.GetProperties(p2)("Width").SetValue(p2, "130")
+        k.UndoPropertyMarkEnd()
+        SetAndUndo(rows("X"), p, "45", Function() o.x, 45)
+        Assert.Equal(130, o.w)
         ' the link row is the object's first link; its delay is undone like the rest
         Dim link As CLink = CType(rows("Link").GetValue(p), CLink)
         Dim br As CLMBranch = Nothing
@@ -309,7 +317,8 @@ Public Class MellaRexTests
         f.Dispose()
     End Sub
 
-    ' The mask list (FormMaskAdmin) and its mask dialog (FormLinkMask): a grey value out of 0..255 is refused.
+    ' The mask list (FormMaskAdmin) and its mask dialog (FormLinkMask): a grey value out of 0..255, or not a number, is
+    ' refused.
     <Fact>
     Public Sub Masks_AddedWithAGreyValue_ComeBackAsTheyWereGiven()
         Dim adm As New FormMaskAdmin()
@@ -320,6 +329,11 @@ Public Class MellaRexTests
                                          Ctl(Of UCLibColorCombo)(f, "UcLibColorCombo1").Couleur = "GlobalColor2"
                                          Ctl(Of RadioButton)(f, "radGreyValue").Checked = True
                                          Ctl(Of TextBox)(f, "txtGreyValue").Text = "300"
+                                         f.BeginInvoke(New MethodInvoker(Sub() Click(f, "butOK")))
+                                     End Sub),
+              Answer("MessageBoxForm", "OK"),
+              [Step]("FormLinkMask", Sub(f)
+                                         Ctl(Of TextBox)(f, "txtGreyValue").Text = "12a"
                                          f.BeginInvoke(New MethodInvoker(Sub() Click(f, "butOK")))
                                      End Sub),
               Answer("MessageBoxForm", "OK"),
@@ -375,6 +389,7 @@ Public Class MellaRexTests
                                                                                    Ctl(Of TextBox)(f, "TextKeyWords").Text = "web, editor"
                                                                                    Ctl(Of TextBox)(f, "TextAuthor").Text = "Ann"
                                                                                    Ctl(Of TextBox)(f, "txtCharset").Text = ""
+                                                                                   Ctl(Of TextBox)(f, "TextLanguage").Text = "en"
                                                                                    Click(f, "butOK")
                                                                                End Sub))
         Dim tags As String() = ed.EditText.Split(New String() {vbCrLf}, StringSplitOptions.None)
@@ -382,6 +397,7 @@ Public Class MellaRexTests
         Assert.Equal("<META HTTP-EQUIV=""CONTENT-TYPE"" CONTENT=""TEXT/HTML; CHARSET=iso-8859-1"">", tags(0))
         Assert.Equal("<META NAME=""KEYWORDS"" CONTENT=""web, editor"">", tags(1))
         Assert.Equal("<META NAME=""AUTHOR"" CONTENT=""Ann"">", tags(3))
+        Assert.Equal("<META HTTP-EQUIV=""CONTENT-LANGUAGE"" CONTENT=""en"">", tags(5))
     End Sub
 
     ' A removable library beside the program (Lib\*.lml and its folder) is listed by the library manager and removed.
