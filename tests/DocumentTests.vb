@@ -246,6 +246,13 @@ Public Class DocumentTests
         Sel(k, "Group1")
         Click(app, "C1CmdRemoveGroup")
         Assert.Null(k.FindObject("Group1"))
+        ' The menu rebuilt in a second window: a new group goes to that window's page only.
+        app.OpenDocument(NewSite(Path.Combine(m_scn, "Two")), False)
+        Dim k2 As CLMKernel = CType(app.ActiveMdiChild, FormDocument).m_kernel
+        app.PopulateGroupMenu()
+        Run(menu.CommandLinks(0).Command, "DoClick", New Object() {Nothing})
+        Assert.True(k2.FindObject("Group1").IsGroup)
+        Assert.DoesNotContain(Names(k), Function(n) k.FindObject(n).IsGroup)
     End Sub
 
     ' Properties: the selected object's dialog opens through the engine (its personality's ModifyDialog).

@@ -392,6 +392,16 @@ Public Class ToolsTests
             Dim rows = Ctl(Of ListView)(f, "ListView1").Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.SubItems(1).Text & "|" & i.SubItems(2).Text)
             Assert.Equal({"index.html|293" & kb & "|1.144" & secs, "a.gif|2" & kb & "|0.004" & secs}, rows.ToArray())
         End Using
+        ' A page of exactly 1 KB shows 1 KB, in the total and in its row.
+        Dim one As String = Path.Combine(m_scn, "One")
+        Directory.CreateDirectory(one)
+        File.WriteAllBytes(Path.Combine(one, "index.html"), New Byte(1023) {})
+        Using f As New FormDownloadTime(New CLMKernel())
+            f.SetPath(one)
+            Dim kb As String = " " & f.m_ResMan.GetString("RES_KB")
+            Assert.Equal("1" & kb, Ctl(Of Label)(f, "lblPageSize").Text)
+            Assert.Equal("1" & kb, Ctl(Of ListView)(f, "ListView1").Items(0).SubItems(1).Text)
+        End Using
     End Sub
 
     ' The trace window appends what it is given.
