@@ -355,6 +355,10 @@ Public Class MenuTests
               [Step]("FormMenu", Sub(f)
                                      Assert.Equal("7", Ctl(Of TextBox)(f, "txtRootWidth").Text)
                                      Assert.Equal(7, m.widthRoot)
+                                     Ctl(Of TextBox)(f, "txtRootHeight").Text = "abc"
+                                     clickOk(f)
+                                 End Sub), closeBox,
+              [Step]("FormMenu", Sub(f)
                                      Ctl(Of TextBox)(f, "txtRootHeight").Text = "30"
                                      clickOk(f)
                                  End Sub), closeBox,
@@ -367,7 +371,7 @@ Public Class MenuTests
                                      Assert.Equal(1, m.Style)
                                      Ctl(Of Button)(f, "ButCancel").PerformClick()
                                  End Sub))
-        Assert.Equal({"Please enter a height for the menu items.", "Please choose a menu template file.", "Please choose an image for the menu."}, texts.ToArray())
+        Assert.Equal({"Please enter a height for the menu items.", "Please enter a height for the menu items.", "Please choose a menu template file.", "Please choose an image for the menu."}, texts.ToArray())
     End Sub
 
     <Fact>

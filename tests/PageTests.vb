@@ -134,6 +134,7 @@ Public Class PageTests
         k.UndoClick()
         k.UndoClick()
         Assert.Equal("255, 255, 255", pg.BgGColorStr)
+        Assert.Equal(tile, pg.BackgroundFile)
     End Sub
 
     <Fact>
