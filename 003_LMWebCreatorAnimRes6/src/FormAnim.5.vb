@@ -532,13 +532,12 @@ ErrHandler:
 		m_anim.GetTimeAndSizeInfo(sizeUncompressedMem, sizeCompressedWeb, nDownloadTime)
 		
 		lblDownloadTime.Text = CStr(nDownloadTime) & " " & ResMan.GetString("RES_ANIM_SEC")
-		' Adding 0.5 before CInt rounds a partial kilobyte up in most cases. For example, 1100
-		' bytes gives 1.07 + 0.5 and shows as 2 KB.
-		lblSizeWithCompression.Text = CStr(CInt(sizeCompressedWeb / 1024 + 0.5)) & _
+		' A partial kilobyte is rounded up. For example, 1100 bytes gives 1.07 and shows as 2 KB.
+		lblSizeWithCompression.Text = CStr(CInt(Math.Ceiling(sizeCompressedWeb / 1024))) & _
 									  " " & ResMan.GetString("KB_string")
-		lblSize.Text = CStr(CInt(sizeUncompressedMem / 1024 + 0.5)) & _
+		lblSize.Text = CStr(CInt(Math.Ceiling(sizeUncompressedMem / 1024))) & _
 					   " " & ResMan.GetString("KB_string")
-		lblSizeWithCompression.Text = CStr(CInt(sizeCompressedWeb / 1024 + 0.5)) & _
+		lblSizeWithCompression.Text = CStr(CInt(Math.Ceiling(sizeCompressedWeb / 1024))) & _
 									  " " & ResMan.GetString("KB_string")
 	End Sub
 	

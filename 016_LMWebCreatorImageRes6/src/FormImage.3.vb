@@ -84,9 +84,9 @@ Partial Public Class FormImage
         ' third as download seconds.
         m_img.GetTimeAndSizeInfo(sectos, szWithCompression, pc)
         lblDownloadTime.Text = pc & " " & ResMan.GetString("SEC_string")
-        ' Bytes to KB. For example, 2200 bytes: 2.15 + 0.5 = 2.65, and CInt gives 3.
-        lblSize.Text = CInt(sectos / 1024 + 0.5) & " " & ResMan.GetString("KB_string")
-        lblSizeWithCompression.Text = CInt(szWithCompression / 1024 + 0.5) & " " & ResMan.GetString("KB_string")
+        ' Bytes to KB, a part kilobyte rounded up. For example, 2200 bytes: 2.15 gives 3.
+        lblSize.Text = CInt(Math.Ceiling(sectos / 1024)) & " " & ResMan.GetString("KB_string")
+        lblSizeWithCompression.Text = CInt(Math.Ceiling(szWithCompression / 1024)) & " " & ResMan.GetString("KB_string")
         ' SetTotal masks are listed with regeneration off, so any SettingChanged the combos raise
         ' while they are refilled rebuilds the mask list without calling ReGenerate.
         CanRegenerate = False
@@ -364,7 +364,7 @@ Partial Public Class FormImage
         ' Only the compressed size and time depend on compression. The raw size label is left as
         ' is.
         m_img.GetTimeAndSizeInfo(s, szWithCompression, pc)
-        lblSizeWithCompression.Text = CInt(szWithCompression / 1024 + 0.5) & " " & ResMan.GetString("KB_string")
+        lblSizeWithCompression.Text = CInt(Math.Ceiling(szWithCompression / 1024)) & " " & ResMan.GetString("KB_string")
         lblDownloadTime.Text = pc & " " & ResMan.GetString("SEC_string")
 
     End Sub
