@@ -79,6 +79,8 @@ Partial Public Class FormFlash
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
+            If TabAction IsNot Nothing AndAlso TabAction.Parent Is Nothing Then TabAction.Dispose()
+            If TabLink IsNot Nothing AndAlso TabLink.Parent Is Nothing Then TabLink.Dispose()
         End If
         ' The base class must be disposed even when disposing is False.
         MyBase.Dispose(disposing)
