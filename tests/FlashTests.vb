@@ -194,7 +194,7 @@ Public Class FlashTests
         Dim big As String = TempFile("big.swf", 875000)
         Dim libMovie As String = TempFile("lib2.swf", 10)
         Dim libFile As String = TempLib("Flashs", "Library movie", libMovie)
-        Dim time As String = Nothing, play As Boolean
+        Dim time As String = Nothing, size As String = Nothing, play As Boolean
         Try
             Drive(Sub() k.ElementsModifyClick(),
                   [Step]("FormFlash", Sub(f)
@@ -204,6 +204,7 @@ Public Class FlashTests
                   [Step]("DialogForm", Sub(f) PickInDialog(f, big)),
                   [Step]("FormFlash", Sub(f)
                                                                                     time = Ctl(Of Label)(f, "lblTime").Text
+                                                                                    size = Ctl(Of Label)(f, "lblSize").Text
                                           Assert.True(Ctl(Of Button)(f, "butPlay").Enabled)
                                           f.BeginInvoke(New Action(Sub() Ctl(Of Button)(f, "btnSelFromLib").PerformClick()))
                                       End Sub),
@@ -221,6 +222,7 @@ Public Class FlashTests
         End Try
         Assert.False(play)
         Assert.Equal("2 min 5 sec", time)
+        Assert.Equal("854 KB", size)
         Assert.Equal("", fl.Filename)
         Assert.False(fl.Loop)
     End Sub

@@ -96,6 +96,8 @@ Public Class TxtTests
         Assert.Equal("5", shown)
         Assert.Equal({0, 0, 1000, 30}, {txt.margetop, txt.margebottom, txt.margeleft, txt.margeright})
         Assert.True(txt.ShowTabRuler)
+        Drive(Sub() k.ElementsModifyClick(), [Step]("FormTxt", Sub(f) Ctl(Of Button)(f, "ButOk").PerformClick()))
+        Assert.True(txt.ShowTabRuler)
     End Sub
 
     <Fact>
@@ -235,6 +237,7 @@ Public Class TxtTests
                                                                                       SetStop(f, "10", "RadioRight", "RadioL1")
                                                                                       SetStop(f, "25", "RadioDecimal", "RadioL4")
                                                                                       SetStop(f, "40", "RadioLeft", "RadioL3")
+                                                                                      SetStop(f, "040", "RadioLeft", "RadioL3")
                                                                                       Ctl(Of TextBox)(f, "TextTab").Text = "25"
                                                                                       Ctl(Of Button)(f, "ButClear").PerformClick()
                                                                                       Ctl(Of CheckBox)(f, "CheckRuler").Checked = True
