@@ -187,6 +187,27 @@ Public Class MellaRexDialogsTests
         Assert.False(ok)
     End Sub
 
+    ' ComBranch on a link that opens a new window: the window's name and size stored in the link are shown and kept on OK.
+    <Fact>
+    Public Sub ComBranch_NewWindowLink_KeepsItsWindowSettings()
+        Dim br As CLMBranch = Nothing
+        k.GetObjectFromName("Text1").GetBranch(0, br)
+        br.LinkTo = "http://www.example.com"
+        br.BrowserOpenInNewWindow = True
+        br.BrowserWindowName = "Shop"
+        br.BrowserSetDefaultWH = True
+        br.BrowserW = 300
+        br.BrowserH = 200
+        Dim ok As Boolean
+        Drive(Sub() ok = New MellaRex.ComBranch().Execute(br, Globalization.CultureInfo.CurrentUICulture.Name),
+              [Step]("FormBranch", Sub(fb)
+                                       Assert.Equal("300", Ctl(Of TextBox)(Ctl(Of Object)(fb, "LmTabBranch1"), "txtWidth").Text)
+                                       Ctl(Of Button)(fb, "butOK").PerformClick()
+                                   End Sub))
+        Assert.True(ok)
+        Assert.Equal({"Shop", "300", "200"}, {br.BrowserWindowName, CStr(br.BrowserW), CStr(br.BrowserH)})
+    End Sub
+
     ' UCClolorChooser, from a button's mask-colour editor: with one mask only the first colour can be chosen.
     <Fact>
     Public Sub MaskColours_ButtonWithOneMask_OnlyTheFirstColourIsChosen()
