@@ -401,6 +401,7 @@ Public Class FormOpenProject
         Dim res As Integer = lmutil.SelectDirectoryStr(Me.Handle.ToInt32(), lang, slang, str)
 
         If (res = 0) Then Exit Sub
+        If Not str.EndsWith("\") Then str = str & "\"
 
         m_baseDir = str
         m_kernel.SetOpenFileInitialDirectory("Path_Projects", m_baseDir)
