@@ -84,9 +84,9 @@ Partial Public Class FormImage
         ' third as download seconds.
         m_img.GetTimeAndSizeInfo(sectos, szWithCompression, pc)
         lblDownloadTime.Text = pc & " " & ResMan.GetString("SEC_string")
-        ' Bytes to KB. For example, 2200 bytes: 2.15 + 0.5 = 2.65, and CInt gives 3.
-        lblSize.Text = CInt(sectos / 1024 + 0.5) & " " & ResMan.GetString("KB_string")
-        lblSizeWithCompression.Text = CInt(szWithCompression / 1024 + 0.5) & " " & ResMan.GetString("KB_string")
+        ' Bytes to KB, a part kilobyte rounded up. For example, 2200 bytes: 2.15 gives 3.
+        lblSize.Text = CInt(Math.Ceiling(sectos / 1024)) & " " & ResMan.GetString("KB_string")
+        lblSizeWithCompression.Text = CInt(Math.Ceiling(szWithCompression / 1024)) & " " & ResMan.GetString("KB_string")
         ' SetTotal masks are listed with regeneration off, so any SettingChanged the combos raise
         ' while they are refilled rebuilds the mask list without calling ReGenerate.
         CanRegenerate = False
@@ -138,7 +138,7 @@ Partial Public Class FormImage
         ' An empty filename means the object has no picture yet, so it may take the default size
         ' and position.
         If m_img.Filename = "" Then DefSize = True
-        Dim aFrmSelectImg As New MellaRex.FormSelectImage(m_kernel)
+        Using aFrmSelectImg As New MellaRex.FormSelectImage(m_kernel)
 
         If aFrmSelectImg.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
             If aFrmSelectImg.ImageSelect Is Nothing Then Exit Sub
@@ -193,6 +193,7 @@ Partial Public Class FormImage
             UpdateMaskColors()
             UpdatePreview()
         End If
+        End Using
 
     End Sub
 
@@ -363,7 +364,7 @@ Partial Public Class FormImage
         ' Only the compressed size and time depend on compression. The raw size label is left as
         ' is.
         m_img.GetTimeAndSizeInfo(s, szWithCompression, pc)
-        lblSizeWithCompression.Text = CInt(szWithCompression / 1024 + 0.5) & " " & ResMan.GetString("KB_string")
+        lblSizeWithCompression.Text = CInt(Math.Ceiling(szWithCompression / 1024)) & " " & ResMan.GetString("KB_string")
         lblDownloadTime.Text = pc & " " & ResMan.GetString("SEC_string")
 
     End Sub
