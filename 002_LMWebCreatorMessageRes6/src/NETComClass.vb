@@ -311,17 +311,17 @@ Public Class NETComClass
 
         ' A title bar offers no bouncing or flashing.
         If (m_object.target <> 1) Then
-        ub = UBound(m_animTypeChoice) + 1
-        ReDim Preserve m_animTypeChoice(ub)
-        ReDim Preserve m_animTypeIdx(ub)
-        m_animTypeChoice(ub) = GetAnimListBase(1)
-        m_animTypeIdx(ub) = CStr(1)
+            ub = UBound(m_animTypeChoice) + 1
+            ReDim Preserve m_animTypeChoice(ub)
+            ReDim Preserve m_animTypeIdx(ub)
+            m_animTypeChoice(ub) = GetAnimListBase(1)
+            m_animTypeIdx(ub) = CStr(1)
 
-        ub = UBound(m_animTypeChoice) + 1
-        ReDim Preserve m_animTypeChoice(ub)
-        ReDim Preserve m_animTypeIdx(ub)
-        m_animTypeChoice(ub) = GetAnimListBase(2)
-        m_animTypeIdx(ub) = CStr(2)
+            ub = UBound(m_animTypeChoice) + 1
+            ReDim Preserve m_animTypeChoice(ub)
+            ReDim Preserve m_animTypeIdx(ub)
+            m_animTypeChoice(ub) = GetAnimListBase(2)
+            m_animTypeIdx(ub) = CStr(2)
         End If
 
         ' A message box offers only plain, bouncing and flashing.

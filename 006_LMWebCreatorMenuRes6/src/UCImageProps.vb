@@ -49,48 +49,48 @@ Public Class UCImageProps
 
         'Img Configure
         Using ImgSetup As New LMImageSetup.FormImageSetup(m_kernel)
-        ' Without a filename the dialog is never shown.
-        If m_props.BmpFilename = "" Then
-            Exit Sub
-        End If
+            ' Without a filename the dialog is never shown.
+            If m_props.BmpFilename = "" Then
+                Exit Sub
+            End If
 
-        Dim imginfo As New LMImageSetup.ImageInfo
-        imginfo.Filename = m_props.BmpFilename
-        imginfo.Proportional = False
-        imginfo.Rotation = m_props.GetRotation()
+            Dim imginfo As New LMImageSetup.ImageInfo
+            imginfo.Filename = m_props.BmpFilename
+            imginfo.Proportional = False
+            imginfo.Rotation = m_props.GetRotation()
 
-        m_props.GetTransColor(imginfo.R, imginfo.G, imginfo.B, imginfo.Invisible)
-        m_props.GetCropRgn(imginfo.cropLeft, imginfo.cropTop, imginfo.cropRight, imginfo.cropBottom)
-        imginfo.FlipHorz = m_props.GetFlipHorz()
-        imginfo.FlipVert = m_props.GetFlipVert()
+            m_props.GetTransColor(imginfo.R, imginfo.G, imginfo.B, imginfo.Invisible)
+            m_props.GetCropRgn(imginfo.cropLeft, imginfo.cropTop, imginfo.cropRight, imginfo.cropBottom)
+            imginfo.FlipHorz = m_props.GetFlipHorz()
+            imginfo.FlipVert = m_props.GetFlipVert()
 
-        ' ReDim Preserve to index 0 leaves exactly one image and one tab name, so the dialog shows
-        ' a single tab labelled for the rollover or normal state.
-        ReDim Preserve ImgSetup.imgInfo(0)
-        ReDim Preserve ImgSetup.tabNames(0)
-        ImgSetup.imgInfo(0) = imginfo
-        If m_isMouseOver Then
-            ImgSetup.tabNames(0) = ResMan.GetString("RES_TABROLLOVER")
-        Else
-            ImgSetup.tabNames(0) = ResMan.GetString("RES_TABNORMAL")
-        End If
-        ' On Cancel the menu item keeps its previous settings.
-        If ImgSetup.ShowDialog(Me) <> DialogResult.OK Then
-            Exit Sub
-        End If
+            ' ReDim Preserve to index 0 leaves exactly one image and one tab name, so the dialog shows
+            ' a single tab labelled for the rollover or normal state.
+            ReDim Preserve ImgSetup.imgInfo(0)
+            ReDim Preserve ImgSetup.tabNames(0)
+            ImgSetup.imgInfo(0) = imginfo
+            If m_isMouseOver Then
+                ImgSetup.tabNames(0) = ResMan.GetString("RES_TABROLLOVER")
+            Else
+                ImgSetup.tabNames(0) = ResMan.GetString("RES_TABNORMAL")
+            End If
+            ' On Cancel the menu item keeps its previous settings.
+            If ImgSetup.ShowDialog(Me) <> DialogResult.OK Then
+                Exit Sub
+            End If
 
-        ' The edited values are read back from the dialog's array rather than from the local
-        ' imginfo.
-        imginfo = ImgSetup.imgInfo(0)
+            ' The edited values are read back from the dialog's array rather than from the local
+            ' imginfo.
+            imginfo = ImgSetup.imgInfo(0)
 
-        m_props.SetRotation(imginfo.Rotation)
-        m_props.SetTransColor(imginfo.R, imginfo.G, imginfo.B, imginfo.Invisible)
-        m_props.SetCropRgn(imginfo.cropLeft, imginfo.cropTop, imginfo.cropRight, imginfo.cropBottom)
-        m_props.SetFlipHorz(imginfo.FlipHorz)
-        m_props.SetFlipVert(imginfo.FlipVert)
-        ' Redraw only after every setter has run, so the picture reflects all the dialog's changes
-        ' together.
-        m_props.RenderBitmap()
+            m_props.SetRotation(imginfo.Rotation)
+            m_props.SetTransColor(imginfo.R, imginfo.G, imginfo.B, imginfo.Invisible)
+            m_props.SetCropRgn(imginfo.cropLeft, imginfo.cropTop, imginfo.cropRight, imginfo.cropBottom)
+            m_props.SetFlipHorz(imginfo.FlipHorz)
+            m_props.SetFlipVert(imginfo.FlipVert)
+            ' Redraw only after every setter has run, so the picture reflects all the dialog's changes
+            ' together.
+            m_props.RenderBitmap()
         End Using
 
     End Sub

@@ -234,39 +234,39 @@ Public Class COpenLibrairieEditor
 
 
       Try
-      If mydialogresult = DialogResult.OK Then
+        If mydialogresult = DialogResult.OK Then
 
-        If Not form.SoundSelect Is Nothing Then
+          If Not form.SoundSelect Is Nothing Then
 
-          Dim filename As String
+            Dim filename As String
 
-          filename = form.SoundSelect.Filename
+            filename = form.SoundSelect.Filename
 
-          If filename <> "" Then
+            If filename <> "" Then
 
 
-            If TypeOf context.Instance Is System.Array Then
+              If TypeOf context.Instance Is System.Array Then
 
-              l_array2 = CType(context.Instance, System.Array)
+                l_array2 = CType(context.Instance, System.Array)
 
-              For ix = 0 To l_array2.Length - 1
-                n = CType(l_array2(ix), NETComClass)
-                With n
+                For ix = 0 To l_array2.Length - 1
+                  n = CType(l_array2(ix), NETComClass)
+                  With n
 
-                  .SoundFilename = filename
-                End With
-              Next
-            Else
-              .SoundFilename = filename
+                    .SoundFilename = filename
+                  End With
+                Next
+              Else
+                .SoundFilename = filename
+              End If
+
+              ' Set once, after every selected object has pushed its undo entry.
+              SoundCast.m_kernel.UndoPropertyMarkEnd()
+              SoundCast.m_kernel.ForceEventObjectModified()
             End If
-
-            ' Set once, after every selected object has pushed its undo entry.
-            SoundCast.m_kernel.UndoPropertyMarkEnd()
-            SoundCast.m_kernel.ForceEventObjectModified()
+            Return value
           End If
-          Return value
         End If
-      End If
       Finally
         form.Dispose()
       End Try

@@ -76,15 +76,15 @@ Partial Public Class FormFlash
         butStop_Click(Nothing, Nothing)
         flashSelectDialog = New FormSelectFlash(m_kernel)
         Try
-        Dim retVal As Object
-        retVal = flashSelectDialog.ShowDialog()
-        ' On cancel the current filename is left untouched.
-        If retVal <> System.Windows.Forms.DialogResult.OK Then Exit Sub
-        If flashSelectDialog.FlashSelect Is Nothing Then Exit Sub
+            Dim retVal As Object
+            retVal = flashSelectDialog.ShowDialog()
+            ' On cancel the current filename is left untouched.
+            If retVal <> System.Windows.Forms.DialogResult.OK Then Exit Sub
+            If flashSelectDialog.FlashSelect Is Nothing Then Exit Sub
 
-        m_flash.Filename = flashSelectDialog.FlashSelect.Filename
+            m_flash.Filename = flashSelectDialog.FlashSelect.Filename
 
-        ChangeFilenameInForm(m_flash.Filename)
+            ChangeFilenameInForm(m_flash.Filename)
         Finally
             flashSelectDialog.Dispose()
         End Try

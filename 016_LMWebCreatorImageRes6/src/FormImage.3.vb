@@ -140,59 +140,59 @@ Partial Public Class FormImage
         If m_img.Filename = "" Then DefSize = True
         Using aFrmSelectImg As New MellaRex.FormSelectImage(m_kernel)
 
-        If aFrmSelectImg.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
-            If aFrmSelectImg.ImageSelect Is Nothing Then Exit Sub
-            nbMasks = aFrmSelectImg.ImageSelect.Masks.Count
-            ' With masks, the image is built from the mask files. Its size comes from the mask
-            ' source, else from the first mask whose name lacks "Value:", else 100 x 100.
-            If CBool(nbMasks) Then
-                m_img.Filename = ""
-                m_img.ClearMasks()
-                BMP = New LMUtilCOM6.CLMBMP
-                W = 0
-                H = 0
-                m_img.SetMaskSource(aFrmSelectImg.ImageSelect.Filename)
-                ' Names containing "Value:" are not imported as bitmaps and give no size.
-                If InStr(aFrmSelectImg.ImageSelect.Filename, "Value:") = 0 Then
-                    BMP.Import(aFrmSelectImg.ImageSelect.Filename)
-                    BMP.GetWH(W, H)
-                End If
-                ' Masks is indexed from 1 here, while GetMask and AddMask on m_img use 0 to N-1.
-                For i = 1 To nbMasks
-                    Mask = aFrmSelectImg.ImageSelect.Masks(i)
-                    m_img.AddMask(Mask.Filename, Mask.Color)
-                    If W = 0 And H = 0 Then
-                        If InStr(Mask.Filename, "Value:") = 0 Then
-                            BMP.Import(Mask.Filename)
-                            BMP.GetWH(W, H)
-                        End If
+            If aFrmSelectImg.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
+                If aFrmSelectImg.ImageSelect Is Nothing Then Exit Sub
+                nbMasks = aFrmSelectImg.ImageSelect.Masks.Count
+                ' With masks, the image is built from the mask files. Its size comes from the mask
+                ' source, else from the first mask whose name lacks "Value:", else 100 x 100.
+                If CBool(nbMasks) Then
+                    m_img.Filename = ""
+                    m_img.ClearMasks()
+                    BMP = New LMUtilCOM6.CLMBMP
+                    W = 0
+                    H = 0
+                    m_img.SetMaskSource(aFrmSelectImg.ImageSelect.Filename)
+                    ' Names containing "Value:" are not imported as bitmaps and give no size.
+                    If InStr(aFrmSelectImg.ImageSelect.Filename, "Value:") = 0 Then
+                        BMP.Import(aFrmSelectImg.ImageSelect.Filename)
+                        BMP.GetWH(W, H)
                     End If
-                Next
-                If W = 0 And H = 0 Then
-                    W = 100
-                    H = 100
+                    ' Masks is indexed from 1 here, while GetMask and AddMask on m_img use 0 to N-1.
+                    For i = 1 To nbMasks
+                        Mask = aFrmSelectImg.ImageSelect.Masks(i)
+                        m_img.AddMask(Mask.Filename, Mask.Color)
+                        If W = 0 And H = 0 Then
+                            If InStr(Mask.Filename, "Value:") = 0 Then
+                                BMP.Import(Mask.Filename)
+                                BMP.GetWH(W, H)
+                            End If
+                        End If
+                    Next
+                    If W = 0 And H = 0 Then
+                        W = 100
+                        H = 100
+                    End If
+                    ' The size must be set before ReGenerate builds the picture from the masks.
+                    m_img.w = W
+                    m_img.h = H
+                    m_img.ReGenerate()
+                Else
+                    m_img.Filename = aFrmSelectImg.ImageSelect.Filename
                 End If
-                ' The size must be set before ReGenerate builds the picture from the masks.
-                m_img.w = W
-                m_img.h = H
-                m_img.ReGenerate()
-            Else
-                m_img.Filename = aFrmSelectImg.ImageSelect.Filename
+                txtFilename.Text = m_img.Filename
+                FillImageTab()
+                ' UpdateSizeTabGeneral overwrites x and y with the default position. For an image that
+                ' already had a picture, the old position is put back and only the size changes.
+                Dim OriginalX As Object = m_img.x
+                Dim OriginalY As Object = m_img.y
+                UpdateSizeTabGeneral()
+                If Not DefSize Then
+                    m_img.x = OriginalX
+                    m_img.y = OriginalY
+                End If
+                UpdateMaskColors()
+                UpdatePreview()
             End If
-            txtFilename.Text = m_img.Filename
-            FillImageTab()
-            ' UpdateSizeTabGeneral overwrites x and y with the default position. For an image that
-            ' already had a picture, the old position is put back and only the size changes.
-            Dim OriginalX As Object = m_img.x
-            Dim OriginalY As Object = m_img.y
-            UpdateSizeTabGeneral()
-            If Not DefSize Then
-                m_img.x = OriginalX
-                m_img.y = OriginalY
-            End If
-            UpdateMaskColors()
-            UpdatePreview()
-        End If
         End Using
 
     End Sub
