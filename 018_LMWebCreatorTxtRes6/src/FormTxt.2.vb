@@ -1,4 +1,0 @@
-Partial Public Class FormTxt
-    Inherits System.Windows.Forms.Form
-
-End Class
