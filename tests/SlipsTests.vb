@@ -8,9 +8,9 @@ Imports LMHypKernelWrp6
 Imports GalraRen
 Imports Xunit
 
-' Slips seen to give wrong results (issue 34), each tried through the program's own code: the action tab of an
+' Slips seen to give wrong results, each tried through the program's own code: the action tab of an
 ' object's dialog, the main window's idle menu state and context menu, the document's context menu, the open-project
-' dialog's new folder, the copy of a page, the link editor's new window (also for an address replaced, issue 40).
+' dialog's new folder, the copy of a page, the link editor's new window (also for an address replaced).
 Public Class SlipsTests
     Implements IDisposable
 
