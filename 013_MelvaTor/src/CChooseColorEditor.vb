@@ -95,7 +95,7 @@ Public Class CChooseColorEditor
 		Dim Filename, Filename2, Color1, Color2 As String
 		Dim nethyli As NETComClass, hyli As CLMButton
 		Dim nethylis As Array, I As Object, pd As UCClolorChooser
-		Dim ProsbtterDlg As PositionDlgInPropertygrid, nmasks As Integer
+		Dim PosDlg As PositionDlgInPropertygrid, nmasks As Integer
 		Dim nethyli2 As NETComClass, hyli3 As CLMButton, nmasks2 As Integer
 
 		Color1 = ""
@@ -168,8 +168,8 @@ Public Class CChooseColorEditor
 		' With a multi-selection, nethyli is the last button read by the loop above, so its kernel
 		' and property grid are the ones used.
 		pd = New UCClolorChooser(EditorService, nethyli.m_kernel, Color1, Color2)
-		ProsbtterDlg = New PositionDlgInPropertygrid()
-		ProsbtterDlg.Position(nethyli.m_propertygrid, pd)
+		PosDlg = New PositionDlgInPropertygrid()
+		PosDlg.Position(nethyli.m_propertygrid, pd)
 		EditorService.ShowDialog(pd)
 		If pd.DialogResult = System.Windows.Forms.DialogResult.OK Then
 			If TypeOf context.Instance Is System.Array Then

@@ -90,8 +90,8 @@ Public Class CPositionEditor
         TextPos.m_service = _service
 		
         ' The location is set before ShowDialog so the picker opens in place.
-        Dim Ufg As New PositionDlgInPropertygrid()
-		Ufg.Position(GetPropertygrid(item), TextPos )
+        Dim PosDlg As New PositionDlgInPropertygrid()
+		PosDlg.Position(GetPropertygrid(item), TextPos )
 
 		_service.ShowDialog(TextPos)
 

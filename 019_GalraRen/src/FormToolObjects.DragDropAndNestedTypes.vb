@@ -367,11 +367,11 @@ Partial Public Class FormToolObjects
         ''' </summary>
         Public Function GetNetComClass(ByRef pgrid As PropertyGrid) As Object
             If Not m_ncc Is Nothing Then Return m_ncc
-            Dim roms As Object
-            GetKernel().GetObjectPropertiesFromName(Me.UserID, roms)
-            If roms Is Nothing Then Return Nothing
-            roms.Init(GetKernel(), pgrid)
-            Return roms
+            Dim props As Object
+            GetKernel().GetObjectPropertiesFromName(Me.UserID, props)
+            If props Is Nothing Then Return Nothing
+            props.Init(GetKernel(), pgrid)
+            Return props
         End Function
         Public Sub SetNetComClass(ByVal ncc As Object)
             m_ncc = ncc
