@@ -220,7 +220,7 @@ Public Class CPaletteColor
                     Next
                     ' Entries from index 10 up are user colors; renaming them asks for
                     ' confirmation, and anything but Yes restores the old name.
-                    If m_colorIndex >= 10 And Not m_skipWarn Then
+                    If m_colorIndex >= VBHelpers.G_NB_FIXED_COLORS And Not m_skipWarn Then
                         Dim rep As Integer = MsgBox(m_ResMan.GetString("RES_USER_COLOR_CHANGE"), MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation, m_ResMan.GetString("RES_WARNING"))
                         If rep <> MsgBoxResult.Yes Then
                             m_skipWarn = True
@@ -271,7 +271,7 @@ Public Class CPaletteColorPropertyDescriptor
             If pname = "ColorName" Then
                 ' Only ColorName depends on the index: the first ten colors keep fixed names,
                 ' matching the index 10 check in the ColorName setter.
-                If Me.m_colorIndex >= 10 Then
+                If Me.m_colorIndex >= VBHelpers.G_NB_FIXED_COLORS Then
                     Return False
                 Else
                     Return True

@@ -60,7 +60,7 @@ Partial Public Class FormApp
         Return m_FormToolbarElements.IsProjectSelect()
     End Function
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
-        If m.Msg = 32 Then ''WM_SETCURSOR
+        If m.Msg = WM_SETCURSOR Then
             If MellaRex.ColorPickerState.Open Then
                 Dim WmSetCursor_code As Integer = m.LParam.ToInt32()
                 ' Only this lParam value samples the pixel; the next value only swaps the cursor,

@@ -53,7 +53,7 @@ Partial Public Class FormDocument
             panelPlay.Top = 0
             tabEdit.Controls.Add(panelPlay)
 
-            m_document.SetMode(2)
+            m_document.SetMode(CREATE)
             Me.KeyPreview = True
         ElseIf tabControl1.TabPages(tabControl1.SelectedIndex) Is TabJavascript Then
             Me.ContextMenu = Nothing
@@ -69,7 +69,7 @@ Partial Public Class FormDocument
 
             Me.TextLMDOM.Text = Me.m_kernel.LMScript
             Me.TextW3CDOM.Text = Me.m_kernel.W3CScript
-            m_document.SetMode(2)
+            m_document.SetMode(CREATE)
             'get the item
             ComboName.Items.Clear()
             ComboEvent.Items.Clear()
@@ -86,7 +86,7 @@ Partial Public Class FormDocument
             Me.KeyPreview = False
         ElseIf tabControl1.TabPages(tabControl1.SelectedIndex) Is tabIE Then
             Me.ContextMenu = Nothing
-            m_document.SetMode(2)
+            m_document.SetMode(CREATE)
             ' The preview page built here under WebPage is the one removed when the preview tab is
             ' left.
             m_formapp.m_apputil.CreateWebPage(m_kernel, WebPage)
@@ -202,7 +202,7 @@ Partial Public Class FormDocument
             If (m_document Is Nothing) Then
                 Return False
             Else
-                m_document.SetMode(2)
+                m_document.SetMode(CREATE)
                 If Pagename = "" Then
                     m_document.LoadFile(m_project.FirstPageFilename)
                 Else

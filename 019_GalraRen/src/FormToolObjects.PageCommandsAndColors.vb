@@ -216,7 +216,7 @@ Partial Public Class FormToolObjects
 
         butAddColor.Enabled = True
         ' -1 means no color is selected and also disables removal.
-        butDelColor.Enabled = (m_selectedColor >= 10)  ' 0 à 9 = couleurs ranges
+        butDelColor.Enabled = (m_selectedColor >= MellaRex.VBHelpers.G_NB_FIXED_COLORS)  ' 0 à 9 = couleurs ranges
 
         Dim isFirstPageSelected As Boolean = False
         Dim i As Integer
@@ -514,7 +514,7 @@ Partial Public Class FormToolObjects
         Do
             lastc = False
             lastColorName = m_ResMan.GetString("RES_CUSTOM_COLOR") & " " & lastColorNumber
-            For i = 10 To pKernel.GetNMaskColor() - 1
+            For i = MellaRex.VBHelpers.G_NB_FIXED_COLORS To pKernel.GetNMaskColor() - 1
                 pKernel.GetMaskColorAt(i, R, G, B, index, Name)
                 If Name.ToUpper() = lastColorName.ToUpper() Then lastc = True
             Next
