@@ -31,7 +31,7 @@ Public Class COpenFileEditor
                 Dim arr As Array = CType(context.Instance, Array)
                 ' Every selected page receives the same file.
                 For idx = 0 To arr.Length - 1 Step 1
-                    Dim o As NETComClass = CType(arr(idx), Object)
+                    Dim o As NETComClass = arr(idx)
                     o.TuileFile = Ret
                 Next
             Else

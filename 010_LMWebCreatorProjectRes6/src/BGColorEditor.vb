@@ -32,9 +32,8 @@ Public Class BGColorEditor : Inherits CColorEditor
     ''' </method>
     Public Overrides Function GetFormOwner(ByVal objet As Object) As Form
         Dim projetc As NETComClass = objet
-        Dim propritetc As PropertyGrid = projetc.m_propertygrid
         ' ParentForm is Nothing when the grid is not hosted on a form.
-        Return propritetc.ParentForm
+        Return projetc.m_propertygrid.ParentForm
     End Function
 
     ''' <property>

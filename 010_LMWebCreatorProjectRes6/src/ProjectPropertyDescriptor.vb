@@ -43,7 +43,7 @@ Public Class ProjectPropertyDescriptor : Inherits GlobalizedPropertyDescriptor
                 Case "HTMLStretchValue"
                     ' With fill 0 the page is not stretched, so the percentage cannot be
                     ' edited.
-                    If m_project.fillPct = CInt(0) Then
+                    If m_project.fillPct = 0 Then
                         Return True
                     End If
 

@@ -340,7 +340,6 @@ Partial Public Class FormImage
     Private Sub txtCompression_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCompression.TextChanged
 
         Dim s As Integer
-        Dim sectos As Integer
         Dim szWithCompression As Integer
         Dim pc As Integer
 

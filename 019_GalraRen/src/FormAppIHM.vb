@@ -69,10 +69,10 @@ Partial Public Class FormApp
 
         End Try
 
-        lBidon = CLng(0)
+        lBidon = 0
         ' The first bound argument is the state flag: 1 for maximized, 0 otherwise. The resize and
         ' move handlers always pass 0.
-        If WindowState = FormWindowState.Maximized Then lBidon = CLng(1)
+        If WindowState = FormWindowState.Maximized Then lBidon = 1
 
 
         m_preference.SetApplicationBound(lBidon, lleft, lTop, Width, Height, m_FormToolbarElements.m_percentelems)
