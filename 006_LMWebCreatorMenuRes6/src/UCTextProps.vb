@@ -32,18 +32,16 @@ Public Class UCTextProps
         m_mnuProps = prop
         m_kernel = kern
 
-        Dim r1, r2, r3 As Integer
+        Dim red, green, blue As Integer
         Dim bCheck As Boolean
 
-        ' The colour comes back as r3, r2, r1 and is rebuilt as Color.FromArgb(r3, r2, r1), so r3
-        ' is red. Checking the box fires chkTransFond_CheckedChanged, which writes the colour back
-        ' with the flag.
-        Call m_mnuProps.GetBackgroundColor(r3, r2, r1, bCheck)
+        ' Checking the box fires chkTransFond_CheckedChanged, which writes the colour back with the flag.
+        Call m_mnuProps.GetBackgroundColor(red, green, blue, bCheck)
         If bCheck = True Then
             chkTransFond.Checked = True
         End If
 
-        Call m_mnuProps.GetFrameColor(r3, r2, r1, bCheck)
+        Call m_mnuProps.GetFrameColor(red, green, blue, bCheck)
         If bCheck = True Then
             chkTransBordure.Checked = True
         End If
@@ -69,11 +67,11 @@ Public Class UCTextProps
         ' the props.
         If m_kernel Is Nothing Or m_mnuProps Is Nothing Then Exit Sub
 
-        Dim r1, r2, r3 As Integer
+        Dim red, green, blue As Integer
         Dim bCheck As Boolean = False
 
-        Call m_mnuProps.GetBackgroundColor(r3, r2, r1, bCheck)
-        Dim theColor As Color = Color.FromArgb(r3, r2, r1)
+        Call m_mnuProps.GetBackgroundColor(red, green, blue, bCheck)
+        Dim theColor As Color = Color.FromArgb(red, green, blue)
 
         ' On False nothing is stored and the preview stays as it was.
         If KernelUtil.ChooseColor(m_kernel, ParentForm, theColor, theColor) = False Then Exit Sub
@@ -90,11 +88,11 @@ Public Class UCTextProps
         If m_kernel Is Nothing Or m_mnuProps Is Nothing Then Exit Sub
 
 
-        Dim r1, r2, r3 As Integer
+        Dim red, green, blue As Integer
         Dim bCheck As Boolean = False
 
-        Call m_mnuProps.GetFrameColor(r3, r2, r1, bCheck)
-        Dim theColor As Color = Color.FromArgb(r3, r2, r1)
+        Call m_mnuProps.GetFrameColor(red, green, blue, bCheck)
+        Dim theColor As Color = Color.FromArgb(red, green, blue)
 
         If KernelUtil.ChooseColor(m_kernel, ParentForm, theColor, theColor) = False Then Exit Sub
 
@@ -108,14 +106,14 @@ Public Class UCTextProps
 
         butColFond.Enabled = Not (chkTransFond.Checked)
 
-        Dim r1, r2, r3 As Integer
+        Dim red, green, blue As Integer
         Dim bCheck As Boolean
 
-        Call m_mnuProps.GetBackgroundColor(r3, r2, r1, bCheck)
+        Call m_mnuProps.GetBackgroundColor(red, green, blue, bCheck)
 
         ' The same RGB is stored again with only the flag changed. CByte throws if a channel is
         ' outside 0 to 255.
-        m_mnuProps.SetBackgroundColor(CByte(r3), CByte(r2), CByte(r1), chkTransFond.Checked)
+        m_mnuProps.SetBackgroundColor(CByte(red), CByte(green), CByte(blue), chkTransFond.Checked)
         UpdatePreview()
 
     End Sub
@@ -125,12 +123,12 @@ Public Class UCTextProps
 
         butColBordure.Enabled = Not (chkTransBordure.Checked)
 
-        Dim r1, r2, r3 As Integer
+        Dim red, green, blue As Integer
         Dim bCheck As Boolean
 
-        Call m_mnuProps.GetFrameColor(r3, r2, r1, bCheck)
+        Call m_mnuProps.GetFrameColor(red, green, blue, bCheck)
 
-        m_mnuProps.SetFrameColor(CByte(r3), CByte(r2), CByte(r1), chkTransBordure.Checked)
+        m_mnuProps.SetFrameColor(CByte(red), CByte(green), CByte(blue), chkTransBordure.Checked)
         UpdatePreview()
 
     End Sub
@@ -148,27 +146,27 @@ Public Class UCTextProps
     Private Sub UpdatePreview()
         If m_mnuProps Is Nothing Then Exit Sub
 
-        Dim r1, r2, r3 As Integer
+        Dim red, green, blue As Integer
         Dim bCheck As Boolean
 
-        Call m_mnuProps.GetBackgroundColor(r3, r2, r1, bCheck)
+        Call m_mnuProps.GetBackgroundColor(red, green, blue, bCheck)
         ' A transparent colour is shown as the control colour with a single border.
         If bCheck Then
             panBackColor.BackColor = SystemColors.Control
             panBackColor.BorderStyle = BorderStyle.FixedSingle
         Else
-            panBackColor.BackColor = Color.FromArgb(r3, r2, r1)
+            panBackColor.BackColor = Color.FromArgb(red, green, blue)
             panBackColor.BorderStyle = BorderStyle.None
         End If
 
-        Call m_mnuProps.GetFrameColor(r3, r2, r1, bCheck)
-        panFrameColor.BackColor = Color.FromArgb(r3, r2, r1)
+        Call m_mnuProps.GetFrameColor(red, green, blue, bCheck)
+        panFrameColor.BackColor = Color.FromArgb(red, green, blue)
 
         If bCheck Then
             panFrameColor.BackColor = SystemColors.Control
             panFrameColor.BorderStyle = BorderStyle.FixedSingle
         Else
-            panFrameColor.BackColor = Color.FromArgb(r3, r2, r1)
+            panFrameColor.BackColor = Color.FromArgb(red, green, blue)
             panFrameColor.BorderStyle = BorderStyle.None
         End If
     End Sub
