@@ -36,19 +36,14 @@ Public Class COpenLibrairieEditor
 
         ' The dialog is given the kernel of the first selected object.
         fo = New FormSelectFlash(CurrentObject.m_kernel)
-        ' Cancel, or OK with no movie selected, leaves every object untouched.
-        If (fo.ShowDialog() <> System.Windows.Forms.DialogResult.OK) Then
-            fo.Dispose()
-            Return value
-        End If
+        Using fo
+            ' Cancel, or OK with no movie selected, leaves every object untouched.
+            If (fo.ShowDialog() <> System.Windows.Forms.DialogResult.OK) Then Return value
 
-        If (fo.FlashSelect Is Nothing) Then
-            fo.Dispose()
-            Return value
-        End If
+            If (fo.FlashSelect Is Nothing) Then Return value
 
-        fout = fo.FlashSelect.Filename
-        fo.Dispose()
+            fout = fo.FlashSelect.Filename
+        End Using
 
         ' A library entry with an empty file name is treated like a cancel.
         If (fout <> "") Then
