@@ -34,8 +34,11 @@ Partial Public Class FormField
 			Return True
 
 		ElseIf keyData = Keys.Enter Then 'OK
-			' Called with Nothing arguments, so ButOk_Click must not use sender or e.
-			ButOk_Click(Nothing, Nothing)
+			' Called with Nothing arguments, so ButOk_Click must not use sender or e. Moving to OK
+			' first runs the Validating of the box being left, as a click on OK does; a refused
+			' value keeps the focus there.
+			ActiveControl = ButOk
+			If ActiveControl Is ButOk Then ButOk_Click(Nothing, Nothing)
 			Return True
 
 		End If
