@@ -102,8 +102,10 @@ Public Class LM2CheckedListBox
         If TypeOf object1 Is CLMObject Then
             If object1.GroupName <> "" Then
                 Dim cpr As CLMObject
-                ' m_kernel must be set before any grouped entry is added.
+                ' m_kernel must be set before any grouped entry is added. A group name that
+                ' resolves to no object drops the entry, as in Insert.
                 Me.m_kernel.GetObjectFromName(CStr(object1.GroupName), cpr)
+                If cpr Is Nothing Then Exit Sub
                 If Not cpr.IsGroupOpen Then Exit Sub
             End If
         End If
@@ -196,10 +198,11 @@ Public Class LM2CheckedListBox
     End Sub
 
     ''' <summary>
-    ''' Requires at least one stored entry, because after ItemsClear m_checks1 is Nothing.
+    ''' An empty list (m_checks1 is Nothing after ItemsClear) counts 0.
     ''' </summary>
     Public Function GetCheckedItems1Count() As Integer
         Dim i As Integer = 0
+        If m_checks1 Is Nothing Then Return i
         For count As Object = 0 To UBound(m_checks1)
             If m_checks1(count) = 1 Then i += 1
         Next
@@ -208,6 +211,7 @@ Public Class LM2CheckedListBox
 
     Public Function GetCheckedItems2Count() As Integer
         Dim i As Integer = 0
+        If m_checks2 Is Nothing Then Return i
         For count As Object = 0 To UBound(m_checks2)
             If m_checks2(count) = 1 Then i += 1
         Next
@@ -222,9 +226,10 @@ Public Class LM2CheckedListBox
         Dim i As Integer
         Dim j As Object
         j = 0
+        If m_checks1 Is Nothing Then Exit Function
         For i = 0 To UBound(m_checks1)
             If m_checks1(i) = 1 Then
-                If j = count Then Return CStr(m_names.Item(Me.Items.Item(i) + 1))
+                If j = count Then Return CStr(m_names.Item(i + 1))
                 j += 1
             End If
         Next
@@ -234,9 +239,10 @@ Public Class LM2CheckedListBox
         Dim i As Integer
         Dim j As Object
         j = 0
+        If m_checks2 Is Nothing Then Exit Function
         For i = 0 To UBound(m_checks2)
             If m_checks2(i) = 1 Then
-                If j = count Then Return CStr(m_names.Item(Me.Items.Item(i) + 1))
+                If j = count Then Return CStr(m_names.Item(i + 1))
                 j += 1
             End If
         Next
@@ -468,6 +474,8 @@ Public Class LM2CheckedListBox
             End If
 
             'Box: Visible
+            ' The last two rows get no toggles. The toggles stand at the same x in every row, so
+            ' MouseDown tests a click against the x of the last row drawn with them.
             If e.Index < Me.Items.Count - 2 Then
                 x = e.Bounds.X + Me.Width - 55
                 ' Centres the icon and lifts it one pixel. With a 36-pixel row and a 16-pixel
@@ -480,8 +488,6 @@ Public Class LM2CheckedListBox
                 Else
                     e.Graphics.DrawImage(Me.ImageListVisible.Images(0), New Point(x, y))
                 End If
-            Else
-                check1x = -1
             End If
 
             'Box: Lock //Unlock 
@@ -495,8 +501,6 @@ Public Class LM2CheckedListBox
                 Else
                     e.Graphics.DrawImage(Me.ImageListLockUnlock.Images(0), New Point(x, y))
                 End If
-            Else
-                check2x = -1
             End If
 
         Else
@@ -612,7 +616,7 @@ Public Class LM2CheckedListBox
                     object1.IsGroupOpen = Not (object1.IsGroupOpen)
                     RaiseEvent NeedRefresh()
                     Exit Sub
-                ElseIf CBool(x >= check1x And x < check1x + CInt(checkwh) And y >= y0 And y < y0 + CInt(checkwh)) Then
+                ElseIf CBool(index < Me.Items.Count - 2 And x >= check1x And x < check1x + CInt(checkwh) And y >= y0 And y < y0 + CInt(checkwh)) Then
                     ' The modal dialog comes before the toggle, and the state flips whether or not
                     ' the dialog was shown.
                     Dim fy As New FormDYK_Eye(m_kernel)
@@ -620,7 +624,7 @@ Public Class LM2CheckedListBox
                         fy.ShowDialog(Me.Parent)
                     End If
                     InvertCheckState1(index)
-                ElseIf CBool(x >= check2x And x < check2x + CInt(checkwh) And y >= y0 And y < y0 + CInt(checkwh)) Then
+                ElseIf CBool(index < Me.Items.Count - 2 And x >= check2x And x < check2x + CInt(checkwh) And y >= y0 And y < y0 + CInt(checkwh)) Then
                     InvertCheckState2(index)
                 End If
             End If
