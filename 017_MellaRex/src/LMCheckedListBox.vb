@@ -11,7 +11,7 @@ Public Class LMCheckedListBox
     Private m_checks() As Integer
     ''' <summary>
     ''' These hold the checkbox position from the last DrawItem so that MouseUp can hit-test clicks
-    ''' against it.
+    ''' against it; cy is measured from the top of the row.
     ''' </summary>
     Private cx As Integer
     Private cy As Integer
@@ -128,6 +128,7 @@ Public Class LMCheckedListBox
 
     Public Function CheckedItemsCount() As Integer
         CheckedItemsCount = 0
+        If m_checks Is Nothing Then Exit Function
         For item As Object = 0 To UBound(m_checks)
             If m_checks(item) = 1 Then
                 CheckedItemsCount += 1
@@ -140,10 +141,11 @@ Public Class LMCheckedListBox
     ''' </summary>
     Public Function GetCheckedItem(ByVal count As Integer) As String
         Dim index As Object = 0
+        If m_checks Is Nothing Then Exit Function
         For item As Integer = 0 To UBound(m_checks)
             If m_checks(item) = 1 Then
                 If index = count Then
-                    GetCheckedItem = m_names(Me.Items(item) + 1)
+                    GetCheckedItem = m_names(item + 1)
                     Exit Function
                 Else
                     index += 1
@@ -175,6 +177,15 @@ Public Class LMCheckedListBox
     Public Function GetNameItem(ByVal index As Integer) As String
         GetNameItem = m_names(Me.Items(index) + 1)
     End Function
+
+    ''' <summary>
+    ''' index is a display position; the entry keeps its slot, check and icon.
+    ''' </summary>
+    Public Sub SetNameItem(ByVal index As Integer, ByVal name As String)
+        m_names.Add(name, , Me.Items(index) + 1)
+        m_names.Remove(Me.Items(index) + 2)
+        Me.Refresh()
+    End Sub
 
     Private Sub LMCheckedListBox_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles MyBase.DrawItem
         Dim checked As Boolean
@@ -224,7 +235,7 @@ Public Class LMCheckedListBox
         yb = CInt(e.Bounds.Y + ((e.Bounds.Height - y) / 2))
 
         cx = xb
-        cy = yb
+        cy = yb - e.Bounds.Y
         cwh = y
 
         checked = (m_checks(Me.Items(e.Index)) <> 0)
@@ -321,7 +332,7 @@ Public Class LMCheckedListBox
         ' inside the stored checkbox square does.
         If Me.propCheckOnClick Then
             InverteCheckState(lidx)
-        ElseIf ((e.X >= cx) And (e.X < cx + cwh) And (e.Y >= cy) And (e.Y < cy + cwh)) Then
+        ElseIf ((e.X >= cx) And (e.X < cx + cwh) And (yofs >= cy) And (yofs < cy + cwh)) Then
             InverteCheckState(lidx)
         End If
     End Sub

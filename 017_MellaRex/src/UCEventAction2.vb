@@ -75,6 +75,9 @@ Public Class UCEventAction2
             m_names.Items(pos) = objname
             lbElements.Refresh()
         End If
+        For i = 0 To lbElements.Items.Count - 1
+            If lbElements.GetNameItem(i) = lastObjectName Then lbElements.SetNameItem(i, objname)
+        Next
 
         For i = 0 To lbEventAction.Items.Count - 1
             full = lbEventAction.Items(i)
