@@ -221,7 +221,7 @@ Public Class LMTabAction
 
         Dim res As Boolean
         res = False
-        If m_tooltip.Message.Length > 0 Then
+        If m_tooltip IsNot Nothing AndAlso m_tooltip.Message.Length > 0 Then
             res = True
         End If
         If lbRollOver.CheckedItemsCount <> 0 Then
