@@ -476,8 +476,19 @@ Public Class FormOpenProject
             ListView.Items.Remove(item)
             Dim di As New DirectoryInfo(prj.Path)
             ' Deltree removes only files created more than 48 hours ago, in the folder and all
-            ' below it. It leaves the folders, and any file that fails to delete is skipped.
-            Deltree(di)
+            ' below it. It leaves the folders, and any file that fails to delete is skipped. A
+            ' project in the projects' folder itself shares it with the others: only its own file
+            ' goes, under the same rule.
+            If di.FullName.TrimEnd("\"c, "/"c) = New DirectoryInfo(m_baseDir).FullName.TrimEnd("\"c, "/"c) Then
+                If Now.Subtract(File.GetCreationTime(prj.Filename)).TotalHours > 48 Then
+                    Try
+                        File.Delete(prj.Filename)
+                    Catch
+                    End Try
+                End If
+            Else
+                Deltree(di)
+            End If
         Next
     End Sub
 
