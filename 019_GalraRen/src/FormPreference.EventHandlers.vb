@@ -96,8 +96,15 @@ Partial Public Class FormPreference
         m_prefs.AutoSave = CheckAutomticSave.Checked
         m_prefs.GridVisible = CheckGridVisible.Checked
         m_prefs.GridActive = CheckGridActive.Checked
-        m_prefs.GridW = CInt(TextGridW.Text)
-        m_prefs.GridH = CInt(TextGridH.Text)
+        ' A size CInt can't convert keeps the stored one.
+        Try
+            m_prefs.GridW = CInt(TextGridW.Text)
+        Catch
+        End Try
+        Try
+            m_prefs.GridH = CInt(TextGridH.Text)
+        Catch
+        End Try
         ' Grid sizes below 2 are raised to 2, so "0" or "-5" is stored as 2.
         If m_prefs.GridW < 2 Then m_prefs.GridW = 2
         If m_prefs.GridH < 2 Then m_prefs.GridH = 2

@@ -83,6 +83,8 @@ Partial Public Class FormToolObjects
             Dim lb As ListBox = CType(sender, ListBox)
             Dim dropPoint As Point = lb.PointToClient(New Point(e.X, e.Y))
             Dim drop_index As Integer = lb.IndexFromPoint(dropPoint)
+            ' A drop below the last row is on no item.
+            If drop_index < 0 Then Exit Sub
             Dim rcItem As System.Drawing.Rectangle = lb.GetItemRectangle(drop_index)
             Dim oinfo As ListObjectInfo
             oinfo = ListBox1.Items(drop_index)
