@@ -218,6 +218,19 @@ Public Class FormFieldTests
         Dim cols As New CancelEventArgs()
         Drive(Sub() k.ElementsModifyClick(),
               [Step]("FormField", Sub(f)
+                                      Ctl(Of ComboBox)(f, "ComboBoxVariable").Text = "comments"
+                                      f.ActiveControl = Ctl(Of TextBox)(f, "TextBoxSize")
+                                      f.ActiveControl.Text = "abc"
+                                      f.BeginInvoke(New MethodInvoker(Sub() Run(f, "ProcessDialogKey", Keys.Enter)))
+                                  End Sub),
+              [Step]("MessageBoxForm", Sub(m)
+                                           texts.Add(MessageTests.BoxText(m))
+                                           m.DialogResult = DialogResult.OK
+                                       End Sub),
+              [Step]("FormField", Sub(f)
+                                      Assert.Equal("", o.Variable)
+                                      Ctl(Of TextBox)(f, "TextBoxSize").Text = ""
+                                      Ctl(Of ComboBox)(f, "ComboBoxVariable").Text = ""
                                       Assert.True(Ctl(Of RadioButton)(f, "RadioText").Checked)
                                       Assert.True(Ctl(Of Panel)(f, "PanelTextField").Visible)
                                       Assert.Equal(form, Ctl(Of ComboBox)(f, "ComboBoxOwnerForm").Text)
@@ -247,7 +260,7 @@ Public Class FormFieldTests
                                       Ctl(Of Button)(f, "ButOk").PerformClick()
                                   End Sub))
         Assert.True(cols.Cancel)
-        Assert.Equal({"Columns and rows must be whole numbers of at least 3.", "Please enter the field's variable name."}, texts.ToArray())
+        Assert.Equal({"The size and the maximum length must be whole numbers of 0 or more.", "Columns and rows must be whole numbers of at least 3.", "Please enter the field's variable name."}, texts.ToArray())
         Assert.Equal({1, 40, 6, 3, -1}, {o.Type, o.Cols, o.Rows, o.WrapType, o.Size})
         Assert.Equal({True, True, False}, {o.Multilines, o.Required, o.Enabled})
         Assert.Equal("Your message", o.Value)
