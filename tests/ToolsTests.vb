@@ -169,6 +169,32 @@ Public Class ToolsTests
         Assert.Equal({"Sound1", "Text1", "Counter1"}, Names(k))
     End Sub
 
+    ' A drop on the upper half of another row puts the selected object before it; a drop below the last row does nothing.
+    <Fact>
+    Public Sub Elements_DropOnARowAndBelowTheLast()
+        Open()
+        k.AddObject("LMSND")
+        tw.RefreshList()
+        Dim drop = Sub(p As Point)
+                       p = List().PointToScreen(p)
+                       Run(tw, "ListBox1_DragDrop", List(), New DragEventArgs(Nothing, 0, p.X, p.Y, DragDropEffects.Move, DragDropEffects.Move))
+                   End Sub
+        List().ClearSelected()
+        List().SetSelected(2, True)
+        Dim r As Rectangle = List().GetItemRectangle(0)
+        drop(New Point(r.X + 5, r.Y + 3))
+        Assert.Equal({"Text1", "Sound1", "Counter1", "Page", "Project"}, Ids())
+        Assert.Equal({"Counter1", "Sound1", "Text1"}, Names(k))
+        List().ClearSelected()
+        List().SetSelected(0, True)
+        r = List().GetItemRectangle(4)
+        Dim below As New Point(r.X + 5, r.Bottom + 5)
+        Assert.Equal(-1, List().IndexFromPoint(below))
+        drop(below)
+        Assert.Equal({"Text1", "Sound1", "Counter1", "Page", "Project"}, Ids())
+        Assert.Equal({"Counter1", "Sound1", "Text1"}, Names(k))
+    End Sub
+
     ' Pages: the project's pages with their thumbnails; go to a page; rename one in place.
     <Fact>
     Public Sub Pages_ListGoToAndRenameInPlace()
@@ -316,14 +342,25 @@ Public Class ToolsTests
     End Sub
 
     ' Delete: a project that is not open loses its files older than two days (after the warning); an open one can't be
-    ' deleted. The window's bounds are kept under the registry key of the engine.
+    ' deleted; a project in the projects' folder itself loses only its own file. The window's bounds are kept under the
+    ' registry key of the engine.
     <Fact>
     Public Sub OpenProject_DeleteAndWindowState()
         Dim other As String = NewSite(Path.Combine(m_scn, "Old"))
-        For Each f As String In Directory.GetFiles(Path.Combine(m_scn, "Old"), "*", SearchOption.AllDirectories)
+        Dim second As String = Path.Combine(m_scn, "Second.lwc")
+        File.Copy(m_lwc, second)
+        For Each f As String In Directory.GetFiles(m_scn, "*", SearchOption.AllDirectories)
             File.SetLastWriteTime(f, Now.AddDays(-3))
         Next
         app.m_bidonkernel.SetOpenFileInitialDirectory("Path_Projects", m_scn)
+        Using dlg As New FormOpenProject(app.m_bidonkernel, "en", "US", New Collection)
+            dlg.Show()
+            Run(dlg, "OnActivated", EventArgs.Empty)
+            Ctl(Of ListView)(dlg, "ListView").Items.Cast(Of ListViewItem)().First(Function(i) CType(i.Tag, FormOpenProject.CProject).Filename = second).Selected = True
+            Drive(Sub() Ctl(Of Button)(dlg, "butDelete").PerformClick(), [Step]("MessageBoxForm", Sub(m) m.DialogResult = DialogResult.Yes))
+        End Using
+        Assert.False(File.Exists(second))
+        Assert.True(File.Exists(m_lwc) And File.Exists(m_other) And File.Exists(other))
         Dim opened As New Collection From {m_lwc}
         Using dlg As New FormOpenProject(app.m_bidonkernel, "en", "US", opened)
             dlg.Show()
@@ -356,11 +393,13 @@ Public Class ToolsTests
         app.OpenDocument(m_lwc, False)
         k = CType(app.ActiveMdiChild, FormDocument).m_kernel
         Dim pref As CLMPreference = Ctl(Of CLMPreference)(app, "m_preference")
-        Dim w As Integer = pref.GridW, vis As Boolean = pref.GridVisible, ie As String = pref.InternetExplorer
+        Dim w As Integer = pref.GridW, h As Integer = pref.GridH, vis As Boolean = pref.GridVisible, ie As String = pref.InternetExplorer
+        pref.GridH = 7
         Try
             Drive(Sub() Click(app, "C1CmdPreferences"),
                   [Step]("FormPreference", Sub(f)
                                                Ctl(Of TextBox)(f, "TextGridW").Text = "12"
+                                               Ctl(Of TextBox)(f, "TextGridH").Text = "abc"
                                                Ctl(Of CheckBox)(f, "CheckGridVisible").Checked = False
                                                Ctl(Of TextBox)(f, "txtRecentFiles").Text = "25"
                                                Ctl(Of TextBox)(f, "txtCompression").Text = "x"
@@ -369,11 +408,11 @@ Public Class ToolsTests
                                            End Sub))
             Dim saved As New CLMPreference
             saved.Load(app.m_ResMan2.GetString("RES_APPREGBASEKEY"))
-            Assert.Equal({12, 10, 2}, {CInt(saved.GridW), CInt(saved.HistoryElement), CInt(saved.Compression)})
+            Assert.Equal({12, 7, 10, 2}, {CInt(saved.GridW), CInt(saved.GridH), CInt(saved.HistoryElement), CInt(saved.Compression)})
             Assert.Equal("/usr/bin/firefox", saved.InternetExplorer)
             Assert.Equal(0, k.IsApplicationOptionSet("GridVisible"))
         Finally
-            pref.GridW = w : pref.GridVisible = vis : pref.InternetExplorer = ie : pref.Save()
+            pref.GridW = w : pref.GridH = h : pref.GridVisible = vis : pref.InternetExplorer = ie : pref.Save()
         End Try
     End Sub
 
