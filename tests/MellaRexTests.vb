@@ -185,6 +185,31 @@ Public Class MellaRexTests
         Assert.Equal({"Text2.Hide"}, actions)
     End Sub
 
+    ' LMCheckedListBox, the checked list of the action and rollover tabs: an empty list has nothing checked; the checked
+    ' names are the entries' own though an entry was inserted ahead of them; without CheckOnClick, a click in the
+    ' checkbox of the first row ticks that row though another row was drawn last.
+    <Fact>
+    Public Sub CheckedList_EmptyList_InsertedEntry_ClickInTheFirstRowsCheckbox()
+        Using f As New Form()
+            Dim lb As New LMCheckedListBox With {.DrawMode = DrawMode.OwnerDrawFixed, .ItemHeight = 32, .Height = 150}
+            f.Controls.Add(lb)
+            Assert.Equal(0, lb.CheckedItemsCount())
+            Assert.Null(lb.GetCheckedItem(0))
+            lb.Add("Text1", "", 0, 0)
+            lb.Add("Image1", "", 0, 0)
+            lb.Insert(0, "Button1", "", 0, 0)
+            lb.SetItemChecked(0, True)
+            lb.SetItemChecked(1, True)
+            Assert.Equal({"Text1", "Button1"}, {lb.GetCheckedItem(0), lb.GetCheckedItem(1)})
+            f.Show()
+            lb.Refresh()
+            Application.DoEvents()
+            Run(lb, "LMCheckedListBox_MouseUp", lb, New MouseEventArgs(MouseButtons.Left, 1, 20, 16, 0))
+            Assert.Equal(1, lb.CheckedItemsCount())
+            Assert.Equal("Text1", lb.GetCheckedItem(0))
+        End Using
+    End Sub
+
     ' The link tab (LMTabBranch) on an object's first link, inside its dialog.
     Private Function LinkTab(ByRef br As CLMBranch) As LMTabBranch
         k.GetObjectFromName(k.AddObject("LMTXT")).GetBranch(0, br)

@@ -58,7 +58,8 @@ Public Class SlipsTests
         Assert.Equal(New ResourceManager("MellaRex.strings", GetType(MellaRex.LMTabAction).Assembly).GetString("RES_ACTION_BAD_DELAY"), shown)
     End Sub
 
-    ' Image1 renamed Photo in the General tab, an OnClick action added in the Action tab: OK writes Photo_OnClick.
+    ' Image1 renamed Photo in the General tab, an OnClick action added in the Action tab for Text1 and Image1 itself: OK
+    ' writes Photo_OnClick, with the image's own action under its new name.
     <Fact>
     Public Sub TabAction_RenamedInTheGeneralTab_ActionsGoUnderTheNewName()
         Dim k As CLMKernel = NewImagePage()
@@ -69,9 +70,11 @@ Public Class SlipsTests
                                       Dim ea As MellaRex.UCEventAction2 = Ctl(Of MellaRex.UCEventAction2)(Ctl(Of Object)(f, "LmTabAction"), "UcEventAction21")
                                       Ctl(Of ComboBox)(ea, "cbEAEvents").SelectedIndex = Array.IndexOf(ea.m_ListEventsName, "OnClick")
                                       Dim lb As MellaRex.LMCheckedListBox = Ctl(Of MellaRex.LMCheckedListBox)(ea, "lbElements")
-                                      Dim i As Integer = Enumerable.Range(0, lb.Items.Count).First(Function(n) lb.GetNameItem(n) = "Text1")
-                                      lb.SelectedIndex = i
-                                      lb.SetItemChecked(i, True)
+                                      For Each name As String In {"Text1", "Image1"}
+                                          Dim i As Integer = Enumerable.Range(0, lb.Items.Count).First(Function(n) lb.GetNameItem(n) = name)
+                                          lb.SelectedIndex = i
+                                          lb.SetItemChecked(i, True)
+                                      Next
                                       Ctl(Of ComboBox)(ea, "cbEAActions").SelectedItem = "Hide"
                                       tabs.SelectedTab = Ctl(Of TabPage)(f, "TabGeneral")
                                       Dim g As Object = Ctl(Of Object)(f, "LmTabGeneral1")
@@ -81,8 +84,8 @@ Public Class SlipsTests
                                   End Sub))
         Dim actions As String() = Nothing
         Call New LMScriptParserPrj.CLMScriptParser().GetEventActionInFunction(k.LMScript, "Photo_OnClick", actions)
-        Assert.Equal({"Text1.Hide"}, actions)
-        Assert.DoesNotContain("Image1_", k.LMScript)
+        Assert.Equal({"Photo.Hide", "Text1.Hide"}, actions)
+        Assert.DoesNotContain("Image1", k.LMScript)
     End Sub
 
     ' The idle pass: Follow link goes off when the single object selected after a linked one has no link.

@@ -158,9 +158,9 @@ Public Class TxtTests
         Assert.Equal(0, CInt(inv))
     End Sub
 
-    Private Shared Function BranchDialog(ByVal txt As CLMTxt, ByVal tb As CLMTxtBranch, ByVal br As CLMBranch, ByVal act As Action(Of Form)) As Long
+    Private Shared Function BranchDialog(ByVal txt As CLMTxt, ByVal tb As CLMTxtBranch, ByVal br As CLMBranch, ByVal act As Action(Of Form), Optional ByVal withTip As Boolean = True) As Long
         Dim ret As Long
-        Dim t As Object = txt, tbo As Object = tb, bo As Object = br, tip As Object = New CLMToolTip()
+        Dim t As Object = txt, tbo As Object = tb, bo As Object = br, tip As Object = If(withTip, New CLMToolTip(), Nothing)
         Drive(Sub() ret = New ComTxtBranch().ModifyDialog(t, tbo, bo, tip, txt.ObjectName, "en-US"), [Step]("FormTxtBranch", act))
         Return ret
     End Function
@@ -197,7 +197,7 @@ Public Class TxtTests
     End Sub
 
     <Fact>
-    Public Sub TxtBranch_TickingVisitedLoadsTheTextColours_NoTargetNoActionGivesZero()
+    Public Sub TxtBranch_TickingVisitedLoadsTheTextColours_NoTargetNoActionGivesZero_AlsoWithoutTooltip()
         Dim k As New CLMKernel()
         Dim txt As CLMTxt = NewText(k)
         txt.SetTextColor(1, 2, 3, False)
@@ -216,6 +216,9 @@ Public Class TxtTests
         tb.GetDataVisitedLink(used, r, g, b, strike, under, br1, bg1, bb1, trans)
         Assert.True(used)
         Assert.Equal({1, 2, 3}, {r, g, b})
+        ' given no tooltip, the action tab leaves its tooltip part off and OK still answers
+        ret = BranchDialog(txt, tb, br, Sub(f) Ctl(Of Button)(f, "ButOk").PerformClick(), False)
+        Assert.Equal(0L, ret)
     End Sub
 
     Private Shared Sub SetStop(ByVal f As Form, ByVal pos As String, ByVal align As String, ByVal leader As String)
