@@ -583,4 +583,54 @@ Public Class MellaRexTests
             ed.PaintValue(New Drawing.Design.PaintValueEventArgs(host, 6, g, New Rectangle(0, 0, 20, 20)))
         End Using
     End Sub
+
+    ' An entry of the list: the list reads only its m_object.
+    Private Class Entry
+        Public m_object As Object
+    End Class
+
+    ' LM2CheckedListBox (the object list with the page and the project as its last two rows, which get no eye or lock):
+    ' an entry of a group no object has is dropped, the checked names are the checked entries' own after an insert at
+    ' the top, and once every row is drawn the first row's left edge flips nothing while its eye flips it.
+    <Fact>
+    Public Sub CheckedList2_UnknownGroup_CheckedNames_AndEyeOfAnyRow()
+        Dim key As String = Nothing
+        k.GetRegKeyBase(key)
+        Dim env As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(key & "Environnement")
+        env.SetValue("NePasAfficherInfoOeil", 1)    ' no eye tip (FormDYK_Eye) before the eye flips
+        Dim f As New Form With {.Width = 300, .Height = 300}
+        Dim lb As New LM2CheckedListBox With {.m_kernel = k, .DrawMode = DrawMode.OwnerDrawVariable, .Dock = DockStyle.Fill}
+        f.Controls.Add(lb)
+        ' The list's resx holds no icons: the eye and lock lists get two blank ones each, or drawing stops at the first row.
+        For Each icons As String In {"ImageListVisible", "ImageListLockUnlock"}
+            Ctl(Of ImageList)(lb, icons).Images.AddRange({New Bitmap(16, 16), New Bitmap(16, 16)})
+        Next
+        Try
+            Dim a As String = k.AddObject("LMIMG"), b As String = k.AddObject("LMIMG"), c As String = k.AddObject("LMIMG")
+            Dim lost As String = k.AddObject("LMIMG")
+            k.FindObject(lost).GroupName = "NoSuchGroup"
+            lb.Add(a, "", New Entry With {.m_object = k.FindObject(a)}, 0, 0, 0, Nothing)
+            lb.Add(b, "", New Entry With {.m_object = k.FindObject(b)}, 0, 0, 0, Nothing)
+            lb.Add(lost, "", New Entry With {.m_object = k.FindObject(lost)}, 0, 0, 0, Nothing)
+            Assert.Equal(2, lb.Items.Count)
+            lb.Insert(0, c, "", New Entry With {.m_object = k.FindObject(c)}, 0, 0, 0, Nothing)
+            lb.SetItemChecked1(1, True)
+            lb.SetItemChecked1(2, True)
+            Assert.Equal({a, b}, {lb.GetCheckedItem1(0), lb.GetCheckedItem1(1)})
+
+            f.Show()
+            lb.Refresh()
+            Application.DoEvents()
+            Dim r As Rectangle = lb.GetItemRectangle(0)
+            Dim y As Integer = r.Y + r.Height \ 2
+            Run(lb, "LMCheckedListBox_MouseDown", lb, New MouseEventArgs(MouseButtons.Left, 1, 2, y, 0))
+            Assert.Equal(2, lb.GetCheckedItems1Count())
+            Run(lb, "LMCheckedListBox_MouseDown", lb, New MouseEventArgs(MouseButtons.Left, 1, lb.Width - 55 + 8, y, 0))
+            Assert.Equal({a, b, c}, {lb.GetCheckedItem1(0), lb.GetCheckedItem1(1), lb.GetCheckedItem1(2)})
+        Finally
+            f.Dispose()
+            env.DeleteValue("NePasAfficherInfoOeil", False)
+            env.Close()
+        End Try
+    End Sub
 End Class
