@@ -216,6 +216,10 @@ Public Class FormFieldTests
         Dim o As CLMFormField = k.GetObjectFromName(k.AddObject("LMFFIELD"))
         Dim texts As New List(Of String)
         Dim cols As New CancelEventArgs()
+        Dim answerOk As Object() = [Step]("MessageBoxForm", Sub(m)
+                                                               texts.Add(MessageTests.BoxText(m))
+                                                               m.DialogResult = DialogResult.OK
+                                                           End Sub)
         Drive(Sub() k.ElementsModifyClick(),
               [Step]("FormField", Sub(f)
                                       Ctl(Of ComboBox)(f, "ComboBoxVariable").Text = "comments"
@@ -223,10 +227,7 @@ Public Class FormFieldTests
                                       f.ActiveControl.Text = "abc"
                                       f.BeginInvoke(New MethodInvoker(Sub() Run(f, "ProcessDialogKey", Keys.Enter)))
                                   End Sub),
-              [Step]("MessageBoxForm", Sub(m)
-                                           texts.Add(MessageTests.BoxText(m))
-                                           m.DialogResult = DialogResult.OK
-                                       End Sub),
+              answerOk,
               [Step]("FormField", Sub(f)
                                       Assert.Equal("", o.Variable)
                                       Ctl(Of TextBox)(f, "TextBoxSize").Text = ""
@@ -241,10 +242,7 @@ Public Class FormFieldTests
                                       Ctl(Of TextBox)(f, "TextBoxCols").Text = "2"
                                       f.BeginInvoke(New MethodInvoker(Sub() Run(f, "TextBoxCols_Validating", Nothing, cols)))
                                   End Sub),
-              [Step]("MessageBoxForm", Sub(m)
-                                           texts.Add(MessageTests.BoxText(m))
-                                           m.DialogResult = DialogResult.OK
-                                       End Sub),
+              answerOk,
               [Step]("FormField", Sub(f)
                                       Ctl(Of TextBox)(f, "TextBoxCols").Text = "40"
                                       Ctl(Of TextBox)(f, "TextBoxRows").Text = "6"
